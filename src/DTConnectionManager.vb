@@ -8,7 +8,7 @@ Public Class DTConnectionManager
     ''' The file name is appended directly, so strResourcesPath must end with a separator:
     ''' "Data\" gives "Data\Connections.xml".
     ''' </summary>
-    Private Shared strConnectionsFilePath As String = strResourcesPath & "Connections.xml"
+    Private Shared strConnectionsFilePath As String = General.strResourcesPath & "Connections.xml"
     Shared nodeListConnections As XmlNodeList = Nothing
 
     Public Shared objDTConnections As New List(Of DTConnection)

@@ -132,7 +132,7 @@ Module MainModule
                 IMAGE_SOURCE_FOLDER = Mid(arg, InStr(arg, "/sourceimagesfolder:") + 20)
                 Console.WriteLine(" /sourceimagesfolder:" & IMAGE_SOURCE_FOLDER)
             ElseIf InStr(arg, "/norleviaimagesfolder:") > 0 Then
-                IMAGE_UPLOADS_FOLDER = Mid(arg, InStr(arg, "/norleviaimagesfolder:") + 21)
+                IMAGE_UPLOADS_FOLDER = Mid(arg, InStr(arg, "/norleviaimagesfolder:") + 22)
                 Console.WriteLine(" /norleviaimagesfolder:" & IMAGE_UPLOADS_FOLDER)
             ElseIf InStr(arg, "/help") > 0 Then
                 Console.WriteLine("/ help")
@@ -284,7 +284,7 @@ Module MainModule
                     ' and gives "items.csv".
                     If InStr(strFile, "\") > 0 Then
                         ' we have a physical path
-                        strFilePath = Left(strFile, strFile.LastIndexOf("\"))
+                        strFilePath = Strings.Left(strFile, strFile.LastIndexOf("\"))
                         strFileName = Mid(strFile, strFile.LastIndexOf("\") + 2)
                     Else
                         ' file is in same folder
@@ -492,7 +492,7 @@ Module MainModule
                                     intOptionGroupSort = FixNullFromDB(dtrOptions("OptionGroup_SortValue"))
 
                                     'reply gets only the first letter
-                                    strOptionGroupDisplay = IIf(Left(LCase(strOptionGroupDisplay), 1) = "l", "l", "d")
+                                    strOptionGroupDisplay = IIf(Strings.Left(LCase(strOptionGroupDisplay), 1) = "l", "l", "d")
 
                                     ' Rows with an invalid group name are counted neither as
                                     ' processed nor as skipped.

@@ -1,0 +1,3 @@
+Public Class usrHome
+
+End Class
