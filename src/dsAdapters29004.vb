@@ -15,7 +15,7 @@ Partial Public Class dsAdapters29004
     ''' </summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         ' Tables(name) returns Nothing when the base collection holds no table by that name, and
         ' CType of Nothing gives Nothing, so a missing table leaves this field Nothing rather than
         ' failing. A table that exists under this name but is not a tblNorleviaProductsDataTable
