@@ -1,0 +1,10 @@
+''' <summary>
+''' Settings dialog of the XML import: what the import does to the database before and after it,
+''' read by frmImportXML and DatabaseImporter through the form's default instance.
+''' </summary>
+Public Class frmImportSettings
+
+    Private Sub btnOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOk.Click
+        Me.Close()
+    End Sub
+End Class
