@@ -1,0 +1,64 @@
+''' <summary>
+''' The start: the main window's menu selects each screen, About and the saved connections.
+''' </summary>
+<Collection("Screens")>
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub MenuEntriesSelectTheirTabs()
+        Using frm As New frmMainWindow
+            frm.Show()
+            Dim menu = frm.usrCtrlMenu
+            Dim expected As New Dictionary(Of Button, TabPage) From {
+                {menu.btnNorleviaToNorlevia, frm.tbNorleviaUpgrade},
+                {menu.btnFendeviaToNorlevia, frm.tbFendeviaUpgrade},
+                {menu.btnUpdateFromFile, frm.tbDataFileUpdate},
+                {menu.btnImportExportLanguage, frm.tbNorleviaLanguage},
+                {menu.btnExecuteSQL, frm.tbExecuteSQL},
+                {menu.btnReset, frm.tbResetPassword},
+                {menu.btnLogoHome, frm.tbHome}}
+            For Each item In expected
+                item.Key.PerformClick()
+                Assert.Same(item.Value, frm.tbMainTabs.SelectedTab)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheLicenceForm()
+        Using frm As New frmLicense
+            frm.Show()
+            Assert.True(frm.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavedConnectionIsAddedEditedAndDeleted()
+        Dim strName As String = "Test " & Guid.NewGuid().ToString("N")
+        Using frm As New frmEditConnection
+            frm.objDTConnection = Nothing
+            frm.Show()
+            frm.txtName.Text = strName
+            frm.cmbConnectionType.Text = "Norlevia Database (Destination)"
+            frm.txtServer.Text = "127.0.0.1"
+            frm.txtDatabaseName.Text = "shop"
+            frm.txtUserName.Text = "sa"
+            frm.txtPassword.Text = "pw"
+            frm.btnOk.PerformClick()
+            Assert.NotNull(frm.LastConnection)
+        End Using
+        Using frmList As New frmConnections
+            frmList.Show()
+            Assert.Contains(strName, frmList.lvConnections.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        End Using
+
+        Dim objEdited = DTConnectionManager.GetConnection(strName)
+        objEdited.DatabaseName = "shop2"
+        Assert.True(DTConnectionManager.EditConnection(objEdited))
+        DTConnectionManager.LoadConnections()
+        Assert.Equal("shop2", DTConnectionManager.GetConnection(strName).DatabaseName)
+
+        Assert.True(DTConnectionManager.DeleteConnection(strName))
+        Assert.DoesNotContain(strName, File.ReadAllText(General.strResourcesPath & "Connections.xml"))
+    End Sub
+End Class
