@@ -238,7 +238,7 @@ Partial Public Class usrMainDataFileUpdate
     ''' The SELECT on tblNorleviaProducts fails when that table is missing, which sends a non-Norlevia
     ''' database to the Catch. The version is the highest CFG_VersionAdded in tblNorleviaConfig.
     ''' </summary>
-    Private Sub DestConnectionTestSuccess()
+    Private Sub DestConnectionTestSuccess() Handles usrDestinationDetails.ConnectionSuccess
         Label6.Select()
         Dim SqlConn As New SqlClient.SqlConnection(usrDestinationDetails.ConnectionString)
         Dim SqlComm As New SqlCommand("Select P_ID FROM tblNorleviaProducts", SqlConn)
@@ -282,7 +282,7 @@ Partial Public Class usrMainDataFileUpdate
     ''' Any change to the connection details invalidates step 1 until the connection is tested
     ''' again.
     ''' </summary>
-    Private Sub usrDestinationDetails_ConnectionChanged()
+    Private Sub usrDestinationDetails_ConnectionChanged() Handles usrDestinationDetails.ConnectionChanged
         Label6.Select()
         btnNextToStep2.Enabled = False
         lblStep1Info.Text = String.Empty
@@ -304,33 +304,33 @@ Partial Public Class usrMainDataFileUpdate
         End If
     End Sub
 
-    Private Sub btnNextToStep2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnNextToStep2_Click(sender As System.Object, e As System.EventArgs) Handles btnNextToStep2.Click
         CheckImportFileOverDataBase()
         ChangeTab("step2")
     End Sub
 
-    Private Sub btnNextToStep3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnNextToStep3_Click(sender As System.Object, e As System.EventArgs) Handles btnNextToStep3.Click
         InitializeUpdateOptions()
         ChangeTab("step3")
     End Sub
 
-    Private Sub btnBackToStep1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBackToStep1_Click(sender As System.Object, e As System.EventArgs) Handles btnBackToStep1.Click
         ChangeTab("step1")
     End Sub
 
-    Private Sub btnBackToStep2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBackToStep2_Click(sender As System.Object, e As System.EventArgs) Handles btnBackToStep2.Click
         ChangeTab("step2")
     End Sub
 
 
-    Private Sub btnRestart_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnRestart_Click(sender As System.Object, e As System.EventArgs) Handles btnRestart.Click
         InitializeUpdate()
     End Sub
 
     Private Sub picClose_Click(sender As System.Object, e As System.EventArgs)
     End Sub
 
-    Private Sub btnViewLog_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewLog_Click(sender As System.Object, e As System.EventArgs) Handles btnViewLog.Click
         ' Opens the log file with whatever program Windows associates with its file type.
         Process.Start(General.strLogFileName)
     End Sub
@@ -363,7 +363,7 @@ Partial Public Class usrMainDataFileUpdate
         End If
 
     End Sub
-    Private Sub btnSelectFile_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnSelectFile_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectFile.Click
         Dim fd As New OpenFileDialog
         fd.Title = "Open Excel or CSV File"
         fd.InitialDirectory = General.strLatestUsedPath
@@ -494,12 +494,12 @@ Partial Public Class usrMainDataFileUpdate
         btnNextToStep3.Enabled = False
     End Sub
 
-    Private Sub chkImportImages_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkImportImages_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkImportImages.CheckedChanged
         gbBrowseImages.Enabled = chkImportImages.Checked
     End Sub
 
 
-    Private Sub btnBrowseUploadsFolder_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBrowseUploadsFolder_Click(sender As System.Object, e As System.EventArgs) Handles btnBrowseUploadsFolder.Click
         Dim dlg As New FolderBrowserDialog
         dlg.RootFolder = Environment.SpecialFolder.MyComputer
         dlg.Description = "Destination - Norlevia images folder"
@@ -522,7 +522,7 @@ Partial Public Class usrMainDataFileUpdate
         CheckUpgradable()
     End Sub
 
-    Private Sub btnBrowseSrcFolder_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBrowseSrcFolder_Click(sender As System.Object, e As System.EventArgs) Handles btnBrowseSrcFolder.Click
         Dim dlg As New FolderBrowserDialog
         With dlg
             dlg.ShowNewFolderButton = False

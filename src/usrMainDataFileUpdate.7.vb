@@ -340,7 +340,7 @@ Partial Public Class usrMainDataFileUpdate
 
     End Enum
 
-    Private Sub cbDataSheets_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbDataSheets_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbDataSheets.SelectedIndexChanged
         dgvProductSample.DataSource = Nothing
         ' Unchecking clears the options choice, because the options sheet list depends on which
         ' sheet holds the data.
@@ -386,7 +386,7 @@ Partial Public Class usrMainDataFileUpdate
 
     End Sub
 
-    Private Sub chkProductOptions_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkProductOptions_CheckedChanged(sender As Object, e As EventArgs) Handles chkProductOptions.CheckedChanged
         gbImportProductOptions.Enabled = chkProductOptions.Checked
         blnImportProductOptions = chkProductOptions.Checked
         If chkProductOptions.Checked Then
@@ -414,7 +414,7 @@ Partial Public Class usrMainDataFileUpdate
         End If
     End Sub
 
-    Private Sub cbOptionsSheets_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbOptionsSheets_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbOptionsSheets.SelectedIndexChanged
         dgvOptionsSample.DataSource = Nothing
         If cbOptionsSheets.Items.Count > 0 AndAlso cbOptionsSheets.SelectedIndex <> -1 Then
             numTotalOptionRecords = ReadCSVFile(strFilePath, strFileName, intNoOfOptionsColumns, CStr(cbOptionsSheets.SelectedItem), True)
@@ -435,7 +435,7 @@ Partial Public Class usrMainDataFileUpdate
             End If
         End If
     End Sub
-    Private Sub cmbUpdateOption_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbUpdateOption_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbUpdateOption.SelectedIndexChanged
         ' Index 0, or no selection, leaves the Update button disabled.
         Select Case cmbUpdateOption.SelectedIndex
             Case 1

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class usrMainDataFileUpdate
     Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -860,4 +876,26 @@ Partial Class usrMainDataFileUpdate
 
     End Sub
 
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnBackToStep1 As System.Windows.Forms.Button
+    Friend WithEvents btnBackToStep2 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowseSrcFolder As System.Windows.Forms.Button
+    Friend WithEvents btnBrowseUploadsFolder As System.Windows.Forms.Button
+    Friend WithEvents btnSelectFile As System.Windows.Forms.Button
+    Friend WithEvents lblpbExport As System.Windows.Forms.Label
+    Friend WithEvents pnlDescription As System.Windows.Forms.Panel
+    Friend WithEvents rtxtDetails As System.Windows.Forms.RichTextBox
+    Friend WithEvents splitMain As System.Windows.Forms.SplitContainer
+    Friend WithEvents spliterMainHorizantal As System.Windows.Forms.SplitContainer
 End Class

@@ -21,6 +21,45 @@ Partial Public Class usrMainDataFileUpdate
     Friend WithEvents tbStep1 As System.Windows.Forms.TabPage
     Friend WithEvents usrDestinationDetails As NorlaZo.usrDatabaseDetails
 
+    Public Sub LoadUserControl()
+        InitializeUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' Brings the wizard back to step 1 with the connection, file, options and counters cleared.
+    ''' First load and Start over both come here.
+    ''' </summary>
+    Private Sub InitializeUpdate()
+        tcMainContainer.Location = New System.Drawing.Point(tcMainContainer.Location.X, 70)
+
+        usrDestinationDetails.DatabaseType = "SQL Server"
+        usrDestinationDetails.ClearConnection()
+
+        sngNorleviaVersion = 0
+        btnNextToStep2.Enabled = False
+        txtDataFile.Text = String.Empty
+        pnlDataSheet.Visible = False
+        ResetImportFileStep()
+        InitializeUpdateOptions()
+        txtUploadsFolder.Text = String.Empty
+        IMAGE_SOURCE_FOLDER = String.Empty
+        IMAGE_UPLOADS_FOLDER = String.Empty
+        btnUpdate.Enabled = False
+        btnRestart.Visible = False
+
+        lblStep1Info.Text = String.Empty
+        lblStep2Info.Text = String.Empty
+        lblStep3Info.Text = String.Empty
+        lblStep4Info.Text = String.Empty
+        lblStep4Info.ForeColor = Color.ForestGreen
+        numErrors = 0
+        numSkippedDataRecords = 0
+        numSkippedOptionRecords = 0
+        pbExport.Value = 0
+        rtxtDetails.Clear()
+        ChangeTab("step1")
+    End Sub
+
 #Region "Wizard Steps"
 
     ''' <summary>
@@ -69,7 +108,7 @@ Partial Public Class usrMainDataFileUpdate
 
 #End Region
 
-    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         ChangeTab("step4")
         ' The update runs on the UI thread, so this lets the step 4 screen paint before the long
         ' call blocks it.
