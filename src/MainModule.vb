@@ -60,7 +60,8 @@ Module MainModule
         Next
 
         If blnOutputToDisplay Then
-            AllocConsole()
+            ' Only Windows has kernel32; elsewhere the process already writes to its console.
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then AllocConsole()
         Else
             ' Creates or opens a log file (text), insert current time to name
             fs = New FileStream(Application.StartupPath & "\logs\KDTLog_" & Now.ToFileTime.ToString & ".txt", FileMode.CreateNew)
