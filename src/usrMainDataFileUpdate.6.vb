@@ -461,10 +461,14 @@ Partial Public Class usrMainDataFileUpdate
                 .Direction = ParameterDirection.Output
                 .Size = 4000
             End With
+            ' The callers pass the connection closed (AddProductVersionOption closes it).
+            sqlConn.Open()
             sqlComm.ExecuteNonQuery()
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
         End Try
     End Function
 
