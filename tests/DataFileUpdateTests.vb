@@ -45,12 +45,11 @@ Public Class DataFileUpdateTests
             l.Stop()
             prcStandIn = RunStandIn(strExe, intPort & " /data:" & strData)
             AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prcStandIn.HasExited Then prcStandIn.Kill()
-            ' A database name with no SQLite file behind it is an empty database.
             For i As Integer = 1 To 50
                 Try
-                    Using c As New SqlConnection(ConnString(DB_OTHER))
+                    Using c As New SqlConnection(ConnString("master"))
                         c.Open()
-                        Using cmd As New SqlCommand("CREATE TABLE tblOther (ID int)", c)
+                        Using cmd As New SqlCommand("CREATE DATABASE " & DB_OTHER, c)
                             cmd.ExecuteNonQuery()
                         End Using
                     End Using
@@ -319,6 +318,51 @@ Public Class DataFileUpdateTests
         usrMainDataFileUpdate.EnableNorleviaTriggers(conn)
         Assert.Equal(ConnectionState.Closed, conn.State)
         Assert.False(usrMainDataFileUpdate.DisableNorleviaTriggers(New SqlConnection("Data Source=127.0.0.1,1;Initial Catalog=x;uid=sa;password=pw;Connect Timeout=2")))
+    End Sub
+
+#End Region
+
+#Region "Screen"
+
+    Private Shared Sub Click(btn As Button)
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(btn, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Screen_ConnectsShowsVersionAppliesStep3RulesAndStartsOver()
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            Assert.False(c.btnNextToStep2.Enabled)
+            With c.usrDestinationDetails
+                .ServerName = "127.0.0.1," & StandInPort()
+                .DatabaseName = DB_NAME
+                .UserName = "sa"
+                .Password = "pw"
+                .TestConnection()
+            End With
+            Assert.Equal(ChrW(&H2714) & " Norlevia v" & CSng(Val(DB_VERSION)).ToString("F4"), c.lblStep1Info.Text)
+            Assert.True(c.btnNextToStep2.Enabled)
+
+            Click(c.btnNextToStep3)
+            Assert.Same(c.tbStep3, c.tcMainContainer.SelectedTab)
+            Assert.False(c.btnUpdate.Enabled)
+            c.cmbUpdateOption.SelectedIndex = 2
+            Assert.True(c.btnUpdate.Enabled)
+            Assert.Equal("✔ Update duplicates", c.lblStep3Info.Text)
+            ' Importing images needs both folders chosen first.
+            c.chkImportImages.Checked = True
+            Assert.True(c.gbBrowseImages.Enabled)
+            c.cmbUpdateOption.SelectedIndex = 1
+            Assert.False(c.btnUpdate.Enabled)
+
+            Click(c.btnRestart)
+            Assert.Same(c.tbStep1, c.tcMainContainer.SelectedTab)
+            Assert.Equal("", c.lblStep1Info.Text)
+            Assert.False(c.btnNextToStep2.Enabled)
+            Assert.Equal(0, c.cmbUpdateOption.SelectedIndex)
+            Assert.False(c.chkImportImages.Checked)
+            Assert.False(c.usrDestinationDetails.IsTestedSuccessfully)
+        End Using
     End Sub
 
 #End Region
