@@ -382,7 +382,7 @@ Partial Public Class usrMainDataFileUpdate
                 ' The folder is taken without its trailing backslash, for example
                 ' "C:\data\opts.xls" gives "C:\data". The backslash is added back when the path is
                 ' rebuilt.
-                strFilePath = Strings.Left(fd.FileName, fd.FileName.LastIndexOf("\"))
+                strFilePath = Strings.Left(fd.FileName, fd.FileName.LastIndexOf(Path.DirectorySeparatorChar))
                 strFileName = fd.SafeFileName
                 'Start by checking file type
                 If LCase(strFileName).EndsWith(".xls") Then
