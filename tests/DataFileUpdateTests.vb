@@ -34,7 +34,7 @@ Public Class DataFileUpdateTests
                     dir = dir.Parent
                 End While
                 Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = IO.Directory.GetFiles(IO.Path.Combine(dir.FullName, "stubs", "SqlServer"), "SqlServerStandIn.exe", IO.SearchOption.AllDirectories).First()
+                strExe = IO.Path.Combine(dir.FullName, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
             End If
             Dim strData As String = IO.Path.Combine(IO.Path.GetTempPath(), "dfstandin_" & Guid.NewGuid.ToString("N"))
             IO.Directory.CreateDirectory(strData)
@@ -44,7 +44,9 @@ Public Class DataFileUpdateTests
             intPort = CType(l.LocalEndpoint, IPEndPoint).Port
             l.Stop()
             prcStandIn = RunStandIn(strExe, intPort & " /data:" & strData)
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prcStandIn.HasExited Then prcStandIn.Kill()
+            Dim stopStandIn As EventHandler = Sub() If Not prcStandIn.HasExited Then prcStandIn.Kill()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, stopStandIn
+            AddHandler AppDomain.CurrentDomain.ProcessExit, stopStandIn
             For i As Integer = 1 To 50
                 Try
                     Using c As New SqlConnection(ConnString("master"))
