@@ -1,12 +1,12 @@
-Partial Class frmFendeviaUpgrade
-    Inherits System.Windows.Forms.Form
+Partial Class usrMainFendeviaUpgrade
+    Inherits System.Windows.Forms.UserControl
 
     Friend WithEvents StartButton As System.Windows.Forms.Button
     Friend WithEvents MainTabs As System.Windows.Forms.TabControl
     Friend WithEvents SettingsTab As System.Windows.Forms.TabPage
     Friend WithEvents LogBox As System.Windows.Forms.RichTextBox
     Friend WithEvents ItemList As System.Windows.Forms.ListBox
-    Friend WithEvents ReportTab As System.Windows.Forms.TabPage
+    Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
     Friend WithEvents ResultsView As System.Windows.Forms.ListView
     Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents PriceColumn As System.Windows.Forms.ColumnHeader
@@ -19,7 +19,7 @@ Partial Class frmFendeviaUpgrade
     Friend WithEvents TotalColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents ExportDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ExportTab As System.Windows.Forms.TabPage
-    Friend WithEvents BrowseXmlDataButton As System.Windows.Forms.Button
+    Friend WithEvents SelectButton As System.Windows.Forms.Button
     Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents UserNameBox As System.Windows.Forms.TextBox
     Friend WithEvents PasswordBox As System.Windows.Forms.TextBox
@@ -33,7 +33,7 @@ Partial Class frmFendeviaUpgrade
     Friend WithEvents ImportTab As System.Windows.Forms.TabPage
     Friend WithEvents NotesBox As System.Windows.Forms.RichTextBox
     Friend WithEvents ImportButton As System.Windows.Forms.Button
-    Friend WithEvents ValueSource As DatabaseConnectionControl
+    Friend WithEvents ValueSource As NorlaZo.usrDatabaseDetails
     Friend WithEvents CountLabel As System.Windows.Forms.Label
     Friend WithEvents ResultGroup As System.Windows.Forms.GroupBox
     Friend WithEvents MainProgress As System.Windows.Forms.ProgressBar
@@ -41,7 +41,7 @@ Partial Class frmFendeviaUpgrade
     Friend WithEvents MainProgressLabel As System.Windows.Forms.Label
     Friend WithEvents DetailProgressLabel As System.Windows.Forms.Label
     Friend WithEvents RunButton As System.Windows.Forms.Button
-    Friend WithEvents ModeSource As DatabaseConnectionControl
+    Friend WithEvents ModeSource As NorlaZo.usrDatabaseDetails
     Friend WithEvents LogGroup As System.Windows.Forms.GroupBox
     Friend WithEvents ServerBox As System.Windows.Forms.TextBox
     Friend WithEvents BrowseButton As System.Windows.Forms.Button

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Imports System.Xml
 
-Partial Public Class frmFendeviaUpgrade
-    Inherits System.Windows.Forms.Form
+Partial Public Class usrMainFendeviaUpgrade
+    Inherits System.Windows.Forms.UserControl
 
     Friend WithEvents reportP2Button As System.Windows.Forms.Button
     Friend WithEvents errorsP2Button As System.Windows.Forms.Button
@@ -43,13 +43,13 @@ Partial Public Class frmFendeviaUpgrade
                 If Not tbTable.Name.Contains("_Duplicates") Then
                     'Means it is a table node
                     _transferCount += 1
-                    ' A failing table is only listed in lstErrors; the remaining tables are still
+                    ' A failing table is only listed in ItemList; the remaining tables are still
                     ' transferred.
                     Try
                         'Let's call the procedure and send the tables' nodes to it
                         TransferFendeviaTables(tbTable, sqlConn)
                     Catch ex As Exception
-                        lstErrors.Items.Add(tbTable.Name & ": " & ex.Message)
+                        ItemList.Items.Add(tbTable.Name & ": " & ex.Message)
                     End Try
                 End If
                 DetailProgress.Value = intCountDup
@@ -59,7 +59,7 @@ Partial Public Class frmFendeviaUpgrade
 
         Next
 
-        SettingsTab.Text = "Processing has completed - " & lstErrors.Items.Count & " errors found."
+        SettingsTab.Text = "Processing has completed - " & ItemList.Items.Count & " errors found."
         SourcePathBox.Text = _transferCount
 
     End Sub

@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 Imports System.Xml
 
-Partial Public Class frmFendeviaUpgrade
-    Inherits System.Windows.Forms.Form
+Partial Public Class usrMainFendeviaUpgrade
+    Inherits System.Windows.Forms.UserControl
 
 #Region "Methods"
 
@@ -55,7 +55,7 @@ Partial Public Class frmFendeviaUpgrade
         NorleviaDataSet = New System.Data.DataSet
 
         ' Any value other than "Access" uses the ODBC connection.
-        If ValueSource.Text = "Access" Then
+        If ValueSource.DatabaseType = "Access" Then
             Dim cmdAccess As New System.Data.OleDb.OleDbCommand(strSql, _accessConnection)
             Using sqlAdapter As New OleDb.OleDbDataAdapter(cmdAccess)
                 sqlAdapter.Fill(NorleviaDataSet)
@@ -162,7 +162,7 @@ Partial Public Class frmFendeviaUpgrade
                                 ' Each check opens and closes the connection itself. Open
                                 ' throws if the connection is already open, so both
                                 ' connections must be closed between steps.
-                                If ValueSource.Text = "Access" Then
+                                If ValueSource.DatabaseType = "Access" Then
                                     'Fill using access population/function
                                     'Open up
                                     _accessConnection.Open()
@@ -293,7 +293,7 @@ Partial Public Class frmFendeviaUpgrade
                         If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
-                                Case "1", "-1", StringLookup.GetString(639731523)
+                                Case "1", "-1", StringLookup.ars(639731523)
                                     'update the new table
                                     NewRow(nodeChild.Name) = NorleviaDataRow(nodeChild.InnerText)
                                 Case Else
@@ -311,7 +311,7 @@ Partial Public Class frmFendeviaUpgrade
                         If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
-                                Case "1", "-1", StringLookup.GetString(639731608)
+                                Case "1", "-1", StringLookup.ars(639731608)
                                     'update the new table
                                     NewRow(nodeChild.Name) = NorleviaDataRow(nodeChild.InnerText)
                                 Case Else
@@ -329,7 +329,7 @@ Partial Public Class frmFendeviaUpgrade
                         If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
-                                Case "LIST", "RADIO", "CHECK", StringLookup.GetString(639731523), "1"
+                                Case "LIST", "RADIO", "CHECK", StringLookup.ars(639731523), "1"
                                     'update the new table
                                     NewRow(nodeChild.Name) = NorleviaDataRow(nodeChild.InnerText)
                                 Case Else
@@ -355,7 +355,7 @@ Partial Public Class frmFendeviaUpgrade
                                     NewRow(nodeChild.Name) = NorleviaDataRow(nodeChild.InnerText)
                                 Case Else
                                     'add to new table
-                                    NewRow(nodeChild.Name) = StringLookup.GetString(639731523)
+                                    NewRow(nodeChild.Name) = StringLookup.ars(639731523)
                             End Select
                         End If
                         Continue For
@@ -396,7 +396,7 @@ Partial Public Class frmFendeviaUpgrade
                             ' The connection is opened here and closed right after
                             ' ExecuteScalar. The catch below closes it too, so the next Open
                             ' does not throw.
-                            If ValueSource.Text = "Access" Then
+                            If ValueSource.DatabaseType = "Access" Then
                                 'Open up
                                 _accessConnection.Open()
                             Else
@@ -409,14 +409,14 @@ Partial Public Class frmFendeviaUpgrade
                             ' When this attribute equals the looked-up value, the source value
                             ' is wrapped in the same looked-up string on both sides. Otherwise
                             ' it is appended bare.
-                            If nodeChild.Attributes(StringLookup.GetString(639731340)).Value = StringLookup.GetString(639731385) Then
-                                strSQLcheck = strSQLcheck & StringLookup.GetString(639731374) & CStr(NorleviaDataRow(nodeChild.InnerText)) & StringLookup.GetString(639731374)
+                            If nodeChild.Attributes(StringLookup.ars(639731340)).Value = StringLookup.ars(639731385) Then
+                                strSQLcheck = strSQLcheck & StringLookup.ars(639731374) & CStr(NorleviaDataRow(nodeChild.InnerText)) & StringLookup.ars(639731374)
                             Else
                                 strSQLcheck &= CStr(NorleviaDataRow(nodeChild.InnerText))
                             End If
 
                             Dim _obj_rel_prod_val As Object
-                            If ValueSource.Text = "Access" Then
+                            If ValueSource.DatabaseType = "Access" Then
                                 Dim _cmdAccess As New System.Data.OleDb.OleDbCommand(strSQLcheck, _accessConnection)
                                 _obj_rel_prod_val = _cmdAccess.ExecuteScalar
                                 'close
@@ -442,7 +442,7 @@ Partial Public Class frmFendeviaUpgrade
                         Catch ex As Exception
                             ' Errors are logged per field with the 1-based source row number,
                             ' and processing carries on with the next field.
-                            ReportDetailedListBox.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
+                            ItemList.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
                             'Make sure connection not accidently left open
                             If _accessConnection.State = ConnectionState.Open Then
                                 _accessConnection.Close()
@@ -478,7 +478,7 @@ Partial Public Class frmFendeviaUpgrade
                                         NewRow(nodeChild.Name) = 0
                                     End If
 
-                                Case "varchar", "nvarchar", "char", "nchar", "longvarchar", StringLookup.GetString(639736134)
+                                Case "varchar", "nvarchar", "char", "nchar", "longvarchar", StringLookup.ars(639736134)
 
                                     If Not obj_val Is DBNull.Value AndAlso Not obj_val Is Nothing AndAlso CStr(obj_val) <> "<none>" Then
                                         FieldsTransferred = FieldsTransferred + 1
@@ -486,14 +486,14 @@ Partial Public Class frmFendeviaUpgrade
                                     ElseIf nodeChild.Attributes("reqd").Value = "TRUE" Then
                                         'null but is required
                                         FieldsTransferred = FieldsTransferred + 1
-                                        If nodeChild.Attributes("type").Value.ToLower.Contains("char") OrElse nodeChild.Attributes("type").Value.ToLower = "longvarchar" OrElse nodeChild.Attributes("type").Value.ToLower = StringLookup.GetString(639736134) Then
+                                        If nodeChild.Attributes("type").Value.ToLower.Contains("char") OrElse nodeChild.Attributes("type").Value.ToLower = "longvarchar" OrElse nodeChild.Attributes("type").Value.ToLower = StringLookup.ars(639736134) Then
                                             NewRow(nodeChild.Name) = 0
                                         Else
                                             NewRow(nodeChild.Name) = System.DBNull.Value
                                         End If
                                     End If
 
-                                Case "datetime", StringLookup.GetString(639736206)
+                                Case "datetime", StringLookup.ars(639736206)
 
                                     FieldsTransferred = FieldsTransferred + 1
                                     If Not obj_val Is DBNull.Value AndAlso Not obj_val Is Nothing Then
@@ -538,7 +538,7 @@ Partial Public Class frmFendeviaUpgrade
 
                                         FieldsTransferred = FieldsTransferred + 1
 
-                                        If nodeChild.Attributes("type").Value.ToLower.Contains("char") OrElse nodeChild.Attributes("type").Value.ToLower = "longvarchar" OrElse nodeChild.Attributes("type").Value.ToLower = StringLookup.GetString(639736134) Then
+                                        If nodeChild.Attributes("type").Value.ToLower.Contains("char") OrElse nodeChild.Attributes("type").Value.ToLower = "longvarchar" OrElse nodeChild.Attributes("type").Value.ToLower = StringLookup.ars(639736134) Then
                                             NewRow(nodeChild.Name) = 0
                                         Else
                                             NewRow(nodeChild.Name) = System.DBNull.Value
@@ -548,7 +548,7 @@ Partial Public Class frmFendeviaUpgrade
 
                             AnyFieldSet = True
                         Catch ex As Exception
-                            ReportDetailedListBox.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
+                            ItemList.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
 
                         End Try
                     End If
@@ -558,9 +558,9 @@ Partial Public Class frmFendeviaUpgrade
                     'not set but is required, so make 0, empty string
                     'or if datetime, 1900-01-01
                     Select Case nodeChild.Attributes("type").Value.ToLower
-                        Case "varchar", "nvarchar", "char", "nchar", "longvarchar", StringLookup.GetString(639736134), "boolean"
+                        Case "varchar", "nvarchar", "char", "nchar", "longvarchar", StringLookup.ars(639736134), "boolean"
                             NewRow(nodeChild.Name) = 0
-                        Case "datetime", StringLookup.GetString(639736206)
+                        Case "datetime", StringLookup.ars(639736206)
                             'datetime type, so add value as empty date string
                             NewRow(nodeChild.Name) = CDate("1900-01-01T00:00:00.0000+00:00")
                         Case Else

@@ -1,5 +1,5 @@
-Partial Public Class frmFendeviaUpgrade
-  Inherits System.Windows.Forms.Form
+Partial Public Class usrMainFendeviaUpgrade
+  Inherits System.Windows.Forms.UserControl
 
   'Connection to MS Access (Fendevia)
   'Connection to MySQL (Fendevia)
@@ -38,14 +38,14 @@ Partial Public Class frmFendeviaUpgrade
           'This table is not supressed
           _transferCount += 1
 
-          ' A failing table is logged to lstReport and the loop goes on. Any entry in lstReport
+          ' A failing table is logged to ItemList and the loop goes on. Any entry in ItemList
           ' later makes OnUpgradeClick show the error message.
           Try
             'Process current table
             TransferFendeviaLETables(nodeTable, sqlConn)
           Catch exc As Exception
             'Log error
-            Me.lstReport.Items.Add(nodeTable.Name & ResourceStrings.GetString(639730946) & exc.Message)
+            Me.ItemList.Items.Add(nodeTable.Name & ResourceStrings.GetString(639730946) & exc.Message)
           End Try
         End If
 
@@ -106,7 +106,7 @@ Partial Public Class frmFendeviaUpgrade
     Dim ds As New DataSet()
     ' The source type picks the connection: the matching entry uses the ODBC (MySQL) connection,
     ' and anything else uses the OleDb (Access) connection.
-    If Me.ValueSource.GetSelectedText() = ResourceStrings.GetString(639731052) Then
+    If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
       Dim cmdSelect As New Odbc.OdbcCommand(sqlSelectQuery, _legacyConnection)
       Using da As New Odbc.OdbcDataAdapter(cmdSelect)
         da.Fill(ds)
@@ -188,7 +188,7 @@ Partial Public Class frmFendeviaUpgrade
           'Primary key
           Dim dtlPrimaryKeys As New DataTable
           ' The primary key lookup runs again for every column of every row.
-          If Me.ValueSource.GetSelectedText() = ResourceStrings.GetString(639731052) Then
+          If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
             Dim sqlPrimaryKeysQuery As String = ResourceStrings.GetString(639735977) & tableName & ResourceStrings.GetString(639736666)
             Dim cmd As New Odbc.OdbcCommand(sqlPrimaryKeysQuery, _legacyConnection)
             Using da As New Odbc.OdbcDataAdapter(cmd)
@@ -245,7 +245,7 @@ Partial Public Class frmFendeviaUpgrade
             If nodeTable.Name = ResourceStrings.GetString(639736775) Then
               formerID = CLng(drCurrentRow(ResourceStrings.GetString(639736811)))
             Else
-              If Me.ValueSource.GetSelectedText() = ResourceStrings.GetString(639731052) Then
+              If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
                 ' An ODBC key query returns the column name in column 0. In the OleDb Primary_Keys
                 ' schema table, column 3 is COLUMN_NAME. Only the first key column is used, and a
                 ' table with no key throws here, which is reported per column.
@@ -290,8 +290,8 @@ Partial Public Class frmFendeviaUpgrade
           tempTable.Rows.Add(drNewRow)
           rowHasBeenProcessedSuccessfully = True
         Catch ex As Exception
-          Me.lstReport.Items.Add(ResourceStrings.GetString(639736388) & tableName & ResourceStrings.GetString(639731409) & rowCounter & ResourceStrings.GetString(639731393) & nxCurrentColumn.Name & ResourceStrings.GetString(639731441) & ex.Message)
-          If Me.ValueSource.GetSelectedText() = ResourceStrings.GetString(639731052) Then
+          Me.ItemList.Items.Add(ResourceStrings.GetString(639736388) & tableName & ResourceStrings.GetString(639731409) & rowCounter & ResourceStrings.GetString(639731393) & nxCurrentColumn.Name & ResourceStrings.GetString(639731441) & ex.Message)
+          If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
             If _legacyConnection.State = ConnectionState.Open Then
               _legacyConnection.Close()
             End If
@@ -374,7 +374,7 @@ Partial Public Class frmFendeviaUpgrade
   ''' <param name="sender"></param>
   ''' <param name="e"></param>
   ''' <remarks></remarks>
-  Private Sub OnUpgradeClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub OnUpgradeClick(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
     Dim blnBadInput As Boolean
 
     'Hide log link
@@ -382,7 +382,7 @@ Partial Public Class frmFendeviaUpgrade
     DatabaseImporter.ConfigureLogging(ResourceStrings.GetString(639736481))
 
     'Write in log file
-    LogMessage(ResourceStrings.GetString(639736516) & Me.ValueSource.GetSummary() & ResourceStrings.GetString(639736557) & Me.ModeSource.GetSummary() & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
+    LogMessage(ResourceStrings.GetString(639736516) & Me.ValueSource.DatabaseName & ResourceStrings.GetString(639736557) & Me.ModeSource.DatabaseName & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
 
     'Hide buttons while working
     Me.ResetButton.Visible = False
@@ -399,9 +399,9 @@ Partial Public Class frmFendeviaUpgrade
     blnBadInput = False
 
 
-    ' The two paths are checked only when chkProtos is set, the same condition under which the
+    ' The two paths are checked only when EnableCheck is set, the same condition under which the
     ' files are copied. An empty or missing directory flags the box and stops the run.
-    If Me.chkProtos.Checked = True Then
+    If Me.EnableCheck.Checked = True Then
       'Is source path a directory that exists?      
       If IO.Directory.Exists(Me.PortBox.Text) Then
         'Yes, it is, load it's content.
@@ -419,17 +419,17 @@ Partial Public Class frmFendeviaUpgrade
       End If
 
       'Is destination path a directory that exists?      
-      If IO.Directory.Exists(Me.txtNorleviaPath.Text) Then
+      If IO.Directory.Exists(Me.DatabaseBox.Text) Then
         'Yes, it is, load it's content.
-        _statusText = Me.txtNorleviaPath.Text
+        _statusText = Me.DatabaseBox.Text
       Else
         'No, it is't. Does it have a values?
-        If String.IsNullOrEmpty(Me.txtNorleviaPath.Text) Then
+        If String.IsNullOrEmpty(Me.DatabaseBox.Text) Then
           'No, user did not fill in this field.
-          Me.WarningProvider.SetError(Me.txtNorleviaPath, ResourceStrings.GetString(639737149))
+          Me.WarningProvider.SetError(Me.DatabaseBox, ResourceStrings.GetString(639737149))
         Else
           'Yes, but is not valid.
-          Me.WarningProvider.SetError(Me.txtNorleviaPath, ResourceStrings.GetString(639737133))
+          Me.WarningProvider.SetError(Me.DatabaseBox, ResourceStrings.GetString(639737133))
         End If
         blnBadInput = True
       End If
@@ -453,9 +453,9 @@ Partial Public Class frmFendeviaUpgrade
       Me.SummaryP3Button.Visible = True
       Me.SummaryP4Button.Visible = True
 
-      ' Which message is shown depends only on whether anything was written to lstReport during
+      ' Which message is shown depends only on whether anything was written to ItemList during
       ' the run.
-      If Me.lstReport.Items.Count > 0 Then
+      If Me.ItemList.Items.Count > 0 Then
         Me.ErrorsP2Button.Visible = True
         Me.ErrorsP4Button.Visible = True
 
@@ -484,7 +484,7 @@ Partial Public Class frmFendeviaUpgrade
     LogMessage(ResourceStrings.GetString(639737310) & CStr(TimeStart) & ResourceStrings.GetString(639737334), ResourceStrings.GetString(639737098))
 
     'Connect to sql server database
-    sqlConnection = New SqlClient.SqlConnection(Me.ModeSource.GetConnectionString())
+    sqlConnection = New SqlClient.SqlConnection(Me.ModeSource.ConnectionString)
 
     ' Only the setup scripts and database preparation can stop the run. Later steps show their own
     ' errors and the run continues.
@@ -503,7 +503,7 @@ Partial Public Class frmFendeviaUpgrade
     RunCleanupCommands(sqlConnection)
 
     ' Close up and say finished
-    If Me.chkProtos.Checked = True Then
+    If Me.EnableCheck.Checked = True Then
       ApplyOptionalScripts(sqlConnection)
     End If
 
@@ -632,11 +632,11 @@ Partial Public Class frmFendeviaUpgrade
     End Try
   End Sub
 
-  Private Sub OnSelectedItemChanged(sender As Object, e As EventArgs)
-    Me.LogBox.Text = Me.lstReport.SelectedItem.ToString()
+  Private Sub OnSelectedItemChanged(sender As Object, e As EventArgs) Handles ItemList.SelectedIndexChanged
+    Me.LogBox.Text = Me.ItemList.SelectedItem.ToString()
   End Sub
 
-  Private Sub OnDisableControl(sender As Object, e As EventArgs)
+  Private Sub OnDisableControl() Handles ValueSource.ConnectionChanged
     Me.OptionsGroup.Enabled = False
   End Sub
 

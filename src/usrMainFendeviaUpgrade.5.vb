@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Xml
 
-Partial Public Class frmFendeviaUpgrade
-    Inherits Form
+Partial Public Class usrMainFendeviaUpgrade
+    Inherits UserControl
 
 #Region "Variables"
 
@@ -14,15 +14,15 @@ Partial Public Class frmFendeviaUpgrade
 #Region "Upgrade Code"
 
     ''' <summary>
-    ''' Tests the old database by counting tblNorleviaSiteConfig. A provider named "OleDb" is reached
-    ''' through ODBC, and any other provider through OleDb. _isExporting is True only if that query
+    ''' Tests the old database by counting tblNorleviaSiteConfig. A MySQL source is reached through
+    ''' ODBC, and any other source through OleDb. _isExporting is True only if that query
     ''' succeeded.
     ''' </summary>
-    Private Sub RunUpgradeScripts()
+    Private Sub RunUpgradeScripts() Handles ValueSource.ConnectionSuccess
         Dim strProviderTest As String = "SELECT COUNT(*) FROM tblNorleviaSiteConfig"
-        If ValueSource.GetProviderName() = "OleDb" Then
+        If ValueSource.DatabaseType = "MySQL" Then
             _isUpgradeRunning = False
-            _legacyConnection = New Odbc.OdbcConnection(ValueSource.GetConnectionString())
+            _legacyConnection = New Odbc.OdbcConnection(ValueSource.ConnectionString)
             Dim cmdODBC As New Odbc.OdbcCommand(strProviderTest, _legacyConnection)
             Try
                 cmdODBC.Connection.Open()
@@ -36,7 +36,7 @@ Partial Public Class frmFendeviaUpgrade
                 End If
             End Try
         Else
-            _accessConnection = New OleDb.OleDbConnection(ValueSource.GetConnectionString())
+            _accessConnection = New OleDb.OleDbConnection(ValueSource.ConnectionString)
             Dim cmdOleDb As New OleDb.OleDbCommand(strProviderTest, _accessConnection)
             Try
                 cmdOleDb.Connection.Open()
@@ -51,7 +51,7 @@ Partial Public Class frmFendeviaUpgrade
             End Try
 
             'if JetOle and can't connect, try again
-            If ValueSource.GetProviderName() = "JetOLEDB" And Not _isExporting Then
+            If ValueSource.DatabaseType = "Access" And Not _isExporting Then
                 Try
                     cmdOleDb.CommandText = "SELECT COUNT(*) FROM tblNorleviaSiteConfig"
                     cmdOleDb.Connection.Open()
@@ -80,7 +80,7 @@ Partial Public Class frmFendeviaUpgrade
                 UserNameBox.Text = frmImportXML.strResourcesPath & "data"
                 PasswordBox.Text = frmImportXML.strResourcesPath & "Media"
 
-                UpdateDatabaseButton.Enabled = True
+                ResultGroup.Enabled = True
             Else
                 ' When the old database could not be queried, the options are enabled instead of
                 ' the update button.
@@ -93,15 +93,15 @@ Partial Public Class frmFendeviaUpgrade
     ''' The start, new-database and log controls are enabled only after the target SQL Server
     ''' answers the same count query.
     ''' </summary>
-    Private Sub ConnectSqlAndEnableControls()
-        Dim cnSQL As New SqlConnection(ModeSource.GetConnectionString())
+    Private Sub ConnectSqlAndEnableControls() Handles ModeSource.ConnectionSuccess
+        Dim cnSQL As New SqlConnection(ModeSource.ConnectionString)
         Dim cmdSQL As New SqlCommand("SELECT COUNT(*) FROM tblNorleviaSiteConfig", cnSQL)
         Try
             cmdSQL.Connection.Open()
             cmdSQL.ExecuteNonQuery()
 
             StartButton.Enabled = True
-            NewDatabaseCheck.Enabled = True
+            EnableCheck.Enabled = True
             LogGroup.Enabled = True
             CountLabel.Text &= " Tested OK"
 
@@ -114,7 +114,7 @@ Partial Public Class frmFendeviaUpgrade
         End Try
     End Sub
 
-    Private Sub BrowseForXmlFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseForXmlFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
 
         ImportDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
         ImportDialog.FileName = String.Empty
@@ -122,7 +122,7 @@ Partial Public Class frmFendeviaUpgrade
         PasswordBox.Text = ImportDialog.FileName
 
     End Sub
-    Private Sub BrowseForSecondFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseForSecondFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectButton.Click
 
         ImportDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
         ImportDialog.FileName = String.Empty
@@ -131,8 +131,8 @@ Partial Public Class frmFendeviaUpgrade
 
     End Sub
 
-    Private Sub ToggleDependentControls(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If NewDatabaseCheck.Checked Then
+    Private Sub ToggleDependentControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCheck.CheckedChanged
+        If EnableCheck.Checked Then
             ConnectionGroup.Enabled = True
         Else
             ConnectionGroup.Enabled = False
@@ -275,13 +275,13 @@ Partial Public Class frmFendeviaUpgrade
     Public Sub ChangeTab(ByVal strTab As String)
         Select Case strTab
             Case "Settings"
-                Me.WizardTabs.SelectedTab = Me.ImportTab
+                Me.MainTabs.SelectedTab = Me.ImportTab
             Case "Databases"
-                Me.WizardTabs.SelectedTab = Me.DatabasesTab
+                Me.MainTabs.SelectedTab = Me.ResultsTab
             Case "Working"
-                Me.WizardTabs.SelectedTab = Me.SettingsTab
+                Me.MainTabs.SelectedTab = Me.SettingsTab
             Case "PostProcessing"
-                Me.WizardTabs.SelectedTab = Me.ExportTab
+                Me.MainTabs.SelectedTab = Me.ExportTab
         End Select
 
     End Sub
@@ -291,32 +291,31 @@ Partial Public Class frmFendeviaUpgrade
 #Region "Start Page"
 
     ''' <summary>
-    ''' The tabs are fixed at y=50 and the form at height 630. The "Upgrade" section is loaded
-    ''' before the form is shown.
+    ''' The tabs are fixed at y=50. The source panel is set to Fendevia source connections before
+    ''' the control is shown.
     ''' </summary>
     Private Sub ApplyCompactLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        WizardTabs.Location = New Point(WizardTabs.Location.X, 50)
-        Me.Height = 630
-        ValueSource.LoadSection("Upgrade")
+        MainTabs.Location = New Point(MainTabs.Location.X, 50)
+        ValueSource.ConnectionType = "Fendevia Database (Source)"
     End Sub
 
-    Private Sub ShowSettingsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSettingsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunButton.Click
         MyInstances.Current2.SettingsForm.ShowDialog()
     End Sub
 
-    Private Sub SelectUpgradeTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectUpgradeTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorsP2Button.Click, ErrorsP4Button.Click
         ChangeTab("Working")
     End Sub
 
-    Private Sub SelectImportTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectImportTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click, MainP3Button.Click, MainP4Button.Click
         ChangeTab("PostProcessing")
     End Sub
 
-    Private Sub SelectSettingsTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectSettingsTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click, ReportP3Button.Click
         ChangeTab("Databases")
     End Sub
 
-    Private Sub SelectSummaryTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectSummaryTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryP3Button.Click, SummaryP4Button.Click
         ChangeTab("Settings")
     End Sub
 
@@ -324,10 +323,10 @@ Partial Public Class frmFendeviaUpgrade
 
 #Region "Databases Page"
 
-    Private Sub ShowSqlFileDialog(ByVal sender As Object, ByVal e As System.EventArgs)
-        SqlFileDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
-        SqlFileDialog.FileName = String.Empty
-        SqlFileDialog.ShowDialog()
+    Private Sub ShowSqlFileDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportButton.Click
+        ExportDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
+        ExportDialog.FileName = String.Empty
+        ExportDialog.ShowDialog()
     End Sub
 
 #End Region 'Databases Page Functions
@@ -339,7 +338,7 @@ Partial Public Class frmFendeviaUpgrade
     ''' element whose first attribute is "smarticket". Attributes are read by position, so their
     ''' order in the file matters.
     ''' </summary>
-    Private Sub LoadSourceVersionFromXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSourceVersionFromXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Dim dlgOpen As New OpenFileDialog
         With dlgOpen
             .Title = "Select Webinator upgrade Web.Config file"
@@ -405,13 +404,13 @@ Partial Public Class frmFendeviaUpgrade
                     .ScrollToCaret()
                 End With
                 StartButton.Focus()
-                DataSourceBox.Clear()
+                ValidationProvider.Clear()
 
             End If
         End If
     End Sub
 
-    Private Sub BrowseForSourceFolder(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseForSourceFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestButton.Click
         Dim dlgOpen As New FolderBrowserDialog
 
         With dlgOpen
@@ -431,7 +430,7 @@ Partial Public Class frmFendeviaUpgrade
         End If
     End Sub
 
-    Private Sub BrowseForTargetFolder(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseForTargetFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Dim dlgOpen As New FolderBrowserDialog
 
         With dlgOpen
@@ -441,7 +440,7 @@ Partial Public Class frmFendeviaUpgrade
 
         If dlgOpen.ShowDialog = DialogResult.OK Then
             WarningProvider.Clear()
-            With TargetFolderBox
+            With DatabaseBox
                 .Focus()
                 .Text = dlgOpen.SelectedPath
                 .SelectionStart = .TextLength
@@ -482,7 +481,7 @@ Partial Public Class frmFendeviaUpgrade
 
     End Sub
 
-    Private Sub LaunchExternalProcess(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LaunchExternalProcess(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileLinkLabel.LinkClicked
         Try
             Shell("notepad.exe" & DatabaseImporter.LogFilePath & "\", AppWinStyle.MinimizedFocus)
         Catch ex As System.Exception

@@ -1,5 +1,5 @@
-Partial Class frmFendeviaUpgrade
-    Inherits System.Windows.Forms.Form
+Partial Class usrMainFendeviaUpgrade
+    Inherits System.Windows.Forms.UserControl
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -7,7 +7,7 @@ Partial Class frmFendeviaUpgrade
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFendeviaUpgrade))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(usrMainFendeviaUpgrade))
         Me.StartButton = New System.Windows.Forms.Button()
         Me.MainTabs = New System.Windows.Forms.TabControl()
         Me.ExportTab = New System.Windows.Forms.TabPage()
@@ -33,9 +33,9 @@ Partial Class frmFendeviaUpgrade
         Me.PasswordBox = New System.Windows.Forms.TextBox()
         Me.UserNameBox = New System.Windows.Forms.TextBox()
         Me.CredentialsGroup = New System.Windows.Forms.GroupBox()
-        Me.ValueSource = New DatabaseConnectionControl()
+        Me.ValueSource = New NorlaZo.usrDatabaseDetails()
         Me.ResultGroup = New System.Windows.Forms.GroupBox()
-        Me.ModeSource = New DatabaseConnectionControl()
+        Me.ModeSource = New NorlaZo.usrDatabaseDetails()
         Me.ImportTab = New System.Windows.Forms.TabPage()
         Me.LogFileLinkLabel = New System.Windows.Forms.LinkLabel()
         Me.HelpButton = New System.Windows.Forms.Button()
@@ -365,20 +365,21 @@ Partial Class frmFendeviaUpgrade
         'ValueSource
         '
         Me.ValueSource.BackColor = System.Drawing.Color.Transparent
-        Me.ValueSource.SetDatabaseName(String.Empty)
-        Me.ValueSource.SetDatabaseType("")
+        Me.ValueSource.DatabaseName = String.Empty
+        Me.ValueSource.DatabaseType = ""
         Me.ValueSource.Location = New System.Drawing.Point(12, 12)
         Me.ValueSource.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.ValueSource.Name = "rbSqlServer2008"
-        Me.ValueSource.SetPassword(String.Empty)
-        Me.ValueSource.SetPort(21)
-        Me.ValueSource.SetServerName(String.Empty)
+        Me.ValueSource.Password = String.Empty
+        Me.ValueSource.Port = 21
+        Me.ValueSource.ServerName = String.Empty
         Me.ValueSource.Size = New System.Drawing.Size(628, 169)
-        Me.ValueSource.SetFileDatabase(False)
+        Me.ValueSource.SQLServerOnly = False
+        Me.ValueSource.FendeviaConnection = True
         Me.ValueSource.TabIndex = 0
-        Me.ValueSource.SetUserName(String.Empty)
-        Me.ValueSource.SetUserInstance(False)
-        Me.ValueSource.SetUseWindowsAuth(False)
+        Me.ValueSource.UserName = String.Empty
+        Me.ValueSource.UseUserInstance = False
+        Me.ValueSource.UseWindowsAuthentication = False
         '
         'ResultGroup
         '
@@ -395,20 +396,21 @@ Partial Class frmFendeviaUpgrade
         'ModeSource
         '
         Me.ModeSource.BackColor = System.Drawing.Color.Transparent
-        Me.ModeSource.SetDatabaseName(String.Empty)
-        Me.ModeSource.SetDatabaseType("")
+        Me.ModeSource.DatabaseName = String.Empty
+        Me.ModeSource.DatabaseType = ""
         Me.ModeSource.Location = New System.Drawing.Point(12, -9)
         Me.ModeSource.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.ModeSource.Name = "rbNorlevia_Data"
-        Me.ModeSource.SetPassword(String.Empty)
-        Me.ModeSource.SetPort(21)
-        Me.ModeSource.SetServerName(String.Empty)
+        Me.ModeSource.Password = String.Empty
+        Me.ModeSource.Port = 21
+        Me.ModeSource.ServerName = String.Empty
         Me.ModeSource.Size = New System.Drawing.Size(837, 224)
-        Me.ModeSource.SetFileDatabase(True)
+        Me.ModeSource.SQLServerOnly = True
+        Me.ModeSource.ConnectionType = "Norlevia Database (Destination)"
         Me.ModeSource.TabIndex = 0
-        Me.ModeSource.SetUserName(String.Empty)
-        Me.ModeSource.SetUserInstance(False)
-        Me.ModeSource.SetUseWindowsAuth(False)
+        Me.ModeSource.UserName = String.Empty
+        Me.ModeSource.UseUserInstance = False
+        Me.ModeSource.UseWindowsAuthentication = False
         '
         'ImportTab
         '
@@ -761,7 +763,7 @@ Partial Class frmFendeviaUpgrade
         Me.HintLabel.TabIndex = 10
         Me.HintLabel.Text = resources.GetString("Label10.Text")
         '
-        'frmFendeviaUpgrade
+        'usrMainFendeviaUpgrade
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -770,11 +772,7 @@ Partial Class frmFendeviaUpgrade
         Me.Controls.Add(Me.MainTabs)
         Me.Controls.Add(Me.ImportButton)
         Me.Controls.Add(Me.ImportPathLabel)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.MaximizeBox = False
-        Me.Name = "frmFendeviaUpgrade"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Name = "usrMainFendeviaUpgrade"
         Me.Text = "Fendevia 7.2.10 Database Upgrade Tool"
         Me.MainTabs.ResumeLayout(False)
         Me.ExportTab.ResumeLayout(False)

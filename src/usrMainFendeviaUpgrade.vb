@@ -2,83 +2,11 @@ Imports System.Data.Odbc
 Imports System.Data.OleDb
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class frmFendeviaUpgrade
-    Inherits System.Windows.Forms.Form
+Partial Public Class usrMainFendeviaUpgrade
+    Inherits System.Windows.Forms.UserControl
 
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
-
-    ''' <summary>
-    ''' With WithEvents, assigning a control to one of these fields attaches its Handles-clause
-    ''' handlers. Replacing the reference moves those handlers to the new object.
-    ''' </summary>
-    Friend WithEvents btnUpgrade As System.Windows.Forms.Button
-    Friend WithEvents tcMainContainer As System.Windows.Forms.TabControl
-    Friend WithEvents tbErrors As System.Windows.Forms.TabPage
-    Friend WithEvents rtxtErrors As System.Windows.Forms.RichTextBox
-    Friend WithEvents listErrors As System.Windows.Forms.ListBox
-    Friend WithEvents tbReport As System.Windows.Forms.TabPage
-    Friend WithEvents lvReports As System.Windows.Forms.ListView
-    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents txtTotalNoOfTables As System.Windows.Forms.TextBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents dlgSave As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents tbMain As System.Windows.Forms.TabPage
-    Friend WithEvents btnBrowseXMLData As System.Windows.Forms.Button
-    Friend WithEvents btnBrowseLanguagesXMLData As System.Windows.Forms.Button
-    Friend WithEvents txtPathXMLData As System.Windows.Forms.TextBox
-    Friend WithEvents txtPathLanguagesXMLData As System.Windows.Forms.TextBox
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents grpDatabase As System.Windows.Forms.GroupBox
-    Friend WithEvents grpDataMapping As System.Windows.Forms.GroupBox
-    Friend WithEvents pnlExportInputs As System.Windows.Forms.Panel
-    Friend WithEvents dlgOpen As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents tbTransfer As System.Windows.Forms.TabPage
-    Friend WithEvents rtxtDetails As System.Windows.Forms.RichTextBox
-    Friend WithEvents btnExportReport As System.Windows.Forms.Button
-    Friend WithEvents usrSourceDetails As ConnectionDetailsPanel
-    Friend WithEvents lblDetected As System.Windows.Forms.Label
-    Friend WithEvents gbDestination As System.Windows.Forms.GroupBox
-    Friend WithEvents pbCurrentTable As System.Windows.Forms.ProgressBar
-    Friend WithEvents pbExport As System.Windows.Forms.ProgressBar
-    Friend WithEvents lblpbCurrentTable As System.Windows.Forms.Label
-    Friend WithEvents lblpbExport As System.Windows.Forms.Label
-    Friend WithEvents btnSettings As System.Windows.Forms.Button
-    Friend WithEvents usrDestinationDetails As ConnectionDetailsPanel
-    Friend WithEvents gbBrowseWebConfig As System.Windows.Forms.GroupBox
-    Friend WithEvents txtWebConfig As System.Windows.Forms.TextBox
-    Friend WithEvents btnBrowseWebConfig As System.Windows.Forms.Button
-    Friend WithEvents epWebConfig As System.Windows.Forms.ErrorProvider
-    Friend WithEvents gbImages As System.Windows.Forms.GroupBox
-    Friend WithEvents btnBrowseUploadsFolder As System.Windows.Forms.Button
-    Friend WithEvents txtUploadsFolder As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents btnBrowseSrcFolder As System.Windows.Forms.Button
-    Friend WithEvents txtSourceFolder As System.Windows.Forms.TextBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents chkImportImages As System.Windows.Forms.CheckBox
-    Friend WithEvents epImportSettings As System.Windows.Forms.ErrorProvider
-    Friend WithEvents pnlDescription As System.Windows.Forms.Panel
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents btnMainP2 As System.Windows.Forms.Button
-    Friend WithEvents btnReportP2 As System.Windows.Forms.Button
-    Friend WithEvents btnErrorsP2 As System.Windows.Forms.Button
-    Friend WithEvents btnReportP3 As System.Windows.Forms.Button
-    Friend WithEvents btnSummaryP3 As System.Windows.Forms.Button
-    Friend WithEvents btnMainP3 As System.Windows.Forms.Button
-    Friend WithEvents btnErrorsP4 As System.Windows.Forms.Button
-    Friend WithEvents btnSummaryP4 As System.Windows.Forms.Button
-    Friend WithEvents btnMainP4 As System.Windows.Forms.Button
-    Friend WithEvents lnkLogFile As System.Windows.Forms.LinkLabel
 
     Private _sourceText As String
     ''' <summary>
@@ -106,6 +34,52 @@ Partial Public Class frmFendeviaUpgrade
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Brings the screen back to its first step: both connections cleared, the later steps
+    ''' disabled, the lists, log and counters emptied and the Shared flags reset.
+    ''' </summary>
+    Public Sub LoadUserControl()
+        _isUpgradeRunning = False
+        _isExporting = False
+        _detectedSourceVersion = String.Empty
+        _exportLogText = String.Empty
+        _statusText = String.Empty
+        _transferCount = 0
+        ReDim _rowLookupKeys(0)
+        ReDim _columnLookupKeys(0)
+
+        ValueSource.ClearConnection()
+        ModeSource.ClearConnection()
+        ResultGroup.Enabled = False
+        OptionsGroup.Enabled = False
+        StartButton.Enabled = False
+        EnableCheck.Checked = False
+        EnableCheck.Enabled = False
+        LogGroup.Enabled = False
+        CountLabel.Text = String.Empty
+        UserNameBox.Text = String.Empty
+        PasswordBox.Text = String.Empty
+        ServerBox.Text = String.Empty
+        PortBox.Text = String.Empty
+        DatabaseBox.Text = String.Empty
+        WarningProvider.Clear()
+        ValidationProvider.Clear()
+
+        ResetButton.Visible = False
+        HelpButton.Visible = False
+        ErrorsP2Button.Visible = False
+        LogFileLinkLabel.Visible = False
+        ItemList.Items.Clear()
+        LogBox.Clear()
+        NotesBox.Clear()
+        ResultsView.Items.Clear()
+        SourcePathBox.Text = String.Empty
+        MainProgress.Value = 0
+        DetailProgress.Value = 0
+        MainProgressLabel.Text = String.Empty
+        ChangeTab("PostProcessing")
     End Sub
 
     ''' <summary>

@@ -1,0 +1,17 @@
+''' <summary>
+''' The program's shared instances. Current2() returns the one instance, whose SettingsForm is the
+''' import settings form (frmNorlaZo's default instance).
+''' </summary>
+Friend Class MyInstances
+    Private Shared ReadOnly _current As New MyInstances
+
+    Friend Shared Function Current2() As MyInstances
+        Return _current
+    End Function
+
+    Friend ReadOnly Property SettingsForm() As frmNorlaZo
+        Get
+            Return My.Forms.frmNorlaZo
+        End Get
+    End Property
+End Class
