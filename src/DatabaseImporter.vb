@@ -689,7 +689,7 @@ Public NotInheritable Class DatabaseImporter
 
 
     ''' <summary>
-    ''' Main handler for running script files against the database
+    ''' Main handler for running SQL scripts against the database
     ''' </summary>
     ''' <param name="strErrors">If the error is reported back to a string, it is stored here</param>
     Public Shared Sub ExecuteScript(ByVal sConnection As SqlClient.SqlConnection, ByVal strSQL As String, ByRef strErrors As String, ByRef pgbLog As System.Windows.Forms.ProgressBar)
@@ -698,26 +698,9 @@ Public NotInheritable Class DatabaseImporter
         Dim sc As New SqlClient.SqlCommand
         Dim intFor As Integer
         Dim sTran As SqlClient.SqlTransaction
-        Dim sReader As System.IO.StreamReader
         Dim x As Char
 
-        ' The script is read from the Logs folder under the startup path. Every call except the
-        ' one that re-enables triggers reads LanguageStringsInsert.sql, and that one reads
-        ' CommonElements.sql. strSQL chooses the file and is then used as replacement text; it is
-        ' never sent as a command by itself.
-        Dim strPath As String = System.Windows.Forms.Application.StartupPath & "\Logs\"
-        If strSQL <> "EXEC sp_MSforeachtable ""ALTER TABLE ? ENABLE TRIGGER ALL"" " Then
-            sReader = New System.IO.StreamReader(strPath & "LanguageStringsInsert.sql")
-        Else
-            sReader = New System.IO.StreamReader(strPath & "CommonElements.sql")
-        End If
-        ' Passing the table name selects the same file and swaps in the constraint text for the
-        ' replacements below.
-        If strSQL = "tblNorleviaLanguageStrings" Then
-            sReader = New System.IO.StreamReader(strPath & "LanguageStringsInsert.sql")
-            strSQL = "EXEC sp_MSforeachtable ""ALTER TABLE ? NOCHECK CONSTRAINT ALL"" "
-        End If
-
+        ' strSQL is the script itself: it is split into batches and run in one transaction.
         x = Chr(0)
         sc.CommandType = CommandType.Text
         sc.Connection = sConnection
@@ -730,15 +713,11 @@ Public NotInheritable Class DatabaseImporter
         sc.Transaction = sTran
         Try
             Dim strCommand As String
-            strCommand = sReader.ReadToEnd()
-            If strSQL <> "EXEC sp_MSforeachtable ""ALTER TABLE ? ENABLE TRIGGER ALL"" " Then
-                strCommand = Replace(strCommand, "FROM #sks_", "FROM sks_" & strSQL & "%'", 1, -1)
-                strCommand = Replace(strCommand, "INSERT #sks_", "INSERT sks_" & GetCheckedTags() & "%'", 1, -1)
-            End If
-            ' Each "VALUES(" in the script becomes a null character and is dropped from the text.
-            ' The pieces between those points are sent as separate commands in one transaction,
-            ' and blank pieces are skipped.
-            strCommand = Replace(strCommand, "VALUES(", CStr(x), 1, -1)
+            strCommand = strSQL
+            ' Each GO standing alone between CRLFs becomes a null character. The pieces between
+            ' those points are sent as separate commands in one transaction, and blank pieces are
+            ' skipped.
+            strCommand = Replace(strCommand, vbCrLf & "GO" & vbCrLf, CStr(x), 1, -1)
             Dim arrMatches() As String = strCommand.Split(x)
             'Setup the progress bar
             If Not pgbLog Is Nothing Then
@@ -755,12 +734,8 @@ Public NotInheritable Class DatabaseImporter
                     sc.ExecuteNonQuery()
                 End If
             Next
-            sReader.Close()
-            sReader = Nothing
         Catch ex As Exception
             sTran.Rollback()
-            sReader.Close()
-            sReader = Nothing
             ' A caller that passes Nothing for strErrors gets a message box instead of the text.
             If strErrors Is Nothing Then
                 MsgBox(ex.Message, , Nothing)
