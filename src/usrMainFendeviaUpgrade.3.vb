@@ -444,7 +444,7 @@ Partial Public Class usrMainFendeviaUpgrade
                             ' and processing carries on with the next field.
                             ItemList.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
                             'Make sure connection not accidently left open
-                            If _accessConnection.State = ConnectionState.Open Then
+                            If _accessConnection IsNot Nothing AndAlso _accessConnection.State = ConnectionState.Open Then
                                 _accessConnection.Close()
                             End If
                             If _legacyConnection.State = ConnectionState.Open Then

@@ -10,9 +10,10 @@ Partial Public Class usrMainFendeviaUpgrade
 
     Private _sourceText As String
     ''' <summary>
-    ''' Created without a connection string, so one must be assigned before Open is called.
+    ''' Created by the Access source test (RunUpgradeScripts); Nothing until then, since OLE DB
+    ''' may not exist on the host.
     ''' </summary>
-    Private _accessConnection As New OleDbConnection
+    Private _accessConnection As OleDbConnection
     Private _legacyConnection As New OdbcConnection
     Private _databasePath As String
     Private _reportFilePath As String
