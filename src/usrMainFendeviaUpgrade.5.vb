@@ -75,10 +75,10 @@ Partial Public Class usrMainFendeviaUpgrade
             If _isExporting Then
                 'we can upgrade db
                 CountLabel.Text = "Click Update Database Button to start the upgrade process."
-                ' strResourcesPath must end with a separator, since "data" and "Media" are
-                ' appended directly.
-                UserNameBox.Text = frmImportXML.strResourcesPath & "data"
-                PasswordBox.Text = frmImportXML.strResourcesPath & "Media"
+                ' frmImportXML.strResourcesPath has no trailing separator, so one is put before
+                ' the template names.
+                UserNameBox.Text = frmImportXML.strResourcesPath & "\data"
+                PasswordBox.Text = frmImportXML.strResourcesPath & "\Media"
 
                 ResultGroup.Enabled = True
             Else
