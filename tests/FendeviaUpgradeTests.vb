@@ -65,12 +65,15 @@ Public Class FendeviaUpgradeTests
         Return p
     End Function
 
+    ''' <summary>
+    ''' The same string the screen's panel builds for the stand-in database.
+    ''' </summary>
     Private Shared Function ConnectionString() As String
-        Return "Data Source=127.0.0.1," & StandInPort() & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw"
+        Return "Data Source=127.0.0.1," & StandInPort() & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw;Persist Security Info=True"
     End Function
 
     Private Shared Function Execute(strSQL As String) As Object
-        Using cn As New SqlConnection("Data Source=127.0.0.1," & intPort & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw")
+        Using cn As New SqlConnection("Data Source=127.0.0.1," & intPort & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw;Persist Security Info=True")
             cn.Open()
             Return New SqlCommand(strSQL, cn).ExecuteScalar()
         End Using
