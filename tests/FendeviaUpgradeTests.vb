@@ -46,12 +46,18 @@ Public Class FendeviaUpgradeTests
             intPort = intFree
             For i As Integer = 1 To 50
                 Try
-                    Execute("CREATE TABLE tblNorleviaSiteConfig (SC_Name nvarchar(100) NOT NULL PRIMARY KEY, SC_Value nvarchar(255) NULL)")
+                    Execute("SELECT 1")
                     Exit For
                 Catch ex As SqlException When i < 50
                     Threading.Thread.Sleep(200)
                 End Try
             Next
+            ' The screen tests a Norlevia destination by tblNorleviaSiteConfig, which the layouts
+            ' the stand-in builds may not hold.
+            Try
+                Execute("CREATE TABLE tblNorleviaSiteConfig (SC_Name nvarchar(100) NOT NULL PRIMARY KEY, SC_Value nvarchar(255) NULL)")
+            Catch ex As SqlException
+            End Try
             Return intPort
         End SyncLock
     End Function
