@@ -7,6 +7,7 @@ cd "$(dirname "$0")"
 dotnet build -v q -nologo src/NorlaZo.vbproj >/dev/null
 dotnet build -v q -nologo stubs/SqlServer/SqlServerStandIn.vbproj >/dev/null
 export MONO_IOMAP=all
+bash stubs/Fendevia/start-mariadb.sh > /tmp/norlazo-mariadb-start.log 2>&1 || echo "MariaDB (Fendevia source) not started: see /tmp/norlazo-mariadb-start.log"
 if ! (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null; then
   mkdir -p stubs/SqlServer/data
   nohup mono stubs/SqlServer/bin/Debug/net48/SqlServerStandIn.exe 1433 /data:"$PWD/stubs/SqlServer/data" \
