@@ -731,6 +731,12 @@ Public Class Session
         [Continue]
     End Enum
 
+    ''' <summary>Runs a script outside any client request (/makedb).</summary>
+    Public Sub RunScript(text As String)
+        Current = Me : Out = New TdsWriter() : inRpc = False : procDepth = 0
+        RunText(text, New Scope())
+    End Sub
+
     Public Sub RunText(text As String, sc As Scope)
         Dim list As List(Of Stmt) = New Parser(Token.Tokenize(text), text).ParseAll()
         ExecList(list, sc)
