@@ -2,8 +2,10 @@
 ' (SqlServerStandIn.exe /makedb NAME VERSION). The tables come from the layout xsd of that version
 ' in KDT_Resources (the same file the upgrade reads: below 1.4 dsAdapters.xsd, below 2
 ' dsAdapters14.xsd, below 2.5 dsAdapters20.xsd, else dsAdapters25.xsd), with their keys and
-' identity columns; then tblNorleviaConfig, tblNorleviaLanguages and tblNorleviaAdminTooLUser get
-' a row, and NorleviaObjects.sql adds the views, procedures and functions.
+' identity columns, plus tblNorleviaAdminTooLUser and tblNorleviaAdminRelatedTables; then
+' tblNorleviaConfig (MAX(CFG_VersionAdded) = VERSION), tblNorleviaLanguages (language 1),
+' tblNorleviaAdminTooLUser (admin) and tblNorleviaTaxRates (T_ID 1, rate 0) get a row, and
+' NorleviaObjects.sql adds the views, procedures and functions.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -40,11 +42,16 @@ Public Module NorleviaDb
                 If ds.Tables("tblNorleviaAdminTooLUser") Is Nothing Then
                     s.RunScript("CREATE TABLE tblNorleviaAdminTooLUser (AdminTooLUserName nvarchar(50) NOT NULL PRIMARY KEY, AdminTooLUserPass nvarchar(255) NULL)")
                 End If
+                ' The clear script reads the tables to clear from this list (Norlevia 1.4 and up).
+                If ds.Tables("tblNorleviaAdminRelatedTables") Is Nothing Then
+                    s.RunScript("CREATE TABLE tblNorleviaAdminRelatedTables (ART_TableName nvarchar(255) NOT NULL PRIMARY KEY, ART_TableStartingIdentity int NULL, ART_TableOrderContents int NULL)")
+                End If
                 Dim v As String = ver.ToString(CultureInfo.InvariantCulture)
                 s.RunScript("INSERT INTO tblNorleviaConfig (CFG_Name, CFG_Value, CFG_DataType, CFG_Description, CFG_VersionAdded) " &
                             "VALUES (N'general.standin.schemaversion', N'" & v & "', N's', N'Schema version of this stand-in database', " & v & ")")
                 s.RunScript("INSERT INTO tblNorleviaLanguages (LANG_ID, LANG_BackName, LANG_FrontName, LANG_LiveFront, LANG_LiveBack) VALUES (1, N'English', N'English', 1, 1)")
                 s.RunScript("INSERT INTO tblNorleviaAdminTooLUser (AdminTooLUserName, AdminTooLUserPass) VALUES (N'admin', N'')")
+                s.RunScript("INSERT INTO tblNorleviaTaxRates (T_Taxrate) VALUES (0)")
                 Dim objects As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NorleviaObjects.sql"))
                 For Each batch As String In RegularExpressions.Regex.Split(objects, "^\s*GO\s*$", RegularExpressions.RegexOptions.Multiline Or RegularExpressions.RegexOptions.IgnoreCase)
                     If batch.Trim() <> "" AndAlso Token.Tokenize(batch).Count > 0 Then s.RunScript(batch)

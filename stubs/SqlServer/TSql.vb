@@ -484,6 +484,13 @@ Public Class UserFunction
         Return Session.Current.CallFunction(args)
     End Function
 End Class
+<SqliteFunction(Name:="standin_objectid", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+Public Class ObjectIdFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args As Object()) As Object
+        Return Session.Current.ObjectId(Convert.ToString(args(0)))
+    End Function
+End Class
 <SqliteFunction(Name:="standin_newid", Arguments:=0, FuncType:=FunctionType.Scalar)>
 Public Class NewIdFunction
     Inherits SqliteFunction
@@ -542,6 +549,7 @@ Public Class Session
         SqliteFunction.RegisterFunction(GetType(GetUtcDateFunction))
         SqliteFunction.RegisterFunction(GetType(NewIdFunction))
         SqliteFunction.RegisterFunction(GetType(UserFunction))
+        SqliteFunction.RegisterFunction(GetType(ObjectIdFunction))
     End Sub
 
     Private Sub Open()
@@ -744,7 +752,15 @@ Public Class Session
 
     Private Function ExecList(list As List(Of Stmt), sc As Scope) As Flow
         For Each s As Stmt In list
-            Dim f As Flow = Exec(s, sc)
+            Dim f As Flow
+            Try
+                f = Exec(s, sc)
+            Catch ex As Exception When Not ToSqlError(ex).EndsBatch
+                ' The statement ends with its error and the batch goes on, as in SQL Server.
+                Out.Error(ToSqlError(ex))
+                Out.Done(DoneToken, TdsWriter.DoneError Or TdsWriter.DoneMore Or XactFlag, 0, 0)
+                Continue For
+            End Try
             If f <> Flow.Normal Then Return f
         Next
         Return Flow.Normal
@@ -764,7 +780,7 @@ Public Class Session
                     If f = Flow.Break Then Exit While
                     If f = Flow.Return Then Return f
                     guard += 1
-                    If guard > 10000000 Then Throw New SqlError(50000, "WHILE loop ran too long in the stand-in.")
+                    If guard > 10000000 Then Throw New SqlError(50001, "WHILE loop ran too long in the stand-in.")
                 End While
             Case "BREAK" : Return Flow.Break
             Case "CONTINUE" : Return Flow.Continue
@@ -954,7 +970,7 @@ Public Class Session
         If isFunction Then
             If body.Count > 0 AndAlso body(0).Is("BEGIN") AndAlso body(body.Count - 1).Is("END") Then body = body.Skip(1).Take(body.Count - 2).ToList()
             If body.Count > 0 AndAlso body(body.Count - 1).IsOp(";") Then body.RemoveAt(body.Count - 1)
-            If body.Count < 2 OrElse Not body(0).Is("RETURN") Then Throw New SqlError(50000, "The stand-in only holds scalar functions whose body is a single RETURN expression.")
+            If body.Count < 2 OrElse Not body(0).Is("RETURN") Then Throw New SqlError(50001, "The stand-in only holds scalar functions whose body is a single RETURN expression.")
             def.Expr = body.Skip(1).ToList()
         Else
             def.Body = New Parser(body, text).ParseAll()
@@ -1437,10 +1453,16 @@ Public Class Session
                     Case "@@SPID" : out.Add("51")
                     Case "@@VERSION" : out.Add("'Microsoft SQL Server stand-in (SQLite)'")
                     Case Else
-                        If t.Text.StartsWith("@@") Then Throw New SqlError(50000, t.Text & " is not supported by the stand-in.")
+                        If t.Text.StartsWith("@@") Then Throw New SqlError(50001, t.Text & " is not supported by the stand-in.")
                         out.Add(t.Text) : vars.Add(t.Text)
                 End Select
                 i += 1 : Continue While
+            End If
+            If isCall AndAlso t.IsName AndAlso IsFunction(t.Text) Then
+                Dim e As Integer = MatchParen(toks, i + 1)
+                Dim args As List(Of Token) = toks.Skip(i + 2).Take(e - i - 2).ToList()
+                out.Add("standin_fn('" & t.Text.Replace("'", "''") & "'" & If(args.Count > 0, ", " & Translate(args, sc, vars), "") & ")")
+                i = e + 1 : Continue While
             End If
             If t.Kind <> TokKind.Word Then out.Add(t.Sql()) : i += 1 : Continue While
             Dim u As String = t.Upper
@@ -1465,6 +1487,8 @@ Public Class Session
                     Continue While
                 Case "SCOPE_IDENTITY"
                     out.Add("@__identity") : vars.Add("@__identity") : i += 3 : Continue While
+                Case "OBJECT_ID"
+                    If isCall Then out.Add("standin_objectid") : i += 1 : Continue While
                 Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP", "GETUTCDATE", "SYSUTCDATETIME", "NEWID"
                     out.Add(If(u = "NEWID", "standin_newid()", If(u.Contains("UTC"), "standin_getutcdate()", "standin_getdate()")))
                     i += If(isCall, 3, 1) : Continue While
@@ -1487,12 +1511,6 @@ Public Class Session
                     If i > 0 AndAlso toks(i - 1).IsOp("(") AndAlso nxt IsNot Nothing AndAlso nxt.IsOp(")") Then out.Add("-1") : i += 1 : Continue While
             End Select
             If isCall AndAlso Renames.ContainsKey(u) Then out.Add(Renames(u)) : i += 1 : Continue While
-            If isCall AndAlso IsFunction(t.Text) Then
-                Dim e As Integer = MatchParen(toks, i + 1)
-                Dim args As List(Of Token) = toks.Skip(i + 2).Take(e - i - 2).ToList()
-                out.Add("standin_fn('" & t.Text.Replace("'", "''") & "'" & If(args.Count > 0, ", " & Translate(args, sc, vars), "") & ")")
-                i = e + 1 : Continue While
-            End If
             out.Add(t.Sql()) : i += 1
         End While
         FlushLimit(out, limits, 0)
@@ -1535,6 +1553,20 @@ Public Class Session
         Return SqlType.ForSqlite(Scalar(def.Expr, sc))
     End Function
 
+    ''' <summary>OBJECT_ID('name'): a number for a table, view, procedure or function, else NULL.</summary>
+    Public Function ObjectId(name As String) As Object
+        name = name.Split("."c).Last().Trim("["c, "]"c, " "c)
+        Dim args As New Dictionary(Of String, Object) From {{"@n", name}}
+        Dim rows As List(Of Object()) = Query("SELECT rowid FROM sqlite_master WHERE type IN ('table', 'view') AND name = @n COLLATE NOCASE", args)
+        If rows.Count = 0 Then
+            Try
+                rows = Query("SELECT rowid + 1000000 FROM standin_modules WHERE name = @n", args)
+            Catch
+            End Try
+        End If
+        Return If(rows.Count = 0, DBNull.Value, rows(0)(0))
+    End Function
+
     '=== errors ===============================================================================
 
     Private Function ToSqlError(ex As Exception) As SqlError
@@ -1553,8 +1585,8 @@ Public Class Session
         If mm.Success Then Return New SqlError(102, "Incorrect syntax near '" & mm.Groups(1).Value & "'.", 15)
         mm = RegularExpressions.Regex.Match(m, "table (\S+) has (\d+) columns but (\d+) values were supplied")
         If mm.Success Then Return New SqlError(213, "Column name or number of supplied values does not match table definition.")
-        If TypeOf ex Is SqliteException Then Return New SqlError(50000, "SQLite (stand-in): " & m.Trim())
+        If TypeOf ex Is SqliteException Then Return New SqlError(50001, "SQLite (stand-in): " & m.Trim())
         Console.Error.WriteLine("stand-in: " & ex.ToString())
-        Return New SqlError(50000, "Stand-in error: " & m)
+        Return New SqlError(50001, "Stand-in error: " & m)
     End Function
 End Class

@@ -63,10 +63,17 @@ Public Module Program
     End Function
 End Module
 
-''' <summary>A SQL Server error, sent to the client as an ERROR token.</summary>
+''' <summary>A SQL Server error, sent to the client as an ERROR token. As in SQL Server, most
+''' errors end only their statement and the batch goes on; compile-type errors (syntax, unknown
+''' object or column, undeclared variable, conversion) end the batch.</summary>
 Public Class SqlError
     Inherits Exception
     Public Number As Integer, Severity As Byte, State As Byte
+    Public ReadOnly Property EndsBatch As Boolean
+        Get
+            Return {102, 105, 156, 137, 134, 141, 207, 208, 213, 245, 313, 911, 2715, 4002, 4121, 8016, 16916, 16917, 50001}.Contains(Number)
+        End Get
+    End Property
     Public Sub New(number As Integer, message As String, Optional severity As Byte = 16, Optional state As Byte = 1)
         MyBase.New(message)
         Me.Number = number : Me.Severity = severity : Me.State = state
