@@ -534,10 +534,11 @@ Public Class Session
         Return db.Length > 0 AndAlso db.Length <= 128 AndAlso db.All(Function(c) Char.IsLetterOrDigit(c) OrElse "_-. ".IndexOf(c) >= 0)
     End Function
     Public Shared Sub EnsureDatabase(db As String)
-        If Not DatabaseExists(db) Then Using s As New Session(db, True) : End Using
+        If Not DatabaseExists(db) Then Using s As New Session(db) : End Using
     End Sub
 
-    Public Sub New(db As String, Optional create As Boolean = False)
+    ''' <summary>Opens the database's SQLite file, making it when it does not exist yet.</summary>
+    Public Sub New(db As String)
         If Not ValidName(db) Then Throw New SqlError(911, "Database '" & db & "' does not exist.")
         Database = db : loginDatabase = db
         Current = Me
@@ -755,9 +756,11 @@ Public Class Session
             Dim f As Flow
             Try
                 f = Exec(s, sc)
-            Catch ex As Exception When Not ToSqlError(ex).EndsBatch
+            Catch ex As Exception
+                Dim e As SqlError = ToSqlError(ex)
+                If e.EndsBatch Then Throw e
                 ' The statement ends with its error and the batch goes on, as in SQL Server.
-                Out.Error(ToSqlError(ex))
+                Out.Error(e)
                 Out.Done(DoneToken, TdsWriter.DoneError Or TdsWriter.DoneMore Or XactFlag, 0, 0)
                 Continue For
             End Try
@@ -1041,6 +1044,7 @@ Public Class Session
     ''' args. Returns the return status.</summary>
     Private Function CallProc(name As String, args As List(Of ProcArg), ByRef inner As Scope) As Integer
         inner = New Scope()
+        name = name.Split("."c).Last().Trim("["c, "]"c)
         If String.Equals(name, "sp_executesql", StringComparison.OrdinalIgnoreCase) Then
             If args.Count = 0 Then Throw New SqlError(201, "Procedure or function 'sp_executesql' expects parameter '@statement', which was not supplied.")
             Dim decl As New Dictionary(Of String, ProcParam)(StringComparer.OrdinalIgnoreCase)
@@ -1059,6 +1063,17 @@ Public Class Session
             For k As Integer = 2 To args.Count - 1
                 If args(k).IsOutput Then args(k).Value = inner.Vars(If(String.IsNullOrEmpty(args(k).Name), decl.Keys(k - 2), args(k).Name))
             Next
+            Return 0
+        End If
+        If String.Equals(name, "standin_makedb", StringComparison.OrdinalIgnoreCase) Then
+            ' Stand-in only: EXEC standin_makedb N'NAME', N'VERSION' makes a stand-in Norlevia
+            ' database as /makedb does, for clients that do not know the data folder.
+            If args.Count < 2 Then Throw New SqlError(201, "Procedure or function 'standin_makedb' expects parameters @name and @version.")
+            Dim db As String = Convert.ToString(args(0).Value)
+            If DatabaseExists(db) Then Throw New SqlError(1801, "Database '" & db & "' already exists. Choose a different database name.")
+            Dim rc As Integer = NorleviaDb.Make(db, Convert.ToString(args(1).Value, Globalization.CultureInfo.InvariantCulture), Nothing)
+            Current = Me
+            If rc <> 0 Then Throw New SqlError(50000, "standin_makedb could not make '" & db & "'; the stand-in's output says why.")
             Return 0
         End If
         Dim def As ProcDef = GetModule(name, "PROCEDURE")
@@ -1415,7 +1430,7 @@ Public Class Session
     '=== translation ==========================================================================
 
     Private Shared ReadOnly Renames As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"ISNULL", "IFNULL"}, {"LEN", "LENGTH"}, {"SUBSTRING", "SUBSTR"}, {"CEILING", "CEIL"}}
+        {"ISNULL", "IFNULL"}, {"SUBSTRING", "SUBSTR"}, {"CEILING", "CEIL"}}
 
     ''' <summary>T-SQL tokens to SQLite text. Variables used are added to vars.</summary>
     Private Function Translate(toks As List(Of Token), sc As Scope, vars As List(Of String)) As String
@@ -1496,11 +1511,13 @@ Public Class Session
                     If isCall Then i = toks.FindIndex(i, Function(x) x.IsOp(")")) + 1 : Continue While
                 Case "COLLATE"
                     i += 2 : Continue While
-                Case "CHARINDEX", "CONVERT"
+                Case "CHARINDEX", "CONVERT", "LEN"
                     If isCall Then
                         Dim e As Integer = MatchParen(toks, i + 1)
                         Dim args As List(Of List(Of Token)) = Parser.SplitList(toks.Skip(i + 2).Take(e - i - 2).ToList())
-                        If u = "CHARINDEX" Then
+                        If u = "LEN" Then
+                            out.Add("length(rtrim(" & Translate(toks.Skip(i + 2).Take(e - i - 2).ToList(), sc, vars) & "))")
+                        ElseIf u = "CHARINDEX" Then
                             out.Add("instr(" & Translate(args(1), sc, vars) & ", " & Translate(args(0), sc, vars) & ")")
                         Else
                             out.Add("CAST(" & Translate(args(1), sc, vars) & " AS " & String.Join("", args(0).Select(Function(x) If(x.Is("max"), "-1", x.Text))) & ")")
