@@ -1,8 +1,8 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmExecuteSQL
-    Inherits System.Windows.Forms.Form
+Partial Class usrMainExecuteSQL
+    Inherits System.Windows.Forms.UserControl
 
-    'Form overrides dispose to clean up the component list.
+    'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -23,7 +23,6 @@ Partial Class frmExecuteSQL
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmExecuteSQL))
         Me.btnEdit = New System.Windows.Forms.Button()
         Me.btnBrowseFile = New System.Windows.Forms.Button()
         Me.txtFileName = New System.Windows.Forms.TextBox()
@@ -35,7 +34,7 @@ Partial Class frmExecuteSQL
         Me.pgrStatus = New System.Windows.Forms.ProgressBar()
         Me.lblStatus = New System.Windows.Forms.Label()
         Me.gbNorleviaDB = New System.Windows.Forms.GroupBox()
-        Me.UsrDatabaseDetails = New DatabaseConnectionControl()
+        Me.UsrDatabaseDetails = New NorlaZo.usrDatabaseDetails()
         Me.pnlDescription = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -161,20 +160,20 @@ Partial Class frmExecuteSQL
         'UsrDatabaseDetails
         '
         Me.UsrDatabaseDetails.BackColor = System.Drawing.Color.Transparent
-        Me.UsrDatabaseDetails.SetDatabaseName(String.Empty)
-        Me.UsrDatabaseDetails.SetDatabaseType("{ContentAlignment=MiddleLeft}")
+        Me.UsrDatabaseDetails.DatabaseName = ""
+        Me.UsrDatabaseDetails.DatabaseType = "SQL Server"
         Me.UsrDatabaseDetails.Location = New System.Drawing.Point(14, -9)
         Me.UsrDatabaseDetails.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.UsrDatabaseDetails.Name = "UsrDatabaseDetails"
-        Me.UsrDatabaseDetails.SetPassword(String.Empty)
-        Me.UsrDatabaseDetails.SetPort(21)
-        Me.UsrDatabaseDetails.SetServerName(String.Empty)
+        Me.UsrDatabaseDetails.Password = ""
+        Me.UsrDatabaseDetails.Port = 21
+        Me.UsrDatabaseDetails.ServerName = ""
         Me.UsrDatabaseDetails.Size = New System.Drawing.Size(629, 176)
-        Me.UsrDatabaseDetails.SetFileDatabase(True)
+        Me.UsrDatabaseDetails.SQLServerOnly = True
         Me.UsrDatabaseDetails.TabIndex = 24
-        Me.UsrDatabaseDetails.SetUserName(String.Empty)
-        Me.UsrDatabaseDetails.SetUserInstance(False)
-        Me.UsrDatabaseDetails.SetUseWindowsAuth(False)
+        Me.UsrDatabaseDetails.UserName = ""
+        Me.UsrDatabaseDetails.UseUserInstance = False
+        Me.UsrDatabaseDetails.UseWindowsAuthentication = False
         '
         'pnlDescription
         '
@@ -220,7 +219,7 @@ Partial Class frmExecuteSQL
         Me.lnkLogFile.Text = "Open execution log file in notepad editor"
         Me.lnkLogFile.Visible = False
         '
-        'frmExecuteSQL
+        'usrMainExecuteSQL
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -235,11 +234,7 @@ Partial Class frmExecuteSQL
         Me.Controls.Add(Me.gbXML)
         Me.Controls.Add(Me.btnExecuteSQL)
         Me.Controls.Add(Me.txtLog)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.MaximizeBox = False
-        Me.Name = "frmExecuteSQL"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Name = "usrMainExecuteSQL"
         Me.Text = "Execute SQL Script"
         Me.gbXML.ResumeLayout(False)
         Me.gbXML.PerformLayout()
@@ -263,7 +258,7 @@ Partial Class frmExecuteSQL
     Friend WithEvents pgrStatus As System.Windows.Forms.ProgressBar
     Public WithEvents epExecuteSQL As System.Windows.Forms.ErrorProvider
     Friend WithEvents gbNorleviaDB As System.Windows.Forms.GroupBox
-    Friend WithEvents UsrDatabaseDetails As DatabaseConnectionControl
+    Friend WithEvents UsrDatabaseDetails As NorlaZo.usrDatabaseDetails
     Friend WithEvents pnlDescription As System.Windows.Forms.Panel
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Dialog that runs a chosen script file against the selected database as one transaction, writing
+''' Screen that runs a chosen script file against the selected database as one transaction, writing
 ''' progress to the log box and the log file.
 ''' </summary>
-Public Class frmExecuteSQL
+Public Class usrMainExecuteSQL
 
 #Region "CLASS VARIABLES"
 
@@ -25,6 +25,13 @@ Public Class frmExecuteSQL
 #End Region
 
 #Region "WINDOW EVENTS"
+
+    ''' <summary>
+    ''' Called by the main window each time the screen is chosen from the menu.
+    ''' </summary>
+    Public Sub LoadUserControl()
+        usrMainExecuteSQL_Load(Me, EventArgs.Empty)
+    End Sub
 
     Private Sub btnBrowseFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBrowseFile.Click
 
@@ -62,10 +69,10 @@ Public Class frmExecuteSQL
     End Sub
 
     ''' <summary>
-    ''' Runs on ConnectionChanged: locks the connection settings and unlocks script selection;
+    ''' Runs on ConnectionSuccess: locks the connection settings and unlocks script selection;
     ''' btnEdit_Click undoes this.
     ''' </summary>
-    Private Sub btnValidate_Click() Handles UsrDatabaseDetails.ConnectionChanged
+    Private Sub btnValidate_Click() Handles UsrDatabaseDetails.ConnectionSuccess
 
         btnEdit.Visible = True
         gbXML.Enabled = True
@@ -106,11 +113,11 @@ Public Class frmExecuteSQL
         Else
             ' File validated,
             ' Get connection string.
-            Dim strConnectionString As New SqlConnection(UsrDatabaseDetails.BuildConnectionString())
+            Dim strConnectionString As New SqlConnection(UsrDatabaseDetails.ConnectionString)
 
             lnkLogFile.Visible = False
             DatabaseImporter.ConfigureLogging("Execute SQL")
-            Log("Executing script file " & strFileName & " against database " & UsrDatabaseDetails.GetDatabaseName() & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
+            Log("Executing script file " & strFileName & " against database " & UsrDatabaseDetails.DatabaseName & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
             Log(ResourceStrings.GetString(639742305) & strFileName & ResourceStrings.GetString(639742346) & CStr(Now) & ResourceStrings.GetString(639745267), ResourceStrings.GetString(639737098))
 
             ' Starting as an empty string rather than Nothing makes the overload below return the
@@ -144,7 +151,7 @@ Public Class frmExecuteSQL
 
     End Sub
 
-    Private Sub frmExecuteSQL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub usrMainExecuteSQL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Clear error messages.
         epExecuteSQL.Clear()
@@ -163,7 +170,7 @@ Public Class frmExecuteSQL
     ''' <summary>
     ''' Saves whatever the box holds, typed or browsed, even if it was never run.
     ''' </summary>
-    Private Sub frmExecuteSQL_Closing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub usrMainExecuteSQL_Closing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleDestroyed
         ' Save last used script file path
         AppSettings.GetSettings().LastUsedSQLScript = txtFileName.Text
         ' Save setting

@@ -1,8 +1,8 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmResetPassword
-    Inherits System.Windows.Forms.Form
+Partial Class usrMainResetPassword
+    Inherits System.Windows.Forms.UserControl
 
-    'Form overrides dispose to clean up the component list.
+    'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -23,10 +23,9 @@ Partial Class frmResetPassword
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmResetPassword))
         Me.EditButton = New System.Windows.Forms.Button()
         Me.DatabaseGroup = New System.Windows.Forms.GroupBox()
-        Me.DatabaseDetails = New DatabaseConnectionControl()
+        Me.DatabaseDetails = New NorlaZo.usrDatabaseDetails()
         Me.WebConfigGroup = New System.Windows.Forms.GroupBox()
         Me.WebConfigPath = New System.Windows.Forms.TextBox()
         Me.BrowseWebConfigButton = New System.Windows.Forms.Button()
@@ -76,20 +75,20 @@ Partial Class frmResetPassword
         'DatabaseDetails
         '
         Me.DatabaseDetails.BackColor = System.Drawing.Color.Transparent
-        Me.DatabaseDetails.SetDatabaseName(String.Empty)
-        Me.DatabaseDetails.SetDatabaseType(Nothing)
+        Me.DatabaseDetails.DatabaseName = ""
+        Me.DatabaseDetails.DatabaseType = Nothing
         Me.DatabaseDetails.Location = New System.Drawing.Point(7, -12)
         Me.DatabaseDetails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.DatabaseDetails.Name = "usrDatabaseDetails"
-        Me.DatabaseDetails.SetPassword(String.Empty)
-        Me.DatabaseDetails.SetPort(21)
-        Me.DatabaseDetails.SetServerName(String.Empty)
+        Me.DatabaseDetails.Password = ""
+        Me.DatabaseDetails.Port = 21
+        Me.DatabaseDetails.ServerName = ""
         Me.DatabaseDetails.Size = New System.Drawing.Size(637, 183)
-        Me.DatabaseDetails.SetFileDatabase(True)
+        Me.DatabaseDetails.SQLServerOnly = True
         Me.DatabaseDetails.TabIndex = 0
-        Me.DatabaseDetails.SetUserName(String.Empty)
-        Me.DatabaseDetails.SetUserInstance(False)
-        Me.DatabaseDetails.SetUseWindowsAuth(False)
+        Me.DatabaseDetails.UserName = ""
+        Me.DatabaseDetails.UseUserInstance = False
+        Me.DatabaseDetails.UseWindowsAuthentication = False
         '
         'WebConfigGroup
         '
@@ -247,7 +246,7 @@ Partial Class frmResetPassword
         '
         Me.ResetErrorProvider.ContainerControl = Me
         '
-        'frmResetPassword
+        'usrMainResetPassword
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -258,11 +257,7 @@ Partial Class frmResetPassword
         Me.Controls.Add(Me.DescriptionPanel)
         Me.Controls.Add(Me.WebConfigGroup)
         Me.Controls.Add(Me.DatabaseGroup)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.MaximizeBox = False
-        Me.Name = "frmResetPassword"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Name = "usrMainResetPassword"
         Me.Text = "NorlaZo :: Reset Data Tool Login Details"
         Me.DatabaseGroup.ResumeLayout(False)
         Me.WebConfigGroup.ResumeLayout(False)
@@ -277,7 +272,7 @@ Partial Class frmResetPassword
     End Sub
     Friend WithEvents EditButton As System.Windows.Forms.Button
     Friend WithEvents DatabaseGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents DatabaseDetails As DatabaseConnectionControl
+    Friend WithEvents DatabaseDetails As NorlaZo.usrDatabaseDetails
     Friend WithEvents WebConfigGroup As System.Windows.Forms.GroupBox
     Friend WithEvents WebConfigPath As System.Windows.Forms.TextBox
     Friend WithEvents BrowseWebConfigButton As System.Windows.Forms.Button

@@ -5,8 +5,24 @@ Imports System.Text
 Imports System.Security.Cryptography
 Imports System.Data.SqlClient
 
-Public Class frmResetPassword
+Public Class usrMainResetPassword
     Public Shared HASHSALT As String = String.Empty
+
+    ''' <summary>
+    ''' Called by the main window each time the screen is chosen from the menu: back to the
+    ''' web.config step with no salt, no path, blank labels and the database group and buttons
+    ''' locked.
+    ''' </summary>
+    Public Sub LoadUserControl()
+        HASHSALT = String.Empty
+        WebConfigPath.Text = String.Empty
+        UsernameValue.Text = "-"
+        PasswordValue.Text = "-"
+        AutoNoteLabel.Visible = False
+        DatabaseGroup.Enabled = False
+        EditButton.Visible = False
+        ResetButton.Enabled = False
+    End Sub
 
 #Region "Browse Buttons"
     Private Sub BrowseWebConfig(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseWebConfigButton.Click
@@ -30,15 +46,15 @@ Public Class frmResetPassword
 
 #Region "Methods"
     ''' <summary>
-    ''' Runs whenever the connection details change. Only the first row of the admin tool user table
+    ''' Runs after a passed connection test. Only the first row of the admin tool user table
     ''' is used. With no row, the database group is reopened so the details can be corrected.
     ''' </summary>
-    Private Sub CheckExists() Handles DatabaseDetails.ConnectionChanged
+    Private Sub CheckExists() Handles DatabaseDetails.ConnectionSuccess
         EditButton.Visible = True
         DatabaseGroup.Enabled = False
         ResetButton.Enabled = True
 
-        Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.BuildConnectionString())
+        Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.ConnectionString)
         Dim myCommand As New SqlCommand
 
         With myCommand
@@ -106,7 +122,7 @@ Public Class frmResetPassword
                 'WRITE HASHED PASSWORD TO DATABASE
                 If String.IsNullOrEmpty(HashedPassword) = False Then
                     'have generated a salt and hashed the password, so update the database with the new password
-                    Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.BuildConnectionString())
+                    Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.ConnectionString)
                     Dim myCommand As New SqlCommand
 
                     With myCommand
