@@ -162,7 +162,7 @@ Partial Class usrMainExecuteSQL
         Me.UsrDatabaseDetails.BackColor = System.Drawing.Color.Transparent
         Me.UsrDatabaseDetails.DatabaseName = ""
         Me.UsrDatabaseDetails.DatabaseType = "SQL Server"
-        Me.UsrDatabaseDetails.Location = New System.Drawing.Point(14, -9)
+        Me.UsrDatabaseDetails.Location = New System.Drawing.Point(14, 20)
         Me.UsrDatabaseDetails.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.UsrDatabaseDetails.Name = "UsrDatabaseDetails"
         Me.UsrDatabaseDetails.Password = ""

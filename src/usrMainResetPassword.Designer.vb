@@ -77,7 +77,7 @@ Partial Class usrMainResetPassword
         Me.DatabaseDetails.BackColor = System.Drawing.Color.Transparent
         Me.DatabaseDetails.DatabaseName = ""
         Me.DatabaseDetails.DatabaseType = Nothing
-        Me.DatabaseDetails.Location = New System.Drawing.Point(7, -12)
+        Me.DatabaseDetails.Location = New System.Drawing.Point(7, 20)
         Me.DatabaseDetails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.DatabaseDetails.Name = "usrDatabaseDetails"
         Me.DatabaseDetails.Password = ""
