@@ -1,0 +1,212 @@
+Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Security.Cryptography
+Imports System.Text
+Imports NorlaZo
+
+''' <summary>
+''' The Execute SQL (usrMainExecuteSQL) and Reset password (usrMainResetPassword) screens against
+''' the SQL Server stand-in (stubs/SqlServer) holding a Norlevia database.
+''' </summary>
+<Collection("Screens")>
+Public Class ExecuteSqlResetPasswordTests
+
+    Private Const DB_NAME As String = "erNorlevia"
+
+    Private Shared ReadOnly objLock As New Object
+    Private Shared intPort As Integer
+
+    ''' <summary>
+    ''' Starts the stand-in once per run (SQLSTANDIN may name its exe; otherwise it is looked for
+    ''' under stubs/SqlServer) with a Norlevia database.
+    ''' </summary>
+    Private Shared Function StandInPort() As Integer
+        SyncLock objLock
+            If intPort <> 0 Then Return intPort
+            Dim strExe As String = Environment.GetEnvironmentVariable("SQLSTANDIN")
+            If String.IsNullOrEmpty(strExe) Then
+                Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+                While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "stubs"))
+                    dir = dir.Parent
+                End While
+                Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
+                strExe = Directory.GetFiles(Path.Combine(dir.FullName, "stubs", "SqlServer"), "SqlServerStandIn.exe", SearchOption.AllDirectories).First()
+            End If
+            Dim strData As String = Path.Combine(Path.GetTempPath(), "erstandin_" & Guid.NewGuid.ToString("N"))
+            RunStandIn(strExe, "/makedb " & DB_NAME & " 2.9 /data:" & strData).WaitForExit()
+            Dim l As New TcpListener(IPAddress.Loopback, 0)
+            l.Start()
+            Dim intFree As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+            l.Stop()
+            Dim prc As Process = RunStandIn(strExe, intFree & " /data:" & strData)
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prc.HasExited Then prc.Kill()
+            intPort = intFree
+            For i As Integer = 1 To 50
+                Try
+                    Execute("DELETE FROM tblNorleviaAdminTooLUser; INSERT INTO tblNorleviaAdminTooLUser (AdminTooLUserName, AdminTooLUserPass) VALUES (N'admin', N'old')")
+                    Exit For
+                Catch ex As SqlException When i < 50
+                    Threading.Thread.Sleep(200)
+                End Try
+            Next
+            Return intPort
+        End SyncLock
+    End Function
+
+    Private Shared Function RunStandIn(strExe As String, strArgs As String) As Process
+        Dim psi As New ProcessStartInfo("mono", """" & strExe & """ " & strArgs)
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        Dim p As Process = Process.Start(psi)
+        p.BeginOutputReadLine()
+        Return p
+    End Function
+
+    Private Shared Function Execute(strSQL As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlDataAdapter(strSQL, "Data Source=127.0.0.1," & intPort & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw")
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Private Shared Sub Connect(panel As usrDatabaseDetails)
+        panel.ServerName = "127.0.0.1," & StandInPort()
+        panel.DatabaseName = DB_NAME
+        panel.UserName = "sa"
+        panel.Password = "pw"
+        Assert.Empty(MessageBoxesOf(AddressOf panel.TestConnection))
+    End Sub
+
+    Private Shared Sub Click(b As Button)
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs the action, closing every message box it shows; returns their captions and texts.</summary>
+    Private Shared Function MessageBoxesOf(action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           shown.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    Private Shared Function ScriptFile(strScript As String) As String
+        Dim strFile As String = Path.Combine(Path.GetTempPath(), "er_" & Guid.NewGuid.ToString("N") & ".sql")
+        File.WriteAllText(strFile, strScript)
+        Return strFile
+    End Function
+
+    Private Shared Function ExecTestRows() As String
+        Return String.Join(",", Execute("SELECT ID, Name FROM tblExecTest ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r("ID") & "=" & r("Name")))
+    End Function
+
+    Private Shared Sub ResetExecTest()
+        StandInPort()
+        Execute("DROP TABLE IF EXISTS tblExecTest")
+        Execute("CREATE TABLE tblExecTest (ID int NOT NULL PRIMARY KEY, Name nvarchar(50))")
+        Execute("INSERT INTO tblExecTest (ID, Name) VALUES (1, N'one'); INSERT INTO tblExecTest (ID, Name) VALUES (3, N'three')")
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteSqlWithoutAFileAsksForOne()
+        Using c As New usrMainExecuteSQL()
+            c.txtFileName.Text = String.Empty
+            Click(c.btnExecuteSQL)
+            Assert.Equal("Please select a script file...", c.epExecuteSQL.GetError(c.txtFileName))
+            Assert.Equal(String.Empty, c.txtLog.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteSqlRunsTheScriptAndWritesTheLog()
+        ResetExecTest()
+        Using c As New usrMainExecuteSQL()
+            Connect(c.UsrDatabaseDetails)
+            Assert.True(c.btnExecuteSQL.Enabled)
+            c.txtFileName.Text = ScriptFile("UPDATE tblExecTest SET Name = N'two' WHERE ID = 1;" & vbCrLf &
+                                            "INSERT INTO tblExecTest (ID, Name) VALUES (2, N'new');" & vbCrLf &
+                                            "DELETE FROM tblExecTest WHERE ID = 3" & vbCrLf)
+            Dim shown = MessageBoxesOf(Sub() Click(c.btnExecuteSQL))
+            Assert.Empty(shown)
+            Assert.Equal("1=two,2=new", ExecTestRows())
+            Assert.StartsWith("Executing script file " & c.txtFileName.Text & " against database " & DB_NAME, c.txtLog.Text)
+            Assert.DoesNotContain("Error while execute", c.txtLog.Text)
+            Assert.True(c.lnkLogFile.Visible)
+            Assert.Contains("Executing script file", File.ReadAllText(DatabaseImporter.LogFilePath))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteSqlRollsBackEveryStatementWhenOneFails()
+        ResetExecTest()
+        Using c As New usrMainExecuteSQL()
+            Connect(c.UsrDatabaseDetails)
+            c.txtFileName.Text = ScriptFile("UPDATE tblExecTest SET Name = N'changed' WHERE ID = 1;" & vbCrLf &
+                                            "INSERT INTO tblExecTest (ID, Name) VALUES (2, N'new');" & vbCrLf &
+                                            "INSERT INTO tblExecTest (ID, Name) VALUES (3, N'duplicate')")
+            Dim shown = MessageBoxesOf(Sub() Click(c.btnExecuteSQL))
+            Assert.Empty(shown)
+            Assert.Equal("1=one,3=three", ExecTestRows())
+            Assert.Contains("Error while execute you query:", c.txtLog.Text)
+        End Using
+    End Sub
+
+    Private Shared Function WebConfig(strSalt As String) As String
+        Dim strFile As String = Path.Combine(Path.GetTempPath(), "er_" & Guid.NewGuid.ToString("N") & ".config")
+        File.WriteAllText(strFile, "<?xml version=""1.0""?><configuration><appSettings>" &
+                          "<add key=""PasswordHashSalt"" value=""" & strSalt & """ /></appSettings></configuration>")
+        Return strFile
+    End Function
+
+    Private Shared Sub LoadHashSalt(c As usrMainResetPassword, strFile As String)
+        GetType(usrMainResetPassword).GetMethod("LoadHashSalt", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {strFile, True})
+    End Sub
+
+    <Fact>
+    Public Sub ResetPasswordStoresTheSaltedHashOfTheNewPassword()
+        Using c As New usrMainResetPassword()
+            c.LoadUserControl()
+            Dim strConfig As String = WebConfig("s4lt")
+            Assert.Empty(MessageBoxesOf(Sub() LoadHashSalt(c, strConfig)))
+            Assert.True(c.DatabaseGroup.Enabled)
+            Assert.Equal(strConfig, c.WebConfigPath.Text)
+
+            Connect(c.DatabaseDetails)
+            Assert.Equal("admin", c.UsernameValue.Text)
+            Assert.True(c.ResetButton.Enabled)
+
+            Dim shown = MessageBoxesOf(Sub() Click(c.ResetButton))
+            Assert.Single(shown)
+            Assert.StartsWith("L O G I N    D E T A I L S    R E S E T: The password for the admin user has been reset.", shown(0))
+            Dim strPassword As String = c.PasswordValue.Text
+            Assert.Equal(8, strPassword.Length)
+            Dim strExpected As String = Convert.ToBase64String(SHA256.Create().ComputeHash(Encoding.Unicode.GetBytes(strPassword & "s4lt")))
+            Assert.Equal(strExpected, Execute("SELECT AdminTooLUserPass FROM tblNorleviaAdminTooLUser WHERE AdminTooLUserName = N'admin'").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetPasswordRefusesATrialWebConfig()
+        Using c As New usrMainResetPassword()
+            c.LoadUserControl()
+            Dim strConfig As String = WebConfig("trial")
+            Dim shown = MessageBoxesOf(Sub() LoadHashSalt(c, strConfig))
+            Assert.Equal({"E R R O R: Unfortunately, hosted.example trial subscriptions do not allow you to amend your web.config files."}, shown)
+            Assert.False(c.DatabaseGroup.Enabled)
+            Assert.False(c.ResetButton.Enabled)
+        End Using
+    End Sub
+
+End Class
