@@ -108,16 +108,18 @@ Public Class ExecuteSqlResetPasswordTests
         Return strFile
     End Function
 
-    Private Shared Function ExecTestRows() As String
-        Return String.Join(",", Execute("SELECT ID, Name FROM tblExecTest ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r("ID") & "=" & r("Name")))
+    Private Shared Function ExecTestRows(strTable As String) As String
+        Return String.Join(",", Execute("SELECT ID, Name FROM " & strTable & " ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r("ID") & "=" & r("Name")))
     End Function
 
-    Private Shared Sub ResetExecTest()
+    ''' <summary>A new table holding rows 1 and 3.</summary>
+    Private Shared Function ExecTestTable() As String
         StandInPort()
-        Execute("DROP TABLE IF EXISTS tblExecTest")
-        Execute("CREATE TABLE tblExecTest (ID int NOT NULL PRIMARY KEY, Name nvarchar(50))")
-        Execute("INSERT INTO tblExecTest (ID, Name) VALUES (1, N'one'); INSERT INTO tblExecTest (ID, Name) VALUES (3, N'three')")
-    End Sub
+        Dim t As String = "tblExec" & Guid.NewGuid.ToString("N")
+        Execute("CREATE TABLE " & t & " (ID int NOT NULL PRIMARY KEY, Name nvarchar(50))")
+        Execute("INSERT INTO " & t & " (ID, Name) VALUES (1, N'one'); INSERT INTO " & t & " (ID, Name) VALUES (3, N'three')")
+        Return t
+    End Function
 
     <Fact>
     Public Sub ExecuteSqlWithoutAFileAsksForOne()
@@ -131,16 +133,16 @@ Public Class ExecuteSqlResetPasswordTests
 
     <Fact>
     Public Sub ExecuteSqlRunsTheScriptAndWritesTheLog()
-        ResetExecTest()
+        Dim t As String = ExecTestTable()
         Using c As New usrMainExecuteSQL()
             Connect(c.UsrDatabaseDetails)
             Assert.True(c.btnExecuteSQL.Enabled)
-            c.txtFileName.Text = ScriptFile("UPDATE tblExecTest SET Name = N'two' WHERE ID = 1;" & vbCrLf &
-                                            "INSERT INTO tblExecTest (ID, Name) VALUES (2, N'new');" & vbCrLf &
-                                            "DELETE FROM tblExecTest WHERE ID = 3" & vbCrLf)
+            c.txtFileName.Text = ScriptFile("UPDATE " & t & " SET Name = N'two' WHERE ID = 1;" & vbCrLf &
+                                            "INSERT INTO " & t & " (ID, Name) VALUES (2, N'new');" & vbCrLf &
+                                            "DELETE FROM " & t & " WHERE ID = 3" & vbCrLf)
             Dim shown = MessageBoxesOf(Sub() Click(c.btnExecuteSQL))
             Assert.Empty(shown)
-            Assert.Equal("1=two,2=new", ExecTestRows())
+            Assert.Equal("1=two,2=new", ExecTestRows(t))
             Assert.StartsWith("Executing script file " & c.txtFileName.Text & " against database " & DB_NAME, c.txtLog.Text)
             Assert.DoesNotContain("Error while execute", c.txtLog.Text)
             Assert.True(c.lnkLogFile.Visible)
@@ -150,15 +152,15 @@ Public Class ExecuteSqlResetPasswordTests
 
     <Fact>
     Public Sub ExecuteSqlRollsBackEveryStatementWhenOneFails()
-        ResetExecTest()
+        Dim t As String = ExecTestTable()
         Using c As New usrMainExecuteSQL()
             Connect(c.UsrDatabaseDetails)
-            c.txtFileName.Text = ScriptFile("UPDATE tblExecTest SET Name = N'changed' WHERE ID = 1;" & vbCrLf &
-                                            "INSERT INTO tblExecTest (ID, Name) VALUES (2, N'new');" & vbCrLf &
-                                            "INSERT INTO tblExecTest (ID, Name) VALUES (3, N'duplicate')")
+            c.txtFileName.Text = ScriptFile("UPDATE " & t & " SET Name = N'changed' WHERE ID = 1;" & vbCrLf &
+                                            "INSERT INTO " & t & " (ID, Name) VALUES (2, N'new');" & vbCrLf &
+                                            "INSERT INTO " & t & " (ID, Name) VALUES (3, N'duplicate')")
             Dim shown = MessageBoxesOf(Sub() Click(c.btnExecuteSQL))
             Assert.Empty(shown)
-            Assert.Equal("1=one,3=three", ExecTestRows())
+            Assert.Equal("1=one,3=three", ExecTestRows(t))
             Assert.Contains("Error while execute you query:", c.txtLog.Text)
         End Using
     End Sub
