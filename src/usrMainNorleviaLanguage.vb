@@ -308,8 +308,8 @@ Public Class usrMainNorleviaLanguage
         Dim FB As String = DirectCast(cbFrontBack.SelectedItem, clsItem).Name
         Dim LSName As String = DirectCast(cbLSName.SelectedItem, clsItem).Name
 
-        ' The NONE entry inserted in cbSheets_SelectedIndexChanged carries ID 0.
-        If DirectCast(cbLSDescription.SelectedItem, clsItem).ID = 0 Then
+        ' The NONE entry inserted in cbSheets_SelectedIndexChanged carries ID -1.
+        If DirectCast(cbLSDescription.SelectedItem, clsItem).ID = -1 Then
             'Not including the desc in the update query
             strToSQL = strToSQL.Replace(", LS_Description=@PH_DESC", "")
             bolIncludeDesc = False
@@ -383,6 +383,12 @@ Public Class usrMainNorleviaLanguage
         ' against the current working directory.
         Dim destPath As String = txtSaveAs.Text
 
+        ' The strings are read before the template is copied; when the read fails nothing is written.
+        Dim st As DataTable = GetLanguageStrings(CType(cbLanguage.SelectedItem, clsItem).ID)
+        If st Is Nothing Then
+            numErrors += 1
+            Exit Sub
+        End If
         'first we copy the template to the requested path
         IO.File.Copy(strTemplatePath, destPath, True)
         ' Resets attributes such as read-only that the copy carries over from the template, so Jet
@@ -399,7 +405,6 @@ Public Class usrMainNorleviaLanguage
         ' queryString is Nothing here; the command text is set for each row inside the loop.
         Dim xlsInsertCommand As OleDbCommand = New OleDbCommand(queryString, xlsFileConnection)
 
-        Dim st As DataTable = GetLanguageStrings(CType(cbLanguage.SelectedItem, clsItem).ID)
         pbProcess.Maximum = st.Rows.Count
         pbProcess.Value = 0
         For Each row As DataRow In st.Rows
@@ -680,7 +685,7 @@ Public Class usrMainNorleviaLanguage
 
             ' Only the description has a NONE choice. The other three mappings must all be set
             ' before the timer enables the button.
-            cbLSDescription.Items.Insert(0, New clsItem(0, "NONE"))
+            cbLSDescription.Items.Insert(0, New clsItem(-1, "NONE"))
             grpMapping.Visible = True
 
         End If
