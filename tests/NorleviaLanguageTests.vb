@@ -1,89 +1,54 @@
 Imports System.Data.SqlClient
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports NorlaZo
 
 ''' <summary>
-''' The language screen (usrMainNorleviaLanguage) against the SQL Server stand-in
-''' (stubs/SqlServer) holding a Norlevia database with two languages. The .xls reading and writing
-''' go through OLE DB, which Mono lacks, so the tests drive the screen up to that point.
+''' The language screen (usrMainNorleviaLanguage) against the SQL Server stand-in that test.sh
+''' starts on 127.0.0.1,1433. The .xls reading and writing go through OLE DB, which Mono lacks, so
+''' the tests drive the screen up to that point.
 ''' </summary>
 <Collection("Screens")>
 Public Class NorleviaLanguageTests
 
-    Private Const DB_NAME As String = "lgNorlevia"
-    Private Const DB_VERSION As String = "1.4"
-
-    Private Shared ReadOnly objLock As New Object
-    Private Shared intPort As Integer
+    Private Shared ReadOnly strDB As String = "lg" & Guid.NewGuid.ToString("N")
+    Private Shared bolMade As Boolean
 
     ''' <summary>
-    ''' Starts the stand-in once per run (SQLSTANDIN may name its exe; otherwise it is looked for
-    ''' under stubs/SqlServer) with a Norlevia database holding languages 1 and 2 and their strings.
+    ''' Runs SQL on a fresh stand-in database that first gets the Norlevia tables the screen reads
+    ''' (version 1.4), languages 1 and 2 with their strings, and a language 3 with no front name.
     ''' </summary>
-    Private Shared Function StandInPort() As Integer
-        SyncLock objLock
-            If intPort <> 0 Then Return intPort
-            Dim strExe As String = Environment.GetEnvironmentVariable("SQLSTANDIN")
-            If String.IsNullOrEmpty(strExe) Then
-                Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-                While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "stubs"))
-                    dir = dir.Parent
-                End While
-                Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = Directory.GetFiles(Path.Combine(dir.FullName, "stubs", "SqlServer"), "SqlServerStandIn.exe", SearchOption.AllDirectories).First()
-            End If
-            Dim strData As String = Path.Combine(Path.GetTempPath(), "lgstandin_" & Guid.NewGuid.ToString("N"))
-            RunStandIn(strExe, "/makedb " & DB_NAME & " " & DB_VERSION & " /data:" & strData).WaitForExit()
-            Dim l As New TcpListener(IPAddress.Loopback, 0)
-            l.Start()
-            Dim intFree As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-            l.Stop()
-            Dim prc As Process = RunStandIn(strExe, intFree & " /data:" & strData)
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prc.HasExited Then prc.Kill()
-            intPort = intFree
-            For i As Integer = 1 To 50
-                Try
-                    Execute("DELETE FROM tblNorleviaLanguageStrings; DELETE FROM tblNorleviaLanguages; " &
-                        "INSERT INTO tblNorleviaLanguages (LANG_ID, LANG_BackName, LANG_FrontName) VALUES (1, 'English', 'English'); " &
-                        "INSERT INTO tblNorleviaLanguages (LANG_ID, LANG_BackName, LANG_FrontName) VALUES (2, 'Deutsch', 'Deutsch'); " &
-                        "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Basket', 'Top link', 1); " &
-                        "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Warenkorb', 'Top link', 2); " &
-                        "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('b', 'Save', 'Speichern', NULL, 2)")
-                    Exit For
-                Catch ex As SqlException When i < 50
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
-            Return intPort
-        End SyncLock
-    End Function
-
-    Private Shared Function RunStandIn(strExe As String, strArgs As String) As Process
-        Dim psi As New ProcessStartInfo("mono", """" & strExe & """ " & strArgs)
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Dim p As Process = Process.Start(psi)
-        p.BeginOutputReadLine()
-        Return p
-    End Function
-
     Private Shared Function Execute(strSQL As String) As DataTable
+        If Not bolMade Then
+            bolMade = True
+            Using conn As New SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=master;uid=sa;password=pw"), cmd As New SqlCommand("CREATE DATABASE " & strDB, conn)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            Execute("CREATE TABLE tblNorleviaConfig (CFG_Name nvarchar(50), CFG_VersionAdded real); " &
+                "CREATE TABLE tblNorleviaLanguages (LANG_ID tinyint, LANG_BackName nvarchar(50), LANG_FrontName nvarchar(50)); " &
+                "CREATE TABLE tblNorleviaLanguageStrings (LS_ID bigint IDENTITY(1,1), LS_FrontBack nvarchar(1), LS_Name nvarchar(100), LS_Value nvarchar(max), LS_Description nvarchar(max), LS_LangID tinyint); " &
+                "INSERT INTO tblNorleviaConfig VALUES ('a', 1.2); INSERT INTO tblNorleviaConfig VALUES ('b', 1.4); " &
+                "INSERT INTO tblNorleviaLanguages VALUES (1, 'English', 'English'); INSERT INTO tblNorleviaLanguages VALUES (2, 'Deutsch', 'Deutsch'); " &
+                "INSERT INTO tblNorleviaLanguages VALUES (3, 'Draft', NULL); " &
+                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Basket', 'Top link', 1); " &
+                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Warenkorb', 'Top link', 2); " &
+                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('b', 'Save', 'Speichern', NULL, 2)")
+        End If
         Dim dt As New DataTable
-        Using da As New SqlDataAdapter(strSQL, "Data Source=127.0.0.1," & intPort & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw")
+        Using da As New SqlDataAdapter(strSQL, "Data Source=127.0.0.1,1433;Initial Catalog=" & strDB & ";uid=sa;password=pw")
             da.Fill(dt)
         End Using
         Return dt
     End Function
 
-    ''' <summary>Chooses import (1) or export (2), enters the stand-in database and tests the connection, as a user does.</summary>
+    ''' <summary>Chooses import (1) or export (2), enters the database and tests the connection, as a user does.</summary>
     Private Shared Function ConnectedScreen(intMode As Integer) As usrMainNorleviaLanguage
+        Execute("SELECT 1")
         Dim c As New usrMainNorleviaLanguage()
         c.LoadUserControl()
         c.cbImportOrExport.SelectedIndex = intMode
-        c.usrConnectionDetails.ServerName = "127.0.0.1," & StandInPort()
-        c.usrConnectionDetails.DatabaseName = DB_NAME
+        c.usrConnectionDetails.ServerName = "127.0.0.1,1433"
+        c.usrConnectionDetails.DatabaseName = strDB
         c.usrConnectionDetails.UserName = "sa"
         c.usrConnectionDetails.Password = "pw"
         c.usrConnectionDetails.TestConnection()
