@@ -5,7 +5,7 @@ Imports System.Xml
 
 Public Class usrMainNorleviaUpgrade
     Private strAccessDataBase As String
-    Private connAccess As New OleDbConnection
+    Private connAccess As OleDbConnection
     Private connMySQL As New OdbcConnection
     Private numOfTables As Integer = 0
     Private arrPages(0) As String
