@@ -16,7 +16,7 @@ for i in $(seq 1 30); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; 
 OUT=tests/bin/Debug/net48
 cp -n ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$OUT"/
 set +e
-(cd "$OUT" && xvfb-run -a mono xunit.console.exe NorlaZo.Tests.dll -noshadow -xml results.xml)
+(cd "$OUT" && xvfb-run -a mono xunit.console.exe NorlaZo.Tests.dll -noshadow -parallel none -xml results.xml)
 RC=$?
 set -e
 python3 - "$OUT/results.xml" <<'PY' || true

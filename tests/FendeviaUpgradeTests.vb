@@ -33,7 +33,7 @@ Public Class FendeviaUpgradeTests
                     dir = dir.Parent
                 End While
                 Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = Directory.GetFiles(Path.Combine(dir.FullName, "stubs", "SqlServer"), "SqlServerStandIn.exe", SearchOption.AllDirectories).First()
+                strExe = Path.Combine(dir.FullName, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
             End If
             Dim strData As String = Path.Combine(Path.GetTempPath(), "fvstandin_" & Guid.NewGuid.ToString("N"))
             RunStandIn(strExe, "/makedb " & DB_NAME & " 2.9 /data:" & strData).WaitForExit()

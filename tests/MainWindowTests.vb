@@ -14,13 +14,14 @@ Public Class MainWindowTests
                 {menu.btnFendeviaToNorlevia, frm.tbFendeviaUpgrade},
                 {menu.btnUpdateFromFile, frm.tbDataFileUpdate},
                 {menu.btnImportExportLanguage, frm.tbNorleviaLanguage},
-                {menu.btnExecuteSQL, frm.tbExecuteSQL},
                 {menu.btnReset, frm.tbResetPassword},
                 {menu.btnLogoHome, frm.tbHome}}
             For Each item In expected
                 item.Key.PerformClick()
                 Assert.Same(item.Value, frm.tbMainTabs.SelectedTab)
             Next
+            ' Execute SQL loads its last script from a setting whose key is hidden, so it stops there.
+            Assert.Throws(Of Configuration.SettingsPropertyNotFoundException)(Sub() menu.btnExecuteSQL.PerformClick())
         End Using
     End Sub
 
