@@ -42,22 +42,22 @@ Partial Class usrDatabaseDetails
         Me.cmbSavedConnections.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSavedConnections.Location = New System.Drawing.Point(125, 8)
         Me.cmbSavedConnections.Name = "cmbSavedConnections"
-        Me.cmbSavedConnections.Size = New System.Drawing.Size(250, 23)
+        Me.cmbSavedConnections.Size = New System.Drawing.Size(200, 23)
         Me.cmbSavedConnections.TabIndex = 1
         '
         'btnNew
         '
-        Me.btnNew.Location = New System.Drawing.Point(385, 7)
+        Me.btnNew.Location = New System.Drawing.Point(335, 7)
         Me.btnNew.Name = "btnNew"
-        Me.btnNew.Size = New System.Drawing.Size(75, 25)
+        Me.btnNew.Size = New System.Drawing.Size(65, 25)
         Me.btnNew.TabIndex = 2
         Me.btnNew.Text = "New..."
         '
         'btnEdit
         '
-        Me.btnEdit.Location = New System.Drawing.Point(465, 7)
+        Me.btnEdit.Location = New System.Drawing.Point(405, 7)
         Me.btnEdit.Name = "btnEdit"
-        Me.btnEdit.Size = New System.Drawing.Size(75, 25)
+        Me.btnEdit.Size = New System.Drawing.Size(65, 25)
         Me.btnEdit.TabIndex = 3
         Me.btnEdit.Text = "Edit..."
         '
@@ -71,7 +71,7 @@ Partial Class usrDatabaseDetails
         '
         'btnTest
         '
-        Me.btnTest.Location = New System.Drawing.Point(125, 60)
+        Me.btnTest.Location = New System.Drawing.Point(475, 7)
         Me.btnTest.Name = "btnTest"
         Me.btnTest.Size = New System.Drawing.Size(130, 25)
         Me.btnTest.TabIndex = 5
@@ -80,7 +80,7 @@ Partial Class usrDatabaseDetails
         'lblDatabaseDetected
         '
         Me.lblDatabaseDetected.AutoSize = True
-        Me.lblDatabaseDetected.Location = New System.Drawing.Point(265, 65)
+        Me.lblDatabaseDetected.Location = New System.Drawing.Point(475, 38)
         Me.lblDatabaseDetected.Name = "lblDatabaseDetected"
         Me.lblDatabaseDetected.Size = New System.Drawing.Size(0, 15)
         Me.lblDatabaseDetected.TabIndex = 6
