@@ -32,7 +32,7 @@ Public Class ExecuteSqlResetPasswordTests
                     dir = dir.Parent
                 End While
                 Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = Directory.GetFiles(Path.Combine(dir.FullName, "stubs", "SqlServer"), "SqlServerStandIn.exe", SearchOption.AllDirectories).First()
+                strExe = Path.Combine(dir.FullName, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
             End If
             Dim strData As String = Path.Combine(Path.GetTempPath(), "erstandin_" & Guid.NewGuid.ToString("N"))
             RunStandIn(strExe, "/makedb " & DB_NAME & " 2.9 /data:" & strData).WaitForExit()
@@ -41,7 +41,9 @@ Public Class ExecuteSqlResetPasswordTests
             Dim intFree As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
             l.Stop()
             Dim prc As Process = RunStandIn(strExe, intFree & " /data:" & strData)
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prc.HasExited Then prc.Kill()
+            Dim stopStandIn As EventHandler = Sub() If Not prc.HasExited Then prc.Kill()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, stopStandIn
+            AddHandler AppDomain.CurrentDomain.ProcessExit, stopStandIn
             intPort = intFree
             For i As Integer = 1 To 50
                 Try
