@@ -41,7 +41,9 @@ Public Class ExecuteSqlResetPasswordTests
             Dim intFree As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
             l.Stop()
             Dim prc As Process = RunStandIn(strExe, intFree & " /data:" & strData)
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not prc.HasExited Then prc.Kill()
+            Dim stopStandIn As EventHandler = Sub() If Not prc.HasExited Then prc.Kill()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, stopStandIn
+            AddHandler AppDomain.CurrentDomain.ProcessExit, stopStandIn
             intPort = intFree
             For i As Integer = 1 To 50
                 Try
