@@ -62,4 +62,21 @@ Public Class MainWindowTests
         Assert.True(DTConnectionManager.DeleteConnection(strName))
         Assert.DoesNotContain(strName, File.ReadAllText(General.strResourcesPath & "Connections.xml"))
     End Sub
+
+    <Fact>
+    Public Sub CommandLineWithoutDisplayLogsUsageForAnUnknownSwitch()
+        Dim strLogs As String = Path.Combine(Application.StartupPath, "logs")
+        Directory.CreateDirectory(strLogs)
+        Dim lstBefore = Directory.GetFiles(strLogs)
+        Dim oldOut As TextWriter = Console.Out
+        Try
+            MainModule.Main({"/bogus:1"})
+        Finally
+            Console.SetOut(oldOut)
+        End Try
+        Dim strLog As String = Directory.GetFiles(strLogs, "KDTLog_*.txt").Except(lstBefore).Single()
+        Dim strText As String = File.ReadAllText(strLog)
+        Assert.Contains("/MODE:[ignore|update|deleteall]", strText)
+        Assert.Contains("UNKNOWN PARAMETER ->/bogus:1", strText)
+    End Sub
 End Class
