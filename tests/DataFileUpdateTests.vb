@@ -1,7 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Diagnostics
-Imports System.Net
-Imports System.Net.Sockets
 Imports NorlaZo
 
 ''' <summary>
@@ -11,80 +8,9 @@ Imports NorlaZo
 ''' </summary>
 Public Class DataFileUpdateTests
 
-    Private Const DB_NAME As String = "dfNorlevia"
     Private Const DB_VERSION As String = "2.901"
-    Private Const DB_OTHER As String = "dfNotNorlevia"
-
-    Private Shared ReadOnly objLock As New Object
-    Private Shared intPort As Integer
-    Private Shared prcStandIn As Process
-
-    ''' <summary>
-    ''' Starts the stand-in once per run, with a Norlevia database of DB_VERSION and a database
-    ''' without Norlevia tables. SQLSTANDIN may name the stand-in exe; otherwise it is looked for
-    ''' under stubs/SqlServer beside the tests folder.
-    ''' </summary>
-    Private Shared Function StandInPort() As Integer
-        SyncLock objLock
-            If prcStandIn IsNot Nothing Then Return intPort
-            Dim strExe As String = Environment.GetEnvironmentVariable("SQLSTANDIN")
-            If String.IsNullOrEmpty(strExe) Then
-                Dim dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-                While dir IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "stubs"))
-                    dir = dir.Parent
-                End While
-                Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = IO.Path.Combine(dir.FullName, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
-            End If
-            Dim strData As String = IO.Path.Combine(IO.Path.GetTempPath(), "dfstandin_" & Guid.NewGuid.ToString("N"))
-            IO.Directory.CreateDirectory(strData)
-            RunStandIn(strExe, "/makedb " & DB_NAME & " " & DB_VERSION & " /data:" & strData).WaitForExit()
-            Dim l As New TcpListener(IPAddress.Loopback, 0)
-            l.Start()
-            intPort = CType(l.LocalEndpoint, IPEndPoint).Port
-            l.Stop()
-            prcStandIn = RunStandIn(strExe, intPort & " /data:" & strData)
-            Dim stopStandIn As EventHandler = Sub() If Not prcStandIn.HasExited Then prcStandIn.Kill()
-            AddHandler AppDomain.CurrentDomain.DomainUnload, stopStandIn
-            AddHandler AppDomain.CurrentDomain.ProcessExit, stopStandIn
-            For i As Integer = 1 To 50
-                Try
-                    Using c As New SqlConnection(ConnString("master"))
-                        c.Open()
-                        Using cmd As New SqlCommand("CREATE DATABASE " & DB_OTHER, c)
-                            cmd.ExecuteNonQuery()
-                        End Using
-                    End Using
-                    Exit For
-                Catch ex As SqlException When i < 50
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
-            Return intPort
-        End SyncLock
-    End Function
-
-    Private Shared Function RunStandIn(strExe As String, strArgs As String) As Process
-        Dim psi As New ProcessStartInfo("mono", """" & strExe & """ " & strArgs)
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Dim p As Process = Process.Start(psi)
-        p.BeginOutputReadLine()
-        Return p
-    End Function
-
-    Private Shared Function ConnString(strDB As String) As String
-        Return "Data Source=127.0.0.1," & StandInPort() & ";Initial Catalog=" & strDB & ";uid=sa;password=pw"
-    End Function
-
-    Private Shared Function Scalar(strSQL As String) As Object
-        Using c As New SqlConnection(ConnString(DB_NAME))
-            c.Open()
-            Using cmd As New SqlCommand(strSQL, c)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
+    Private Shared ReadOnly DB_NAME As String = NewNorleviaDb("df", DB_VERSION)
+    Private Shared ReadOnly DB_OTHER As String = NewDb("df")
 
     ''' <summary>Runs Sub Main with /output:display and returns what it wrote.</summary>
     Private Shared Function RunCommandLine(ParamArray args As String()) As String
@@ -100,7 +26,7 @@ Public Class DataFileUpdateTests
     End Function
 
     Private Shared Function DbArgs(strDB As String) As String()
-        Return {"/mode:update", "/dbserver:127.0.0.1," & StandInPort(), "/dbuser:sa", "/dbpass:pw", "/dbname:" & strDB}
+        Return {"/mode:update", "/dbserver:" & SERVER, "/dbuser:sa", "/dbpass:pw", "/dbname:" & strDB}
     End Function
 
 #Region "Command line"
@@ -166,7 +92,7 @@ Public Class DataFileUpdateTests
 
     ''' <summary>Language 1 text of field intField of the item (LE type intType).</summary>
     Private Shared Function LE(intType As Integer, lngID As Long, intField As Integer) As Object
-        Return Scalar("SELECT LE_Value FROM tblNorleviaLanguageElements WHERE LE_LanguageID=1 AND LE_TypeID=" & intType & " AND LE_FieldID=" & intField & " AND LE_ParentID=" & lngID)
+        Return Scalar(DB_NAME, "SELECT LE_Value FROM tblNorleviaLanguageElements WHERE LE_LanguageID=1 AND LE_TypeID=" & intType & " AND LE_FieldID=" & intField & " AND LE_ParentID=" & lngID)
     End Function
 
     Private Shared Function NewProduct(strName As String) As Long
@@ -186,8 +112,8 @@ Public Class DataFileUpdateTests
         Dim lngMid As Long = usrMainDataFileUpdate.RetrieveOrAddCATID("Kettles", "kettles", conn, lngTop.ToString, dic, strMsg, 1)
         Dim lngLeaf As Long = usrMainDataFileUpdate.RetrieveOrAddCATID("Electric kettles", "electric", conn, lngMid.ToString, dic, strMsg, 1)
         Assert.True(lngTop > 0 AndAlso lngMid > 0 AndAlso lngLeaf > 0)
-        Assert.Equal(lngMid, CLng(Scalar("SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
-        Assert.Equal(lngTop, CLng(Scalar("SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngMid)))
+        Assert.Equal(lngMid, CLng(Scalar(DB_NAME, "SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
+        Assert.Equal(lngTop, CLng(Scalar(DB_NAME, "SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngMid)))
         Assert.Equal("Electric kettles", LE(3, lngLeaf, 1))
         Assert.Equal(ConnectionState.Closed, conn.State)
 
@@ -196,8 +122,8 @@ Public Class DataFileUpdateTests
         Assert.Equal("electric", LE(3, lngLeaf, 2))
         Assert.Equal(lngLeaf, usrMainDataFileUpdate.RetrieveOrAddCATID("Electric kettles", "moved", conn, lngTop.ToString, New Dictionary(Of String, Long), strMsg, 2))
         Assert.Equal("moved", LE(3, lngLeaf, 2))
-        Assert.Equal(lngTop, CLng(Scalar("SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
+        Assert.Equal(lngTop, CLng(Scalar(DB_NAME, "SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngLeaf)))
     End Sub
 
     <Fact>
@@ -212,17 +138,17 @@ Public Class DataFileUpdateTests
         Dim lngID As Long = usrMainDataFileUpdate.RetrieveOrAddPRODID("Toaster T2", "two slots", "crisp", "Acme", "m", conn, lngCat1.ToString, New Dictionary(Of String, Long), dicSupplier, 2, strMsg, blnNew)
         Assert.True(blnNew)
         Assert.True(lngID > 0)
-        Assert.Equal(dicSupplier("Acme"), CInt(Scalar("SELECT P_SupplierID FROM tblNorleviaProducts WHERE P_ID=" & lngID)))
-        Assert.Equal("Acme", Scalar("SELECT SUP_Name FROM tblNorleviaSuppliers WHERE SUP_ID=" & dicSupplier("Acme")))
+        Assert.Equal(dicSupplier("Acme"), CInt(Scalar(DB_NAME, "SELECT P_SupplierID FROM tblNorleviaProducts WHERE P_ID=" & lngID)))
+        Assert.Equal("Acme", Scalar(DB_NAME, "SELECT SUP_Name FROM tblNorleviaSuppliers WHERE SUP_ID=" & dicSupplier("Acme")))
         Assert.Equal("crisp", LE(2, lngID, 7))
-        Assert.Equal(lngCat1, CLng(Scalar("SELECT PCAT_CategoryID FROM tblNorleviaProductCategoryLink WHERE PCAT_ProductID=" & lngID)))
+        Assert.Equal(lngCat1, CLng(Scalar(DB_NAME, "SELECT PCAT_CategoryID FROM tblNorleviaProductCategoryLink WHERE PCAT_ProductID=" & lngID)))
 
         Dim lngAgain As Long = usrMainDataFileUpdate.RetrieveOrAddPRODID("Toaster T2", "four slots", "crisp", "Acme", "m", conn, lngCat2.ToString, New Dictionary(Of String, Long), New Dictionary(Of String, Integer), 2, strMsg, blnNew)
         Assert.False(blnNew)
         Assert.Equal(lngID, lngAgain)
         Assert.Equal("four slots", LE(2, lngID, 2))
-        Assert.Equal(lngCat2, CLng(Scalar("SELECT PCAT_CategoryID FROM tblNorleviaProductCategoryLink WHERE PCAT_ProductID=" & lngID)))
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaSuppliers WHERE SUP_Name='Acme'")))
+        Assert.Equal(lngCat2, CLng(Scalar(DB_NAME, "SELECT PCAT_CategoryID FROM tblNorleviaProductCategoryLink WHERE PCAT_ProductID=" & lngID)))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaSuppliers WHERE SUP_Name='Acme'")))
     End Sub
 
     <Fact>
@@ -235,19 +161,19 @@ Public Class DataFileUpdateTests
         Dim lngRed As Long = usrMainDataFileUpdate.AddUpdateVersion("Mixer red", "red", "MX-RED", lngProduct, "v"c, 19.5, 5, 1.25, 25, 17.5, 7.25, "eco", conn, dicTax, strMsg, 1)
         Dim lngBlue As Long = usrMainDataFileUpdate.AddUpdateVersion("Mixer blue", "blue", "MX-BLUE", lngProduct, "v"c, 21.5, 3, 1.25, 25, 17.5, 0, "", conn, dicTax, strMsg, 1)
         Assert.True(lngRed > 0 AndAlso lngBlue > 0 AndAlso lngRed <> lngBlue)
-        Dim intTax As Integer = CInt(Scalar("SELECT T_ID FROM tblNorleviaTaxRates WHERE T_Taxrate=17.5"))
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaTaxRates WHERE T_Taxrate=17.5")))
-        Assert.Equal(intTax, CInt(Scalar("SELECT V_Tax FROM tblNorleviaVersions WHERE V_ID=" & lngBlue)))
-        Assert.Equal(CInt(Scalar("SELECT T_ID FROM tblNorleviaTaxRates WHERE T_Taxrate=7.25")), CInt(Scalar("SELECT V_Tax2 FROM tblNorleviaVersions WHERE V_ID=" & lngRed)))
-        Assert.Equal("eco", Scalar("SELECT V_TaxExtra FROM tblNorleviaVersions WHERE V_ID=" & lngRed))
+        Dim intTax As Integer = CInt(Scalar(DB_NAME, "SELECT T_ID FROM tblNorleviaTaxRates WHERE T_Taxrate=17.5"))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaTaxRates WHERE T_Taxrate=17.5")))
+        Assert.Equal(intTax, CInt(Scalar(DB_NAME, "SELECT V_Tax FROM tblNorleviaVersions WHERE V_ID=" & lngBlue)))
+        Assert.Equal(CInt(Scalar(DB_NAME, "SELECT T_ID FROM tblNorleviaTaxRates WHERE T_Taxrate=7.25")), CInt(Scalar(DB_NAME, "SELECT V_Tax2 FROM tblNorleviaVersions WHERE V_ID=" & lngRed)))
+        Assert.Equal("eco", Scalar(DB_NAME, "SELECT V_TaxExtra FROM tblNorleviaVersions WHERE V_ID=" & lngRed))
         Assert.Equal("Mixer red", LE(1, lngRed, 1))
 
         ' The same code again: option 1 keeps the stored values, option 2 writes the new price and quantity.
         Assert.Equal(lngRed, usrMainDataFileUpdate.AddUpdateVersion("Mixer red", "red", "MX-RED", lngProduct, "v"c, 18, 9, 1.25, 25, 17.5, 7.25, "eco", conn, dicTax, strMsg, 1))
-        Assert.Equal(19.5, CDbl(Scalar("SELECT V_Price FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
+        Assert.Equal(19.5, CDbl(Scalar(DB_NAME, "SELECT V_Price FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
         Assert.Equal(lngRed, usrMainDataFileUpdate.AddUpdateVersion("Mixer red", "red", "MX-RED", lngProduct, "v"c, 18, 9, 1.25, 25, 17.5, 7.25, "eco", conn, dicTax, strMsg, 2))
-        Assert.Equal(18.0, CDbl(Scalar("SELECT V_Price FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
-        Assert.Equal(9.0, CDbl(Scalar("SELECT V_Quantity FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
+        Assert.Equal(18.0, CDbl(Scalar(DB_NAME, "SELECT V_Price FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
+        Assert.Equal(9.0, CDbl(Scalar(DB_NAME, "SELECT V_Quantity FROM tblNorleviaVersions WHERE V_ID=" & lngRed)), 3)
     End Sub
 
     <Fact>
@@ -261,7 +187,7 @@ Public Class DataFileUpdateTests
         Dim lngValue As Long = usrMainDataFileUpdate._AddAttributeValue(CInt(lngProduct), CInt(lngAttribute), "Red", conn, strMsg)
         Assert.True(lngValue > 0)
         Assert.Equal("Red", LE(14, lngValue, 1))
-        Assert.Equal(lngAttribute, CLng(Scalar("SELECT ATTRIBV_AttributeID FROM tblNorleviaAttributeValues WHERE ATTRIBV_ProductID=" & lngProduct)))
+        Assert.Equal(lngAttribute, CLng(Scalar(DB_NAME, "SELECT ATTRIBV_AttributeID FROM tblNorleviaAttributeValues WHERE ATTRIBV_ProductID=" & lngProduct)))
     End Sub
 
     <Fact>
@@ -288,14 +214,14 @@ Public Class DataFileUpdateTests
         For i As Integer = 1 To 2
             Assert.True(usrMainDataFileUpdate.AddProductVersionOption(conn, CInt(lngProduct), lngVersion, intGroup, intOption, "Size:Large", strMsg))
         Next
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaProductOptionGroupLink WHERE P_OPTG_ProductID=" & lngProduct & " AND P_OPTG_OptionGroupID=" & intGroup)))
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaProductOptionLink WHERE P_OPT_ProductID=" & lngProduct & " AND P_OPT_OptionID=" & intOption)))
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaVersionOptionLink WHERE V_OPT_VersionID=" & lngVersion & " AND V_OPT_OptionID=" & intOption)))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaProductOptionGroupLink WHERE P_OPTG_ProductID=" & lngProduct & " AND P_OPTG_OptionGroupID=" & intGroup)))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaProductOptionLink WHERE P_OPT_ProductID=" & lngProduct & " AND P_OPT_OptionID=" & intOption)))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaVersionOptionLink WHERE V_OPT_VersionID=" & lngVersion & " AND V_OPT_OptionID=" & intOption)))
 
         ' The import deletes the version when linking an option fails; the connection arrives closed.
         Assert.Equal(ConnectionState.Closed, conn.State)
         Assert.True(usrMainDataFileUpdate.DeleteVersion(lngVersion, conn))
-        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM tblNorleviaVersions WHERE V_ID=" & lngVersion)))
+        Assert.Equal(0L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaVersions WHERE V_ID=" & lngVersion)))
     End Sub
 
     <Fact>
@@ -308,9 +234,9 @@ Public Class DataFileUpdateTests
         usrMainDataFileUpdate.AddUpdateVersion("Hat large", "", "HAT-L", lngProduct, "c"c, 9.5, 4, 0.3, 0, 0, 0, "", conn, New Dictionary(Of Double, Integer), strMsg, 1)
         usrMainDataFileUpdate.AddBaseVersionForProducts("'Hat H1'", conn)
         Dim strBase As String = "SELECT {0} FROM tblNorleviaVersions WHERE V_CodeNumber='" & lngProduct & "_Base'"
-        Assert.Equal("b", Scalar(String.Format(strBase, "V_Type")))
-        Assert.Equal(9.5, CDbl(Scalar(String.Format(strBase, "V_Price"))), 3)
-        Assert.Equal("1", Scalar("SELECT OCV_Value FROM tblNorleviaObjectConfigValue WHERE OCV_ObjectConfigID=4 AND OCV_ParentID=" & lngProduct))
+        Assert.Equal("b", Scalar(DB_NAME, String.Format(strBase, "V_Type")))
+        Assert.Equal(9.5, CDbl(Scalar(DB_NAME, String.Format(strBase, "V_Price"))), 3)
+        Assert.Equal("1", Scalar(DB_NAME, "SELECT OCV_Value FROM tblNorleviaObjectConfigValue WHERE OCV_ObjectConfigID=4 AND OCV_ParentID=" & lngProduct))
     End Sub
 
     <Fact>
@@ -336,7 +262,7 @@ Public Class DataFileUpdateTests
             c.LoadUserControl()
             Assert.False(c.btnNextToStep2.Enabled)
             With c.usrDestinationDetails
-                .ServerName = "127.0.0.1," & StandInPort()
+                .ServerName = SERVER
                 .DatabaseName = DB_NAME
                 .UserName = "sa"
                 .Password = "pw"

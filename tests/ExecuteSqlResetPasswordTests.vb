@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Security.Cryptography
 Imports System.Text
@@ -13,69 +10,14 @@ Imports NorlaZo
 <Collection("Screens")>
 Public Class ExecuteSqlResetPasswordTests
 
-    Private Const DB_NAME As String = "erNorlevia"
+    Private Shared ReadOnly DB_NAME As String = NewNorleviaDb("er", "2.9")
 
-    Private Shared ReadOnly objLock As New Object
-    Private Shared intPort As Integer
-
-    ''' <summary>
-    ''' Starts the stand-in once per run (SQLSTANDIN may name its exe; otherwise it is looked for
-    ''' under stubs/SqlServer) with a Norlevia database.
-    ''' </summary>
-    Private Shared Function StandInPort() As Integer
-        SyncLock objLock
-            If intPort <> 0 Then Return intPort
-            Dim strExe As String = Environment.GetEnvironmentVariable("SQLSTANDIN")
-            If String.IsNullOrEmpty(strExe) Then
-                Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-                While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "stubs"))
-                    dir = dir.Parent
-                End While
-                Assert.True(dir IsNot Nothing, "stubs/SqlServer not found; set SQLSTANDIN")
-                strExe = Path.Combine(dir.FullName, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
-            End If
-            Dim strData As String = Path.Combine(Path.GetTempPath(), "erstandin_" & Guid.NewGuid.ToString("N"))
-            RunStandIn(strExe, "/makedb " & DB_NAME & " 2.9 /data:" & strData).WaitForExit()
-            Dim l As New TcpListener(IPAddress.Loopback, 0)
-            l.Start()
-            Dim intFree As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-            l.Stop()
-            Dim prc As Process = RunStandIn(strExe, intFree & " /data:" & strData)
-            Dim stopStandIn As EventHandler = Sub() If Not prc.HasExited Then prc.Kill()
-            AddHandler AppDomain.CurrentDomain.DomainUnload, stopStandIn
-            AddHandler AppDomain.CurrentDomain.ProcessExit, stopStandIn
-            intPort = intFree
-            For i As Integer = 1 To 50
-                Try
-                    Execute("DELETE FROM tblNorleviaAdminTooLUser; INSERT INTO tblNorleviaAdminTooLUser (AdminTooLUserName, AdminTooLUserPass) VALUES (N'admin', N'old')")
-                    Exit For
-                Catch ex As SqlException When i < 50
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
-            Return intPort
-        End SyncLock
-    End Function
-
-    Private Shared Function RunStandIn(strExe As String, strArgs As String) As Process
-        Dim psi As New ProcessStartInfo("mono", """" & strExe & """ " & strArgs)
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Dim p As Process = Process.Start(psi)
-        p.BeginOutputReadLine()
-        Return p
-    End Function
-
-    Private Shared Function Execute(strSQL As String) As DataTable
-        Dim dt As New DataTable
-        Using da As New SqlDataAdapter(strSQL, "Data Source=127.0.0.1," & intPort & ";Initial Catalog=" & DB_NAME & ";uid=sa;password=pw")
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
+    Shared Sub New()
+        Execute(DB_NAME, "DELETE FROM tblNorleviaAdminTooLUser; INSERT INTO tblNorleviaAdminTooLUser (AdminTooLUserName, AdminTooLUserPass) VALUES (N'admin', N'old')")
+    End Sub
 
     Private Shared Sub Connect(panel As usrDatabaseDetails)
-        panel.ServerName = "127.0.0.1," & StandInPort()
+        panel.ServerName = SERVER
         panel.DatabaseName = DB_NAME
         panel.UserName = "sa"
         panel.Password = "pw"
@@ -111,15 +53,14 @@ Public Class ExecuteSqlResetPasswordTests
     End Function
 
     Private Shared Function ExecTestRows(strTable As String) As String
-        Return String.Join(",", Execute("SELECT ID, Name FROM " & strTable & " ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r("ID") & "=" & r("Name")))
+        Return String.Join(",", Execute(DB_NAME, "SELECT ID, Name FROM " & strTable & " ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r("ID") & "=" & r("Name")))
     End Function
 
     ''' <summary>A new table holding rows 1 and 3.</summary>
     Private Shared Function ExecTestTable() As String
-        StandInPort()
         Dim t As String = "tblExec" & Guid.NewGuid.ToString("N")
-        Execute("CREATE TABLE " & t & " (ID int NOT NULL PRIMARY KEY, Name nvarchar(50))")
-        Execute("INSERT INTO " & t & " (ID, Name) VALUES (1, N'one'); INSERT INTO " & t & " (ID, Name) VALUES (3, N'three')")
+        Execute(DB_NAME, "CREATE TABLE " & t & " (ID int NOT NULL PRIMARY KEY, Name nvarchar(50))")
+        Execute(DB_NAME, "INSERT INTO " & t & " (ID, Name) VALUES (1, N'one'); INSERT INTO " & t & " (ID, Name) VALUES (3, N'three')")
         Return t
     End Function
 
@@ -197,7 +138,7 @@ Public Class ExecuteSqlResetPasswordTests
             Dim strPassword As String = c.PasswordValue.Text
             Assert.Equal(8, strPassword.Length)
             Dim strExpected As String = Convert.ToBase64String(SHA256.Create().ComputeHash(Encoding.Unicode.GetBytes(strPassword & "s4lt")))
-            Assert.Equal(strExpected, Execute("SELECT AdminTooLUserPass FROM tblNorleviaAdminTooLUser WHERE AdminTooLUserName = N'admin'").Rows(0)(0))
+            Assert.Equal(strExpected, Execute(DB_NAME, "SELECT AdminTooLUserPass FROM tblNorleviaAdminTooLUser WHERE AdminTooLUserName = N'admin'").Rows(0)(0))
         End Using
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports NorlaZo
 
@@ -10,44 +9,30 @@ Imports NorlaZo
 <Collection("Screens")>
 Public Class NorleviaLanguageTests
 
-    Private Shared ReadOnly strDB As String = "lg" & Guid.NewGuid.ToString("N")
-    Private Shared bolMade As Boolean
+    Private Shared ReadOnly strDB As String = NewDb("lg")
 
     ''' <summary>
-    ''' Runs SQL on a fresh stand-in database that first gets the Norlevia tables the screen reads
-    ''' (version 1.4), languages 1 and 2 with their strings, and a language 3 with no front name.
+    ''' Gives the fresh stand-in database the Norlevia tables the screen reads (version 1.4),
+    ''' languages 1 and 2 with their strings, and a language 3 with no front name.
     ''' </summary>
-    Private Shared Function Execute(strSQL As String) As DataTable
-        If Not bolMade Then
-            bolMade = True
-            Using conn As New SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=master;uid=sa;password=pw"), cmd As New SqlCommand("CREATE DATABASE " & strDB, conn)
-                conn.Open()
-                cmd.ExecuteNonQuery()
-            End Using
-            Execute("CREATE TABLE tblNorleviaConfig (CFG_Name nvarchar(50), CFG_VersionAdded real); " &
-                "CREATE TABLE tblNorleviaLanguages (LANG_ID tinyint, LANG_BackName nvarchar(50), LANG_FrontName nvarchar(50)); " &
-                "CREATE TABLE tblNorleviaLanguageStrings (LS_ID bigint IDENTITY(1,1), LS_FrontBack nvarchar(1), LS_Name nvarchar(100), LS_Value nvarchar(max), LS_Description nvarchar(max), LS_LangID tinyint); " &
-                "INSERT INTO tblNorleviaConfig VALUES ('a', 1.2); INSERT INTO tblNorleviaConfig VALUES ('b', 1.4); " &
-                "INSERT INTO tblNorleviaLanguages VALUES (1, 'English', 'English'); INSERT INTO tblNorleviaLanguages VALUES (2, 'Deutsch', 'Deutsch'); " &
-                "INSERT INTO tblNorleviaLanguages VALUES (3, 'Draft', NULL); " &
-                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Basket', 'Top link', 1); " &
-                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Warenkorb', 'Top link', 2); " &
-                "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('b', 'Save', 'Speichern', NULL, 2)")
-        End If
-        Dim dt As New DataTable
-        Using da As New SqlDataAdapter(strSQL, "Data Source=127.0.0.1,1433;Initial Catalog=" & strDB & ";uid=sa;password=pw")
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
+    Shared Sub New()
+        Execute(strDB, "CREATE TABLE tblNorleviaConfig (CFG_Name nvarchar(50), CFG_VersionAdded real); " &
+            "CREATE TABLE tblNorleviaLanguages (LANG_ID tinyint, LANG_BackName nvarchar(50), LANG_FrontName nvarchar(50)); " &
+            "CREATE TABLE tblNorleviaLanguageStrings (LS_ID bigint IDENTITY(1,1), LS_FrontBack nvarchar(1), LS_Name nvarchar(100), LS_Value nvarchar(max), LS_Description nvarchar(max), LS_LangID tinyint); " &
+            "INSERT INTO tblNorleviaConfig VALUES ('a', 1.2); INSERT INTO tblNorleviaConfig VALUES ('b', 1.4); " &
+            "INSERT INTO tblNorleviaLanguages VALUES (1, 'English', 'English'); INSERT INTO tblNorleviaLanguages VALUES (2, 'Deutsch', 'Deutsch'); " &
+            "INSERT INTO tblNorleviaLanguages VALUES (3, 'Draft', NULL); " &
+            "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Basket', 'Top link', 1); " &
+            "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('f', 'Basket', 'Warenkorb', 'Top link', 2); " &
+            "INSERT INTO tblNorleviaLanguageStrings (LS_FrontBack, LS_Name, LS_Value, LS_Description, LS_LangID) VALUES ('b', 'Save', 'Speichern', NULL, 2)")
+    End Sub
 
     ''' <summary>Chooses import (1) or export (2), enters the database and tests the connection, as a user does.</summary>
     Private Shared Function ConnectedScreen(intMode As Integer) As usrMainNorleviaLanguage
-        Execute("SELECT 1")
         Dim c As New usrMainNorleviaLanguage()
         c.LoadUserControl()
         c.cbImportOrExport.SelectedIndex = intMode
-        c.usrConnectionDetails.ServerName = "127.0.0.1,1433"
+        c.usrConnectionDetails.ServerName = SERVER
         c.usrConnectionDetails.DatabaseName = strDB
         c.usrConnectionDetails.UserName = "sa"
         c.usrConnectionDetails.Password = "pw"
@@ -95,7 +80,7 @@ Public Class NorleviaLanguageTests
 
             c.ImportXls()
 
-            Assert.Equal("Sichern Knopf", Execute("SELECT LS_Value, LS_Description FROM tblNorleviaLanguageStrings WHERE LS_LangID = 2 AND LS_Name = 'Save'").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)).Single())
+            Assert.Equal("Sichern Knopf", Execute(strDB, "SELECT LS_Value, LS_Description FROM tblNorleviaLanguageStrings WHERE LS_LangID = 2 AND LS_Name = 'Save'").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)).Single())
         End Using
     End Sub
 End Class

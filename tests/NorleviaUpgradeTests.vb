@@ -9,8 +9,6 @@ Imports NorlaZo
 <Collection("Screens")>
 Public Class NorleviaUpgradeTests
 
-    Private Const SERVER As String = "127.0.0.1,1433"
-
     ' A pre-1.4 source: products, a category and its link, a version, a user, config, a language,
     ' news and shipping (ShippingRates, Languages and Config have keys that are no identity).
     Private Const SOURCE_ROWS As String =
@@ -25,19 +23,9 @@ Public Class NorleviaUpgradeTests
         "INSERT INTO tblNorleviaShippingMethods (SM_ID, SM_Live) VALUES (1, 1); INSERT INTO tblNorleviaShippingZones (SZ_ID, SZ_Live) VALUES (2, 0);" &
         "INSERT INTO tblNorleviaShippingRates (S_ID, S_ShippingMethodID, S_ShippingZoneID, S_Boundary, S_ShippingRate) VALUES (51, 1, 2, 0, 4.5)"
 
-    Private Shared Function MakeDb(strVersion As String) As String
-        Dim strDB As String = "upg" & Guid.NewGuid.ToString("N").Substring(0, 12)
-        Rows("master", "EXEC standin_makedb N'" & strDB & "', N'" & strVersion & "'")
-        Return strDB
-    End Function
-
     ''' <summary>Runs strSQL on strDB; its rows come back as "a,b;c,d".</summary>
     Private Shared Function Rows(strDB As String, strSQL As String) As String
-        Dim dt As New DataTable
-        Using da As New SqlDataAdapter(strSQL, "Data Source=" & SERVER & ";Initial Catalog=" & strDB & ";uid=sa;password=pw")
-            da.Fill(dt)
-        End Using
-        Return String.Join(";", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
+        Return String.Join(";", Execute(strDB, strSQL).Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
     End Function
 
     ''' <summary>Runs action and closes each message box it shows, returning "caption: text".</summary>
@@ -82,7 +70,7 @@ Public Class NorleviaUpgradeTests
 
     <Fact>
     Public Sub ResetAndImportCopiesAnOlderSourceIntoTheNewestDestination()
-        Dim strSource As String = MakeDb("1.3"), strDestination As String = MakeDb("2.9")
+        Dim strSource As String = NewNorleviaDb("upg", "1.3"), strDestination As String = NewNorleviaDb("upg", "2.9")
         Rows(strSource, SOURCE_ROWS)
         Rows(strDestination, "SET IDENTITY_INSERT tblNorleviaProducts ON; INSERT INTO tblNorleviaProducts (P_ID, P_Live) VALUES (99, 1); SET IDENTITY_INSERT tblNorleviaProducts OFF")
 
@@ -103,7 +91,7 @@ Public Class NorleviaUpgradeTests
 
     <Fact>
     Public Sub IgnoreKeepsExistingRowsAndUpdateOverwritesThem()
-        Dim strSource As String = MakeDb("1.3"), strDestination As String = MakeDb("2.9")
+        Dim strSource As String = NewNorleviaDb("upg", "1.3"), strDestination As String = NewNorleviaDb("upg", "2.9")
         Rows(strSource, SOURCE_ROWS)
         Rows(strDestination, "SET IDENTITY_INSERT tblNorleviaProducts ON; INSERT INTO tblNorleviaProducts (P_ID, P_Live, P_Type) VALUES (11, 0, N'x'); INSERT INTO tblNorleviaProducts (P_ID, P_Live) VALUES (99, 1); SET IDENTITY_INSERT tblNorleviaProducts OFF")
 
@@ -116,11 +104,11 @@ Public Class NorleviaUpgradeTests
 
     <Fact>
     Public Sub NonNorleviaSourceAndOlderDestinationAreRefused()
-        Dim strNewer As String = MakeDb("2.9")
+        Dim strNewer As String = NewNorleviaDb("upg", "2.9")
         Assert.StartsWith("Error: Norlevia database check error. Can't verify if source is Norlevia database. - Invalid object name 'tblNorleviaProducts'.",
                           Assert.Single(RunUpgrade("master", strNewer, 3)))
         Assert.Equal({": Upgrade is not possible from a newer version (v2.9) to an older version (v1.3)"},
-                     RunUpgrade(strNewer, MakeDb("1.3"), 3).ToArray())
+                     RunUpgrade(strNewer, NewNorleviaDb("upg", "1.3"), 3).ToArray())
     End Sub
 
     ''' <summary>
@@ -129,7 +117,7 @@ Public Class NorleviaUpgradeTests
     ''' </summary>
     <Fact>
     Public Sub ClearGroupsClearOnlyTheirTables()
-        Dim strDB As String = MakeDb("2.9")
+        Dim strDB As String = NewNorleviaDb("upg", "2.9")
         Rows(strDB, "SET IDENTITY_INSERT tblNorleviaProducts ON; INSERT INTO tblNorleviaProducts (P_ID, P_Live) VALUES (11, 1); SET IDENTITY_INSERT tblNorleviaProducts OFF;" &
                     "INSERT INTO tblNorleviaUsers (U_EmailAddress) VALUES (N'ann@example.com'); INSERT INTO tblNorleviaNews (N_DateCreated) VALUES (GETDATE());" &
                     "INSERT INTO tblNorleviaAdminLog (AL_Description) VALUES (N'x'); INSERT INTO tblNorleviaLogins (LOGIN_Username) VALUES (N'admin');" &
@@ -140,7 +128,7 @@ Public Class NorleviaUpgradeTests
             c.chkClearProductData.Checked = True
             c.chkClearContentData.Checked = True
             c.chkAdminLog.Checked = True
-            Assert.Empty(MessageBoxesOf(Sub() GetType(usrMainNorleviaUpgrade).GetMethod("ClearNorleviaDatabase", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New SqlConnection("Data Source=" & SERVER & ";Initial Catalog=" & strDB & ";uid=sa;password=pw"), True})))
+            Assert.Empty(MessageBoxesOf(Sub() GetType(usrMainNorleviaUpgrade).GetMethod("ClearNorleviaDatabase", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New SqlConnection(ConnString(strDB)), True})))
         End Using
         Assert.Equal("0,1,0,0,1,0", Rows(strDB, "SELECT (SELECT COUNT(*) FROM tblNorleviaProducts), (SELECT COUNT(*) FROM tblNorleviaUsers), (SELECT COUNT(*) FROM tblNorleviaNews), " &
                                          "(SELECT COUNT(*) FROM tblNorleviaAdminLog), (SELECT COUNT(*) FROM tblNorleviaLogins), (SELECT COUNT(*) FROM tblNorleviaSavedExports)"))
