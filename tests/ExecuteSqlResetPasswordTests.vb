@@ -28,23 +28,6 @@ Public Class ExecuteSqlResetPasswordTests
         GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs the action, closing every message box it shows; returns their captions and texts.</summary>
-    Private Shared Function MessageBoxesOf(action As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           shown.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
-        Return shown
-    End Function
 
     Private Shared Function ScriptFile(strScript As String) As String
         Dim strFile As String = Path.Combine(Path.GetTempPath(), "er_" & Guid.NewGuid.ToString("N") & ".sql")

@@ -68,6 +68,8 @@ Public Class MainWindowTests
         Dim strLogs As String = Path.Combine(Application.StartupPath, "logs")
         Directory.CreateDirectory(strLogs)
         Dim lstBefore = Directory.GetFiles(strLogs)
+        ' Each run is a new process in use; an earlier test's /output:display is undone here.
+        GetType(MainModule).GetField("blnOutputToDisplay", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, False)
         Dim oldOut As TextWriter = Console.Out
         Try
             MainModule.Main({"/bogus:1"})

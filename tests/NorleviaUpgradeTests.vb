@@ -28,23 +28,6 @@ Public Class NorleviaUpgradeTests
         Return String.Join(";", Execute(strDB, strSQL).Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
     End Function
 
-    ''' <summary>Runs action and closes each message box it shows, returning "caption: text".</summary>
-    Private Shared Function MessageBoxesOf(action As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           shown.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
-        Return shown
-    End Function
 
     ''' <summary>Steps 1 to 4 as a user takes them: test source, Next, test destination, Next,
     ''' import option, Upgrade. Returns the message boxes shown.</summary>
