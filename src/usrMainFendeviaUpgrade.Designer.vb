@@ -398,7 +398,7 @@ Partial Class usrMainFendeviaUpgrade
         Me.ModeSource.BackColor = System.Drawing.Color.Transparent
         Me.ModeSource.DatabaseName = String.Empty
         Me.ModeSource.DatabaseType = ""
-        Me.ModeSource.Location = New System.Drawing.Point(12, -9)
+        Me.ModeSource.Location = New System.Drawing.Point(12, 12)
         Me.ModeSource.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.ModeSource.Name = "rbNorlevia_Data"
         Me.ModeSource.Password = String.Empty
