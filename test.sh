@@ -14,7 +14,8 @@ SQLPID=$!
 trap 'kill $SQLPID 2>/dev/null || true' EXIT
 for i in $(seq 1 30); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
 OUT=tests/bin/Debug/net48
-cp -n ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$OUT"/
+NUGET=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+cp -n "$NUGET"xunit.runner.console/2.9.3/tools/net472/* "$OUT"/
 set +e
 (cd "$OUT" && xvfb-run -a mono xunit.console.exe NorlaZo.Tests.dll -noshadow -parallel none -xml results.xml)
 RC=$?
