@@ -179,18 +179,20 @@ Public Class usrDatabaseDetails
     Public Sub TestConnection()
         _IsTestedSuccessfully = False
         lblDatabaseDetected.Text = String.Empty
-        If String.IsNullOrEmpty(ConnectionString) Then
+        ' Each read of ConnectionString builds it through a new frmEditConnection, so it is read once.
+        Dim strConnectionString As String = ConnectionString
+        If String.IsNullOrEmpty(strConnectionString) Then
             MsgBox("Please choose a saved connection or enter a new one.", MsgBoxStyle.Exclamation, "Connection test failed")
             Exit Sub
         End If
 
         Dim connection As Common.DbConnection
         If DatabaseType = "MySQL" Then
-            connection = New OdbcConnection(ConnectionString)
+            connection = New OdbcConnection(strConnectionString)
         ElseIf DatabaseType = "Access" Or Not _SQLServerOnly Then
-            connection = New OleDbConnection(ConnectionString)
+            connection = New OleDbConnection(strConnectionString)
         Else
-            connection = New SqlConnection(ConnectionString)
+            connection = New SqlConnection(strConnectionString)
         End If
 
         Try
