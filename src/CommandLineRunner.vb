@@ -21,7 +21,7 @@ Friend Module CommandLineRunner
             'Display the form
             Application.EnableVisualStyles()
             Application.SetCompatibleTextRenderingDefault(False)
-            Dim frmMainForm As New frmMain()
+            Dim frmMainForm As New frmMainWindow()
             frmMainForm.ShowDialog()
         Else
             frmDataFileUpdate.blnConsoleMode = True

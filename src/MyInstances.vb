@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The program's shared instances. Current2() returns the one instance, whose SettingsForm is the
-''' import settings form (frmNorlaZo's default instance).
+''' import settings form (frmNorlaZo's default instance) and whose GetDataFileUpdateForm() is the
+''' older data file update form (CommandLineRunner).
 ''' </summary>
 Friend Class MyInstances
     Private Shared ReadOnly _current As New MyInstances
@@ -14,4 +15,8 @@ Friend Class MyInstances
             Return My.Forms.frmNorlaZo
         End Get
     End Property
+
+    Friend Function GetDataFileUpdateForm() As frmDataFileUpdate
+        Return My.Forms.frmDataFileUpdate
+    End Function
 End Class

@@ -10,8 +10,7 @@ Option Explicit On
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true),  _
  Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Diagnostics.DebuggerStepThrough(),  _
- Global.System.Windows.Forms.BindingCompleteEventAttribute()>  _
+ Global.System.Diagnostics.DebuggerStepThrough()>  _
 Partial Public Class NorleviaData
     Inherits Global.System.Data.DataSet
     

@@ -8,13 +8,4 @@ Partial Public Class dsAdapters
         Return Me.Tables
     End Function
 
-    ''' <summary>
-    ''' The layout's tables, looked up by name (frmNorleviaUpgrade).
-    ''' </summary>
-    Public ReadOnly Property DataTables() As Global.System.Data.DataTableCollection
-        Get
-            Return Me.Tables
-        End Get
-    End Property
-
 End Class

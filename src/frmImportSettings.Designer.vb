@@ -30,6 +30,11 @@ Partial Class frmImportSettings
         Me.grpEncrypt = New System.Windows.Forms.GroupBox()
         Me.rbDnothing = New System.Windows.Forms.CheckBox()
         Me.btnOk = New System.Windows.Forms.Button()
+        Me.clbTables = New System.Windows.Forms.CheckedListBox()
+        Me.cbLanguages = New System.Windows.Forms.CheckBox()
+        Me.cbProducts = New System.Windows.Forms.CheckBox()
+        Me.cbOrders = New System.Windows.Forms.CheckBox()
+        Me.cboImportMode = New System.Windows.Forms.ComboBox()
         Me.grpEncrypt.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -118,15 +123,56 @@ Partial Class frmImportSettings
         '
         'btnOk
         '
-        Me.btnOk.Location = New System.Drawing.Point(297, 291)
+        Me.btnOk.Location = New System.Drawing.Point(297, 451)
         Me.btnOk.Size = New System.Drawing.Size(75, 25)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.TabIndex = 10
         Me.btnOk.Text = "OK"
         '
+        'cbLanguages
+        '
+        Me.cbLanguages.AutoSize = True
+        Me.cbLanguages.Location = New System.Drawing.Point(12, 291)
+        Me.cbLanguages.Name = "cbLanguages"
+        Me.cbLanguages.TabIndex = 11
+        Me.cbLanguages.Text = "Upgrade languages"
+        '
+        'cbProducts
+        '
+        Me.cbProducts.AutoSize = True
+        Me.cbProducts.Location = New System.Drawing.Point(140, 291)
+        Me.cbProducts.Name = "cbProducts"
+        Me.cbProducts.TabIndex = 12
+        Me.cbProducts.Text = "Upgrade products"
+        '
+        'cbOrders
+        '
+        Me.cbOrders.AutoSize = True
+        Me.cbOrders.Location = New System.Drawing.Point(265, 291)
+        Me.cbOrders.Name = "cbOrders"
+        Me.cbOrders.TabIndex = 13
+        Me.cbOrders.Text = "Upgrade orders"
+        '
+        'cboImportMode
+        '
+        Me.cboImportMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboImportMode.Items.AddRange(New Object() {"Add imported data and update duplicates", "Add imported data and ignore duplicates"})
+        Me.cboImportMode.Location = New System.Drawing.Point(12, 317)
+        Me.cboImportMode.Size = New System.Drawing.Size(360, 23)
+        Me.cboImportMode.SelectedIndex = 0
+        Me.cboImportMode.Name = "cboImportMode"
+        Me.cboImportMode.TabIndex = 14
+        '
+        'clbTables
+        '
+        Me.clbTables.Location = New System.Drawing.Point(12, 346)
+        Me.clbTables.Size = New System.Drawing.Size(360, 94)
+        Me.clbTables.Name = "clbTables"
+        Me.clbTables.TabIndex = 15
+        '
         'frmImportSettings
         '
-        Me.ClientSize = New System.Drawing.Size(384, 331)
+        Me.ClientSize = New System.Drawing.Size(384, 491)
         Me.Controls.Add(Me.rbPreserve)
         Me.Controls.Add(Me.ckInsertTableData)
         Me.Controls.Add(Me.cklanguageId)
@@ -136,6 +182,11 @@ Partial Class frmImportSettings
         Me.Controls.Add(Me.radDBDropTables)
         Me.Controls.Add(Me.cboDBManagementAfterImport)
         Me.Controls.Add(Me.grpEncrypt)
+        Me.Controls.Add(Me.cbLanguages)
+        Me.Controls.Add(Me.cbProducts)
+        Me.Controls.Add(Me.cbOrders)
+        Me.Controls.Add(Me.cboImportMode)
+        Me.Controls.Add(Me.clbTables)
         Me.Controls.Add(Me.btnOk)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmImportSettings"
@@ -158,4 +209,9 @@ Partial Class frmImportSettings
     Friend WithEvents grpEncrypt As System.Windows.Forms.GroupBox
     Friend WithEvents rbDnothing As System.Windows.Forms.CheckBox
     Friend WithEvents btnOk As System.Windows.Forms.Button
+    Friend WithEvents clbTables As System.Windows.Forms.CheckedListBox
+    Friend WithEvents cbLanguages As System.Windows.Forms.CheckBox
+    Friend WithEvents cbProducts As System.Windows.Forms.CheckBox
+    Friend WithEvents cbOrders As System.Windows.Forms.CheckBox
+    Friend WithEvents cboImportMode As System.Windows.Forms.ComboBox
 End Class

@@ -534,7 +534,7 @@ Partial Public Class frmNorleviaUpgrade
                 Dim dbDatasets As New dsAdapters
                 ' dtFromDDS is an empty copy of the typed table used as the batch buffer.
                 ' dataAuxiliary below is a second copy that receives every source row.
-                Dim dtFromDDS As DataTable = dbDatasets.DataTables(tableName).Copy
+                Dim dtFromDDS As DataTable = dbDatasets.Tables(tableName).Copy
 
                 'Remove relations
                 Dim dst As New DataSet
@@ -556,7 +556,7 @@ Partial Public Class frmNorleviaUpgrade
                     dt.EndLoadData()
                 Next
 
-                dataAuxiliary = dbDatasets.DataTables(tableName).Copy
+                dataAuxiliary = dbDatasets.Tables(tableName).Copy
 
                 Dim sqlSourceCMD As New SqlClient.SqlDataAdapter("SELECT * FROM " & tableName, connSource)
                 'To make sure the data transfer is not interrupted, let's give the command a very long timeout (45 min.)
