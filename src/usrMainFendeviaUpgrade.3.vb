@@ -81,7 +81,7 @@ Partial Public Class usrMainFendeviaUpgrade
         Dim tempNorleviaDataSet As New dsAdapters
 
         'get adapter used to transfer data
-        NewTable = tempNorleviaDataSet.GetDataTable()(nodeTable.Name).Copy
+        NewTable = tempNorleviaDataSet.Tables(nodeTable.Name).Copy
 
         'this is used as the record set to be transferred
         NewNorleviaDataSet = New DataSet
