@@ -3,8 +3,8 @@ Imports NorlaZo
 
 ''' <summary>
 ''' The command-line import (MainModule.Main with arguments) and the per-row database helpers of
-''' usrMainDataFileUpdate, run against the SQL Server stand-in (stubs/SqlServer). The file reading
-''' goes through OLE DB, which Mono lacks, so the tests stop where that read starts.
+''' usrMainDataFileUpdate, run against the SQL Server stand-in (stubs/SqlServer); the file is read
+''' through the OLE DB stand-in (stubs/OleDb).
 ''' </summary>
 Public Class DataFileUpdateTests
 
@@ -72,12 +72,14 @@ Public Class DataFileUpdateTests
         Assert.Contains(" v" & CSng(Val(DB_VERSION)) & " [ok]", s)
         Assert.Contains("File doesn't exist -> " & strMissing, s)
 
-        ' An existing CSV goes on to the OLE DB read (not implemented under Mono; the error is
-        ' reported and the run goes on), then the missing images folder stops it.
+        ' An existing CSV is read (the first row after the header is not counted), then the
+        ' missing images folder stops the run.
         Dim strCsv As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(strCsv, "V_CodeNumber,V_Price" & vbCrLf & "code,price" & vbCrLf & "A1,""1,5""" & vbCrLf & "A2,2" & vbCrLf)
         Dim s2 As String = RunCommandLine(DbArgs(DB_NAME).Concat({"/file:" & strCsv, "/norleviaimagesfolder:/no/such/folder", "/test"}).ToArray())
         Assert.Contains("Attempting to read file", s2)
-        Assert.Contains("OleDb", s2)
+        Assert.Contains("[Data Sheet] 2 records/lines detected.", s2)
+        Assert.Contains("Mode set to -> Version quantity or price update.", s2)
         Assert.Contains("Norlevia images folder doesn't exist", s2)
         Assert.DoesNotContain("TESTS DONE", s2)
     End Sub

@@ -1,0 +1,165 @@
+' STAND-IN, NOT JET/ACE OLE DB: the data reader of the OLE DB stand-in (see OleDbConnection.vb).
+' It reads the rows the stand-in has already taken from the sheet or text file into a DataTable.
+Namespace Global.System.Data.OleDb
+
+    Public NotInheritable Class OleDbDataReader
+        Inherits Common.DbDataReader
+
+        Private ReadOnly _reader As DataTableReader
+        Private ReadOnly _closeConnection As OleDbConnection
+
+        Friend Sub New(table As DataTable, closeConnection As OleDbConnection)
+            _reader = New DataTableReader(table)
+            _closeConnection = closeConnection
+        End Sub
+
+        Public Overrides Sub Close()
+            _reader.Close()
+            If _closeConnection IsNot Nothing Then _closeConnection.Close()
+        End Sub
+
+        Public Overrides Function Read() As Boolean
+            Return _reader.Read()
+        End Function
+
+        Public Overrides Function NextResult() As Boolean
+            Return _reader.NextResult()
+        End Function
+
+        Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
+            Get
+                Return _reader(ordinal)
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(name As String) As Object
+            Get
+                Return _reader(name)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property Depth As Integer
+            Get
+                Return 0
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property FieldCount As Integer
+            Get
+                Return _reader.FieldCount
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property HasRows As Boolean
+            Get
+                Return _reader.HasRows
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsClosed As Boolean
+            Get
+                Return _reader.IsClosed
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property RecordsAffected As Integer
+            Get
+                Return -1
+            End Get
+        End Property
+
+        Public Overrides Function GetName(ordinal As Integer) As String
+            Return _reader.GetName(ordinal)
+        End Function
+
+        Public Overrides Function GetOrdinal(name As String) As Integer
+            Return _reader.GetOrdinal(name)
+        End Function
+
+        Public Overrides Function GetFieldType(ordinal As Integer) As Type
+            Return _reader.GetFieldType(ordinal)
+        End Function
+
+        Public Overrides Function GetDataTypeName(ordinal As Integer) As String
+            Return _reader.GetDataTypeName(ordinal)
+        End Function
+
+        Public Overrides Function GetSchemaTable() As DataTable
+            Return _reader.GetSchemaTable()
+        End Function
+
+        Public Overrides Function GetValue(ordinal As Integer) As Object
+            Return _reader.GetValue(ordinal)
+        End Function
+
+        Public Overrides Function GetValues(values() As Object) As Integer
+            Return _reader.GetValues(values)
+        End Function
+
+        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
+            Return _reader.IsDBNull(ordinal)
+        End Function
+
+        Public Overrides Function GetString(ordinal As Integer) As String
+            Return _reader.GetString(ordinal)
+        End Function
+
+        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
+            Return _reader.GetBoolean(ordinal)
+        End Function
+
+        Public Overrides Function GetByte(ordinal As Integer) As Byte
+            Return _reader.GetByte(ordinal)
+        End Function
+
+        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
+            Return _reader.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetChar(ordinal As Integer) As Char
+            Return _reader.GetChar(ordinal)
+        End Function
+
+        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
+            Return _reader.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetDateTime(ordinal As Integer) As Date
+            Return _reader.GetDateTime(ordinal)
+        End Function
+
+        Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
+            Return _reader.GetDecimal(ordinal)
+        End Function
+
+        Public Overrides Function GetDouble(ordinal As Integer) As Double
+            Return _reader.GetDouble(ordinal)
+        End Function
+
+        Public Overrides Function GetFloat(ordinal As Integer) As Single
+            Return _reader.GetFloat(ordinal)
+        End Function
+
+        Public Overrides Function GetGuid(ordinal As Integer) As Guid
+            Return _reader.GetGuid(ordinal)
+        End Function
+
+        Public Overrides Function GetInt16(ordinal As Integer) As Short
+            Return _reader.GetInt16(ordinal)
+        End Function
+
+        Public Overrides Function GetInt32(ordinal As Integer) As Integer
+            Return _reader.GetInt32(ordinal)
+        End Function
+
+        Public Overrides Function GetInt64(ordinal As Integer) As Long
+            Return _reader.GetInt64(ordinal)
+        End Function
+
+        Public Overrides Function GetEnumerator() As IEnumerator
+            Return CType(_reader, IEnumerable).GetEnumerator()
+        End Function
+
+    End Class
+
+End Namespace
