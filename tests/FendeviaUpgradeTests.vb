@@ -13,16 +13,6 @@ Public Class FendeviaUpgradeTests
 
     Private Shared ReadOnly DB_NAME As String = NewNorleviaDb("fv", "2.9")
 
-    Shared Sub New()
-        ' The screen tests a Norlevia destination by tblNorleviaSiteConfig, which the layouts
-        ' the stand-in builds may not hold.
-        Try
-            Execute(DB_NAME, "CREATE TABLE tblNorleviaSiteConfig (SC_Name nvarchar(100) NOT NULL PRIMARY KEY, SC_Value nvarchar(255) NULL)")
-        Catch ex As SqlException
-        End Try
-    End Sub
-
-
     <Fact>
     Public Sub ConnectionStepsOpenTheNextSteps()
         Using frm As New Form

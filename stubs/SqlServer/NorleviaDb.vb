@@ -2,8 +2,9 @@
 ' (SqlServerStandIn.exe /makedb NAME VERSION). The tables come from the layout xsd of that version
 ' in KDT_Resources (the same file the upgrade reads: below 1.4 dsAdapters.xsd, below 2
 ' dsAdapters14.xsd, below 2.5 dsAdapters20.xsd, else dsAdapters25.xsd), with their keys and
-' identity columns, plus tblNorleviaAdminTooLUser and tblNorleviaAdminRelatedTables; then
-' tblNorleviaConfig (MAX(CFG_VersionAdded) = VERSION), tblNorleviaLanguages (language 1),
+' identity columns, plus tblNorleviaAdminTooLUser, tblNorleviaAdminRelatedTables and a key/value
+' tblNorleviaSiteConfig; then tblNorleviaConfig (MAX(CFG_VersionAdded) = VERSION, in a row named
+' general.standin.schemaversion.VERSION), tblNorleviaLanguages (language 1),
 ' tblNorleviaAdminTooLUser (admin) and tblNorleviaTaxRates (T_ID 1, rate 0) get a row, and
 ' NorleviaObjects.sql adds the views, procedures and functions.
 Imports System.Globalization
@@ -46,9 +47,13 @@ Public Module NorleviaDb
                 If ds.Tables("tblNorleviaAdminRelatedTables") Is Nothing Then
                     s.RunScript("CREATE TABLE tblNorleviaAdminRelatedTables (ART_TableName nvarchar(255) NOT NULL PRIMARY KEY, ART_TableStartingIdentity int NULL, ART_TableOrderContents int NULL)")
                 End If
+                ' The Fendevia screen tests a Norlevia database by counting this table.
+                s.RunScript("CREATE TABLE tblNorleviaSiteConfig (SC_Name nvarchar(100) NOT NULL PRIMARY KEY, SC_Value nvarchar(255) NULL)")
+                ' The version row's name holds the version, so an older source's config, copied in
+                ' by the upgrade, adds its own row beside it and leaves MAX(CFG_VersionAdded) as it was.
                 Dim v As String = ver.ToString(CultureInfo.InvariantCulture)
                 s.RunScript("INSERT INTO tblNorleviaConfig (CFG_Name, CFG_Value, CFG_DataType, CFG_Description, CFG_VersionAdded) " &
-                            "VALUES (N'general.standin.schemaversion', N'" & v & "', N's', N'Schema version of this stand-in database', " & v & ")")
+                            "VALUES (N'general.standin.schemaversion." & v & "', N'" & v & "', N's', N'Schema version of this stand-in database', " & v & ")")
                 s.RunScript("INSERT INTO tblNorleviaLanguages (LANG_ID, LANG_BackName, LANG_FrontName, LANG_LiveFront, LANG_LiveBack) VALUES (1, N'English', N'English', 1, 1)")
                 s.RunScript("INSERT INTO tblNorleviaAdminTooLUser (AdminTooLUserName, AdminTooLUserPass) VALUES (N'admin', N'')")
                 s.RunScript("INSERT INTO tblNorleviaTaxRates (T_Taxrate) VALUES (0)")
