@@ -194,6 +194,9 @@ Partial Public Class usrMainDataFileUpdate
             'Reset counters initially 
             intAddedProducts = 0
             intAddedCategories = 0
+            intUpdatedProducts = 0
+            intUpdatedCategories = 0
+            intAddedBaseVersions = 0
 
             ' Every update option except the first passes True to ProcessImage.
             If (cmbUpdateOption.SelectedIndex <> 0) Then blnKeepUpdatingExistingData = True

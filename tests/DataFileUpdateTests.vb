@@ -93,8 +93,8 @@ Public Class DataFileUpdateTests
     End Function
 
     ''' <summary>Language 1 text of field intField of the item (LE type intType).</summary>
-    Private Shared Function LE(intType As Integer, lngID As Long, intField As Integer) As Object
-        Return Scalar(DB_NAME, "SELECT LE_Value FROM tblNorleviaLanguageElements WHERE LE_LanguageID=1 AND LE_TypeID=" & intType & " AND LE_FieldID=" & intField & " AND LE_ParentID=" & lngID)
+    Private Shared Function LE(intType As Integer, lngID As Long, intField As Integer, Optional strDB As String = Nothing) As Object
+        Return Scalar(If(strDB, DB_NAME), "SELECT LE_Value FROM tblNorleviaLanguageElements WHERE LE_LanguageID=1 AND LE_TypeID=" & intType & " AND LE_FieldID=" & intField & " AND LE_ParentID=" & lngID)
     End Function
 
     Private Shared Function NewProduct(strName As String) As Long
@@ -293,6 +293,130 @@ Public Class DataFileUpdateTests
             Assert.False(c.chkImportImages.Checked)
             Assert.False(c.usrDestinationDetails.IsTestedSuccessfully)
         End Using
+    End Sub
+
+    Private Shared ReadOnly DataColumns As String() = ("V_CodeNumber V_Name1 V_Desc1 V_Image V_Price V_Quantity V_Weight V_RRP T_TaxRate T_TaxRate2 V_TaxExtra V_Type " &
+        "CAT5_Name1 CAT5_Desc1 CAT5_Image CAT4_Name1 CAT4_Desc1 CAT4_Image CAT3_Name1 CAT3_Desc1 CAT3_Image CAT2_Name1 CAT2_Desc1 CAT2_Image CAT1_Name1 CAT1_Desc1 CAT1_Image " &
+        "P_Name1 P_Desc1 P_Image P_Strapline1 Supplier Attributes Options").Split(" "c)
+
+    ''' <summary>A data sheet row in DataColumns order; the columns not given stay empty.</summary>
+    Private Shared Function SheetRow(strCode As String, strPrice As String, strType As String, strCat5 As String, strCat4 As String, strProduct As String, strAttributes As String, strOptions As String) As String()
+        Dim values As New Dictionary(Of String, String) From {{"V_CodeNumber", strCode}, {"V_Name1", strCode & " name"}, {"V_Price", strPrice}, {"V_Quantity", "3"}, {"T_TaxRate", "20"},
+            {"V_Type", strType}, {"CAT5_Name1", strCat5}, {"CAT4_Name1", strCat4}, {"P_Name1", strProduct}, {"Supplier", "Acme"}, {"Attributes", strAttributes}, {"Options", strOptions}}
+        Return DataColumns.Select(Function(col) If(values.ContainsKey(col), values(col), "")).ToArray()
+    End Function
+
+    ''' <summary>Adds sheet strName with the rows; empty values leave the cell out.</summary>
+    Private Shared Sub WriteSheet(wb As NPOI.SS.UserModel.IWorkbook, strName As String, rows As String()())
+        Dim ws As NPOI.SS.UserModel.ISheet = wb.CreateSheet(strName)
+        For i As Integer = 0 To rows.Length - 1
+            Dim row As NPOI.SS.UserModel.IRow = ws.CreateRow(i)
+            For j As Integer = 0 To rows(i).Length - 1
+                If rows(i)(j) <> "" Then row.CreateCell(j).SetCellValue(rows(i)(j))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Clicks the file button and picks strFile in the open-file dialog, as a user does.</summary>
+    Private Shared Sub ChooseFile(c As usrMainDataFileUpdate, strFile As String)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Text = "Open Excel or CSV File").ToList()
+                                       f.Controls.OfType(Of ComboBox).First(Function(cb) cb.DropDownStyle = ComboBoxStyle.DropDown).Text = strFile
+                                       f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            Click(c.btnSelectFile)
+        End Using
+    End Sub
+
+    ''' <summary>Steps 1 to 4 from the start: connect to strDB, choose the file (an .xls with its
+    ''' Data sheet and Options sheet), pick the update option and update; returns the message boxes.</summary>
+    Private Shared Function ImportFile(c As usrMainDataFileUpdate, strDB As String, strFile As String, intOption As Integer) As List(Of String)
+        Click(c.btnRestart)
+        With c.usrDestinationDetails
+            .ServerName = SERVER
+            .DatabaseName = strDB
+            .UserName = "sa"
+            .Password = "pw"
+            .TestConnection()
+        End With
+        Click(c.btnNextToStep2)
+        ChooseFile(c, strFile)
+        If strFile.EndsWith(".xls") Then
+            c.cbDataSheets.SelectedItem = "Data"
+            c.chkProductOptions.Checked = True
+        End If
+        Click(c.btnNextToStep3)
+        c.cmbUpdateOption.SelectedIndex = intOption
+        Return MessageBoxesOf(Sub() Click(c.btnUpdate))
+    End Function
+
+    <Fact>
+    Public Sub Screen_ImportsACsvFileAndUpdatesItOnTheNextImport()
+        Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
+        Dim strCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "products" & Guid.NewGuid.ToString("N") & ".csv")
+        ' The first line after the heading is never imported.
+        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns,
+            SheetRow("KT-100", "29.99", "v", "Kitchen", "Kettles", "Kettle K1", "Colour{{Silver}}||Power{{2200W}}", ""),
+            SheetRow("KT-101", "31.5", "v", "Kitchen", "Kettles", "Kettle K1", "Colour{{Black}}||Power{{2200W}}", ""),
+            SheetRow("TS-200", "19", "", "Kitchen", "Toasters", "Toaster T2", "", "")}.Select(Function(r) String.Join(",", r)))
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            Assert.Equal({"Transfer Finished: The update is complete"}, ImportFile(c, strDB, strCsv, 1))
+            Assert.Equal("✔ Product Data Update", c.lblStep2Info.Text)
+            Assert.Equal("✔ Update complete", c.lblStep4Info.Text)
+            Dim lngKettle As Long = CLng(Scalar(strDB, "SELECT V_ProductID FROM tblNorleviaVersions WHERE V_CodeNumber='KT-101'"))
+            Assert.Equal(lngKettle, CLng(Scalar(strDB, "SELECT V_ProductID FROM tblNorleviaVersions WHERE V_CodeNumber='KT-100'")))
+            Assert.Equal("Kettle K1", LE(2, lngKettle, 1, strDB))
+            Assert.Equal(31.5, CDbl(Scalar(strDB, "SELECT V_Price FROM tblNorleviaVersions WHERE V_CodeNumber='KT-101'")), 3)
+            Dim lngKettles As Long = CLng(Scalar(strDB, "SELECT PCAT_CategoryID FROM tblNorleviaProductCategoryLink WHERE PCAT_ProductID=" & lngKettle))
+            Assert.Equal("Kettles", LE(3, lngKettles, 1, strDB))
+            Assert.Equal("Kitchen", LE(3, CLng(Scalar(strDB, "SELECT CH_ParentID FROM tblNorleviaCategoryHierarchy WHERE CH_ChildID=" & lngKettles)), 1, strDB))
+            Assert.Equal("2200W", LE(14, CLng(Scalar(strDB, "SELECT MAX(ATTRIBV_ID) FROM tblNorleviaAttributeValues WHERE ATTRIBV_ProductID=" & lngKettle)), 1, strDB))
+
+            ' Importing it again with "update duplicates" finds every item; each run's summary counts only its own updates.
+            For i As Integer = 1 To 2
+                Assert.Equal({"Transfer Finished: The update is complete"}, ImportFile(c, strDB, strCsv, 2))
+                Assert.Equal(3, usrMainDataFileUpdate.intUpdatedCategories)
+                Assert.Equal(2, usrMainDataFileUpdate.intUpdatedProducts)
+            Next
+            Assert.Equal(2L, CLng(Scalar(strDB, "SELECT COUNT(*) FROM tblNorleviaProducts")))
+            Assert.Equal(3L, CLng(Scalar(strDB, "SELECT COUNT(*) FROM tblNorleviaVersions")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Screen_ImportsAnXlsWithItsOptionsSheet()
+        Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
+        Dim strXls As String = IO.Path.Combine(IO.Path.GetTempPath(), "shirts" & Guid.NewGuid.ToString("N") & ".xls")
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+        WriteSheet(wb, "Data", {DataColumns, DataColumns,
+            SheetRow("SH-B", "10", "b", "Clothing", "Shirts", "Shirt S1", "", ""),
+            SheetRow("SH-S-R", "12", "c", "Clothing", "Shirts", "Shirt S1", "", "Size{{Small}}||Colour{{Red}}"),
+            SheetRow("SH-L-B", "14.5", "c", "Clothing", "Shirts", "Shirt S1", "", "Size{{Large}}||Colour{{Blue}}"),
+            SheetRow("CP-1", "8", "c", "Clothing", "Hats", "Cap C1", "", "Size{{Large}}")})
+        Dim strOptionColumns As String = "OptionGroup_Name OptionGroup_Display OptionGroup_SortValue Option_Name Option_IsCheckBox Option_PriceChange Option_WeightChange Option_SortValue"
+        WriteSheet(wb, "Options", {strOptionColumns, strOptionColumns, "Size Dropdown 1 Small 0 0 0 1", "Size Dropdown 1 Large 0 2.5 0 2",
+            "Colour List 2 Red 0 0 0 1", "Colour List 2 Blue 0 1 0 2"}.Select(Function(r) r.Split(" "c)).ToArray())
+        Using fs As New IO.FileStream(strXls, IO.FileMode.Create)
+            wb.Write(fs)
+        End Using
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            Assert.Equal({"Transfer Finished: The update is complete"}, ImportFile(c, strDB, strXls, 1))
+            Assert.Equal("✔ Product data Update" & vbCrLf & "✔ Import options", c.lblStep2Info.Text)
+            Assert.Equal("✔ Update complete", c.lblStep4Info.Text)
+        End Using
+        Assert.Equal({"d Size", "l Colour"}, Execute(strDB, "SELECT OPTG_OptionDisplayType, OPTG_BackendName FROM tblNorleviaOptionGroups ORDER BY OPTG_ID").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+        Assert.Equal(2.5, CDbl(Scalar(strDB, "SELECT OPT_DefPriceChange FROM tblNorleviaOptions O JOIN tblNorleviaLanguageElements ON LE_TypeID=5 AND LE_FieldID=1 AND LE_ParentID=O.OPT_ID WHERE LE_Value='Large'")), 3)
+        Assert.Equal({"Blue", "Large"}, Execute(strDB, "SELECT LE_Value FROM tblNorleviaVersionOptionLink JOIN tblNorleviaVersions ON V_ID=V_OPT_VersionID " &
+            "JOIN tblNorleviaLanguageElements ON LE_TypeID=5 AND LE_FieldID=1 AND LE_ParentID=V_OPT_OptionID WHERE V_CodeNumber='SH-L-B' ORDER BY LE_Value").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        ' Shirt S1 brings its base version; Cap C1, which has none in the file, gets one added.
+        Assert.Equal({"CP-1 c", "SH-B b", "SH-L-B c", "SH-S-R c"}, Execute(strDB, "SELECT V_CodeNumber, V_Type FROM tblNorleviaVersions WHERE V_CodeNumber NOT LIKE '%_Base' ORDER BY V_CodeNumber").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+        Dim lngCap As Long = CLng(Scalar(strDB, "SELECT V_ProductID FROM tblNorleviaVersions WHERE V_CodeNumber='CP-1'"))
+        Assert.Equal("b", Scalar(strDB, "SELECT V_Type FROM tblNorleviaVersions WHERE V_CodeNumber='" & lngCap & "_Base'"))
     End Sub
 
 #End Region
