@@ -283,10 +283,10 @@ Module MainModule
                     ' Example: "c:\data\items.csv" has its last backslash at 0-based index 7.
                     ' Left(s, 7) gives "c:\data". Mid(s, 9) is 1-based, so it skips the backslash
                     ' and gives "items.csv".
-                    If InStr(strFile, "\") > 0 Then
+                    If InStr(strFile, Path.DirectorySeparatorChar) > 0 Then
                         ' we have a physical path
-                        strFilePath = Strings.Left(strFile, strFile.LastIndexOf("\"))
-                        strFileName = Mid(strFile, strFile.LastIndexOf("\") + 2)
+                        strFilePath = Strings.Left(strFile, strFile.LastIndexOf(Path.DirectorySeparatorChar))
+                        strFileName = Mid(strFile, strFile.LastIndexOf(Path.DirectorySeparatorChar) + 2)
                     Else
                         ' file is in same folder
                         strFilePath = Application.StartupPath

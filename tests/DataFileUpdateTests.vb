@@ -66,22 +66,29 @@ Public Class DataFileUpdateTests
     End Sub
 
     <Fact>
-    Public Sub CommandLine_NorleviaDatabase_ChecksFileAndImagesFolder()
-        Dim strMissing As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".csv")
-        Dim s As String = RunCommandLine(DbArgs(DB_NAME).Concat({"/file:" & strMissing}).ToArray())
+    Public Sub CommandLine_ImportsACsvIntoTheNorleviaDatabase()
+        Dim strCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".csv")
+        Dim args As String() = DbArgs(DB_NAME).Concat({"/file:" & strCsv}).ToArray()
+        Dim s As String = RunCommandLine(args)
         Assert.Contains(" v" & CSng(Val(DB_VERSION)) & " [ok]", s)
-        Assert.Contains("File doesn't exist -> " & strMissing, s)
+        Assert.Contains("File doesn't exist -> " & strCsv, s)
 
-        ' An existing CSV is read (the first row after the header is not counted), then the
-        ' missing images folder stops the run.
-        Dim strCsv As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(strCsv, "V_CodeNumber,V_Price" & vbCrLf & "code,price" & vbCrLf & "A1,""1,5""" & vbCrLf & "A2,2" & vbCrLf)
-        Dim s2 As String = RunCommandLine(DbArgs(DB_NAME).Concat({"/file:" & strCsv, "/norleviaimagesfolder:/no/such/folder", "/test"}).ToArray())
-        Assert.Contains("Attempting to read file", s2)
-        Assert.Contains("[Data Sheet] 2 records/lines detected.", s2)
-        Assert.Contains("Mode set to -> Version quantity or price update.", s2)
-        Assert.Contains("Norlevia images folder doesn't exist", s2)
-        Assert.DoesNotContain("TESTS DONE", s2)
+        ' The full layout (29+ columns; the row after the header is skipped). A missing images
+        ' folder stops the run before anything is written.
+        IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price,V_Quantity,V_Type,CAT5_Name1,CAT3_Name1,P_Name1,Supplier,V_Name1,V_Desc1,V_Image,V_Weight,V_RRP,T_TaxRate,T_TaxRate2,V_TaxExtra,CAT5_Desc1,CAT5_Image,CAT4_Name1,CAT4_Desc1,CAT4_Image,CAT3_Desc1,CAT3_Image,CAT2_Name1,CAT2_Desc1,CAT2_Image,CAT1_Name1,CAT1_Desc1,CAT1_Image,P_Desc1,P_Image,P_Strapline1",
+                                       "code,price", "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
+        Assert.Contains("Norlevia images folder doesn't exist", RunCommandLine(args.Concat({"/norleviaimagesfolder:/no/such/folder"}).ToArray()))
+        usrMainDataFileUpdate.IMAGE_UPLOADS_FOLDER = Nothing
+        Assert.Contains(" 2 new products", RunCommandLine(args))
+        Dim strVersions As String = "SELECT V_CodeNumber, V_Price, P_Name, CAT_Name FROM tblNorleviaVersions JOIN vNorleviaTypeProducts p ON P_ID = V_ProductID AND p.LANG_ID = 1 " &
+            "JOIN tblNorleviaProductCategoryLink ON PCAT_ProductID = P_ID JOIN vNorleviaTypeCategories c ON CAT_ID = PCAT_CategoryID AND c.LANG_ID = 1 WHERE V_CodeNumber LIKE 'CLI-%' ORDER BY V_CodeNumber"
+        Assert.Equal({"CLI-MUG 4.25 CLI mug CLI kitchen", "CLI-TS-L 11.5 CLI T-shirt CLI shirts", "CLI-TS-S 9.5 CLI T-shirt CLI shirts"},
+                     Execute(DB_NAME, strVersions).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+
+        ' Two columns update the price of the version with that code.
+        IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price", "code,price", "CLI-MUG,3.99"})
+        Assert.Contains(" 1 existing versions updated", RunCommandLine(args))
+        Assert.Equal(3.99, CDbl(Scalar(DB_NAME, "SELECT V_Price FROM tblNorleviaVersions WHERE V_CodeNumber='CLI-MUG'")), 3)
     End Sub
 
 #End Region
