@@ -17,10 +17,9 @@ Public Class DTConnectionManager
             Dim xmlDocument As New XmlDocument()
             xmlDocument.Load(strConnectionsFilePath)
             nodeListConnections = xmlDocument.GetElementsByTagName("DBConnection")
-            ' The list is cleared only when at least one DBConnection is found, so a missing
-            ' file or one with no profiles leaves the loaded list as it was.
+            ' A missing file leaves the loaded list as it was; a file with no profiles empties it.
+            objDTConnections.Clear()
             If nodeListConnections.Count > 0 Then
-                objDTConnections.Clear()
                 For Each objNode As XmlNode In nodeListConnections
                     Dim objDTConnection As New DTConnection
                     ' Every attribute must be present: a missing one gives Nothing here, and

@@ -61,6 +61,8 @@ Public Class MainWindowTests
 
         Assert.True(DTConnectionManager.DeleteConnection(strName))
         Assert.DoesNotContain(strName, File.ReadAllText(General.strResourcesPath & "Connections.xml"))
+        ' Deleting the last saved connection empties the loaded list too.
+        Assert.Null(DTConnectionManager.GetConnection(strName))
     End Sub
 
     <Fact>
