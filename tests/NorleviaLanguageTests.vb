@@ -3,8 +3,7 @@ Imports NorlaZo
 
 ''' <summary>
 ''' The language screen (usrMainNorleviaLanguage) against the SQL Server stand-in that test.sh
-''' starts on 127.0.0.1,1433. The .xls reading and writing go through OLE DB, which Mono lacks, so
-''' the tests drive the screen up to that point.
+''' starts on 127.0.0.1,1433; the .xls files are read and written through the OLE DB stand-in.
 ''' </summary>
 <Collection("Screens")>
 Public Class NorleviaLanguageTests
@@ -38,6 +37,19 @@ Public Class NorleviaLanguageTests
         c.usrConnectionDetails.Password = "pw"
         c.usrConnectionDetails.TestConnection()
         Return c
+    End Function
+
+    ''' <summary>Clicks btn as a user does: a file dialog it opens is accepted, and the message boxes it shows are returned.</summary>
+    Private Shared Function ClickAccepting(btn As Button) As List(Of String)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "DialogForm").ToList()
+                                       f.AcceptButton.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            Return MessageBoxesOf(Sub() GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(btn, {EventArgs.Empty}))
+        End Using
     End Function
 
     <Fact>
@@ -82,5 +94,32 @@ Public Class NorleviaLanguageTests
 
             Assert.Equal("Sichern Knopf", Execute(strDB, "SELECT LS_Value, LS_Description FROM tblNorleviaLanguageStrings WHERE LS_LangID = 2 AND LS_Name = 'Save'").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)).Single())
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Language 2 is exported to the file chosen in the save dialog; after its basket text is
+    ''' changed in the database, importing that file puts the exported text back.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportedLanguageIsImportedBack()
+        Dim strFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+        Using c = ConnectedScreen(2)
+            c.cbLanguage.SelectedIndex = 1
+            c.dlgSave.InitialDirectory = strFolder
+            ClickAccepting(c.btnSaveFile)
+            Assert.Equal({"Export finished: Export finished successfully."}, ClickAccepting(c.btnImportExport))
+        End Using
+        Execute(strDB, "UPDATE tblNorleviaLanguageStrings SET LS_Value = 'Einkaufswagen' WHERE LS_LangID = 2 AND LS_Name = 'Basket'")
+        Using c = ConnectedScreen(1)
+            c.cbLanguage.SelectedIndex = 1
+            c.dlgOpen.FileName = IO.Path.Combine(strFolder, "Deutsch_Strings.xls")
+            Assert.Empty(ClickAccepting(c.btnBrowseLanguageFile))
+            Assert.Empty(MessageBoxesOf(Sub() c.cbSheets.SelectedItem = "sheet1"))
+            Assert.Equal("LS_FrontBack LS_Name 2", c.cbFrontBack.Text & " " & c.cbLSName.Text & " " & DirectCast(c.dgvSample.DataSource, DataTable).Rows.Count)
+            c.cbLSValue.SelectedIndex = c.cbLSValue.FindStringExact("LS_Value")
+            c.cbLSDescription.SelectedIndex = c.cbLSDescription.FindStringExact("LS_Description")
+            Assert.Equal({"Import finished: Import finished successfully."}, ClickAccepting(c.btnImportExport))
+        End Using
+        Assert.Equal("Warenkorb", Scalar(strDB, "SELECT LS_Value FROM tblNorleviaLanguageStrings WHERE LS_LangID = 2 AND LS_Name = 'Basket'"))
     End Sub
 End Class
