@@ -395,6 +395,21 @@ Public Class DataFileUpdateTests
     End Sub
 
     <Fact>
+    Public Sub Screen_ClearAllProductDataThenImportAddsTheProductsAgain()
+        Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
+        Dim strCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "products" & Guid.NewGuid.ToString("N") & ".csv")
+        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns, SheetRow("SH-B", "10", "v", "Clothing", "Shirts", "Shirt S1", "", "")}.Select(Function(r) String.Join(",", r)))
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            ImportFile(c, strDB, strCsv, 1)
+            ' The clear script leaves the cleared rows' language elements; the new IDs must not meet them.
+            Assert.Equal({"Transfer Finished: The update is complete"}, ImportFile(c, strDB, strCsv, 3))
+        End Using
+        Assert.Equal(1L, CLng(Scalar(strDB, "SELECT COUNT(*) FROM tblNorleviaProducts")))
+        Assert.Equal("Shirt S1", LE(2, CLng(Scalar(strDB, "SELECT V_ProductID FROM tblNorleviaVersions WHERE V_CodeNumber='SH-B'")), 1, strDB))
+    End Sub
+
+    <Fact>
     Public Sub Screen_ImportsAnXlsWithItsOptionsSheet()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
         Dim strXls As String = IO.Path.Combine(IO.Path.GetTempPath(), "shirts" & Guid.NewGuid.ToString("N") & ".xls")

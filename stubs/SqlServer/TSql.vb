@@ -1170,6 +1170,7 @@ Public Class Session
             sql = Translate(FixInsert(toks, identTable), sc, vars)
         ElseIf kw = "TRUNCATE" Then
             sql = "DELETE FROM " & Translate(toks.Skip(2).ToList(), sc, vars)
+            identTable = TableName(toks, 2)
         ElseIf kw = "DELETE" AndAlso toks.Count > 1 AndAlso Not toks(1).Is("FROM") Then
             toks = New List(Of Token)(toks)
             toks.Insert(1, New Token With {.Kind = TokKind.Word, .Text = "FROM"})
@@ -1197,6 +1198,7 @@ Public Class Session
             Dim r As List(Of Object()) = Query("SELECT [" & info.Identity & "] FROM [" & identTable & "] WHERE rowid = last_insert_rowid()")
             If r.Count > 0 Then lastIdentity = r(0)(0)
         End If
+        If kw = "TRUNCATE" AndAlso GetTable(identTable).Identity IsNot Nothing Then Query("UPDATE standin_identity SET last = 0 WHERE name = @t", New Dictionary(Of String, Object) From {{"@t", identTable}})
         Dim curCmd As Integer = If(kw = "INSERT", &HC3, If(kw = "UPDATE", &HC5, If(kw = "DELETE" OrElse kw = "TRUNCATE", &HC4, 0)))
         If curCmd <> 0 Then Out.Done(DoneToken, TdsWriter.DoneMore Or XactFlag Or If(noCount, 0, TdsWriter.DoneCount), curCmd, count)
     End Sub
@@ -1418,11 +1420,16 @@ Public Class Session
         Return "CREATE TABLE [" & name & "] (" & String.Join(", ", parts) & ")"
     End Function
 
-    ''' <summary>An identity column: filled after each insert that leaves it empty with the next
-    ''' number above the highest one, by a trigger whose name marks the column.</summary>
+    ''' <summary>An identity column: filled after each insert that leaves it empty with the number
+    ''' after the table's last identity value, by a trigger whose name marks the column. The last
+    ''' value is kept in standin_identity and raised by higher explicit values (IDENTITY_INSERT);
+    ''' as in SQL Server, DELETE leaves it and TRUNCATE TABLE sets it back.</summary>
     Private Sub AddIdentity(table As String, col As String)
-        RunRaw("CREATE TRIGGER [identity$" & table & "$" & col & "] AFTER INSERT ON [" & table & "] FOR EACH ROW WHEN NEW.[" & col & "] IS NULL BEGIN " &
-               "UPDATE [" & table & "] SET [" & col & "] = (SELECT IFNULL(MAX([" & col & "]), 0) + 1 FROM [" & table & "]) WHERE rowid = NEW.rowid; END")
+        RunRaw("CREATE TABLE IF NOT EXISTS standin_identity (name TEXT PRIMARY KEY COLLATE NOCASE, last INTEGER)")
+        Query("INSERT OR REPLACE INTO standin_identity (name, last) VALUES (@t, 0)", New Dictionary(Of String, Object) From {{"@t", table}})
+        RunRaw("CREATE TRIGGER [identity$" & table & "$" & col & "] AFTER INSERT ON [" & table & "] FOR EACH ROW BEGIN " &
+               "UPDATE [" & table & "] SET [" & col & "] = (SELECT last + 1 FROM standin_identity WHERE name = '" & table & "') WHERE rowid = NEW.rowid AND NEW.[" & col & "] IS NULL; " &
+               "UPDATE standin_identity SET last = MAX(last, (SELECT [" & col & "] FROM [" & table & "] WHERE rowid = NEW.rowid)) WHERE name = '" & table & "'; END")
         RunRaw("CREATE INDEX IF NOT EXISTS [identity$" & table & "$ix] ON [" & table & "] ([" & col & "])")
         tables.Clear()
     End Sub
