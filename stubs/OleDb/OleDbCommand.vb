@@ -69,7 +69,7 @@ Namespace Global.System.Data.OleDb
         Public Shadows Function ExecuteReader(behavior As CommandBehavior) As OleDbDataReader
             Dim m As Match = SelectAll.Match(If(CommandText, ""))
             If Not m.Success Then Throw New OleDbException("The stand-in runs only SELECT * FROM a sheet or file: " & CommandText)
-            Return New OleDbDataReader(OpenConnection().ReadTable(m.Groups("t").Value.Trim()), If((behavior And CommandBehavior.CloseConnection) <> 0, _connection, Nothing))
+            Return New OleDbDataReader(OpenConnection().ReadTable(m.Groups("t").Value.Trim()))
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As Common.DbDataReader

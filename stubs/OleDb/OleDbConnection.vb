@@ -136,8 +136,8 @@ Namespace Global.System.Data.OleDb
             Return New OleDbCommand(Nothing, Me)
         End Function
 
-        ''' <summary>Tables: each sheet as "Name$" (quoted when not a plain word, sorted as Jet
-        ''' does), or each text file of the folder as "name#ext". Primary_Keys: none in files.</summary>
+        ''' <summary>Tables: each sheet of the workbook as "Name$" (quoted when not a plain word,
+        ''' sorted as Jet does). Primary_Keys: none in files.</summary>
         Public Function GetOleDbSchemaTable(schema As Guid, restrictions As Object()) As DataTable
             CheckOpen()
             Dim dt As New DataTable("Tables")
@@ -147,18 +147,10 @@ Namespace Global.System.Data.OleDb
             If schema = OleDbSchemaGuid.Primary_Keys Then Return dt
             If schema <> OleDbSchemaGuid.Tables Then Throw New ArgumentException("Schema not supported by the stand-in.", "schema")
             Dim names As New List(Of String)
-            If _isExcel Then
-                For i As Integer = 0 To _workbook.NumberOfSheets - 1
-                    Dim strName As String = _workbook.GetSheetName(i) & "$"
-                    names.Add(If(Text.RegularExpressions.Regex.IsMatch(strName, "^\w+\$$"), strName, "'" & strName & "'"))
-                Next
-            Else
-                For Each strFile As String In Directory.GetFiles(_source)
-                    If {".csv", ".txt", ".tab", ".asc"}.Contains(Path.GetExtension(strFile).ToLowerInvariant()) Then
-                        names.Add(Path.GetFileName(strFile).Replace("."c, "#"c))
-                    End If
-                Next
-            End If
+            For i As Integer = 0 To _workbook.NumberOfSheets - 1
+                Dim strName As String = _workbook.GetSheetName(i) & "$"
+                names.Add(If(Text.RegularExpressions.Regex.IsMatch(strName, "^\w+\$$"), strName, "'" & strName & "'"))
+            Next
             names.Sort(StringComparer.OrdinalIgnoreCase)
             For Each strName As String In names
                 dt.Rows.Add(Nothing, Nothing, strName, "TABLE")

@@ -6,16 +6,13 @@ Namespace Global.System.Data.OleDb
         Inherits Common.DbDataReader
 
         Private ReadOnly _reader As DataTableReader
-        Private ReadOnly _closeConnection As OleDbConnection
 
-        Friend Sub New(table As DataTable, closeConnection As OleDbConnection)
+        Friend Sub New(table As DataTable)
             _reader = New DataTableReader(table)
-            _closeConnection = closeConnection
         End Sub
 
         Public Overrides Sub Close()
             _reader.Close()
-            If _closeConnection IsNot Nothing Then _closeConnection.Close()
         End Sub
 
         Public Overrides Function Read() As Boolean
