@@ -324,8 +324,15 @@ Public Class DataFileUpdateTests
         Next
     End Sub
 
+    ''' <summary>A path for strName in a new folder of its own. Mono's file dialog deadlocks when it is
+    ''' closed while it still makes thumbnails of images in the folder it shows, as /tmp may hold.</summary>
+    Private Shared Function NewFilePath(strName As String) As String
+        Return IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName, strName)
+    End Function
+
     ''' <summary>Clicks the file button and picks strFile in the open-file dialog, as a user does.</summary>
     Private Shared Sub ChooseFile(c As usrMainDataFileUpdate, strFile As String)
+        General.strLatestUsedPath = IO.Path.GetDirectoryName(strFile)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Text = "Open Excel or CSV File").ToList()
@@ -363,7 +370,7 @@ Public Class DataFileUpdateTests
     <Fact>
     Public Sub Screen_ImportsACsvFileAndUpdatesItOnTheNextImport()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
-        Dim strCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "products" & Guid.NewGuid.ToString("N") & ".csv")
+        Dim strCsv As String = NewFilePath("products.csv")
         ' The first line after the heading is never imported.
         IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns,
             SheetRow("KT-100", "29.99", "v", "Kitchen", "Kettles", "Kettle K1", "Colour{{Silver}}||Power{{2200W}}", ""),
@@ -397,7 +404,7 @@ Public Class DataFileUpdateTests
     <Fact>
     Public Sub Screen_ClearAllProductDataThenImportAddsTheProductsAgain()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
-        Dim strCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "products" & Guid.NewGuid.ToString("N") & ".csv")
+        Dim strCsv As String = NewFilePath("products.csv")
         IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns, SheetRow("SH-B", "10", "v", "Clothing", "Shirts", "Shirt S1", "", "")}.Select(Function(r) String.Join(",", r)))
         Using c As New usrMainDataFileUpdate()
             c.LoadUserControl()
@@ -412,7 +419,7 @@ Public Class DataFileUpdateTests
     <Fact>
     Public Sub Screen_ImportsAnXlsWithItsOptionsSheet()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
-        Dim strXls As String = IO.Path.Combine(IO.Path.GetTempPath(), "shirts" & Guid.NewGuid.ToString("N") & ".xls")
+        Dim strXls As String = NewFilePath("shirts.xls")
         Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
         WriteSheet(wb, "Data", {DataColumns, DataColumns,
             SheetRow("SH-B", "10", "b", "Clothing", "Shirts", "Shirt S1", "", ""),

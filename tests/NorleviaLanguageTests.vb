@@ -112,6 +112,7 @@ Public Class NorleviaLanguageTests
         Execute(strDB, "UPDATE tblNorleviaLanguageStrings SET LS_Value = 'Einkaufswagen' WHERE LS_LangID = 2 AND LS_Name = 'Basket'")
         Using c = ConnectedScreen(1)
             c.cbLanguage.SelectedIndex = 1
+            c.dlgOpen.InitialDirectory = strFolder
             c.dlgOpen.FileName = IO.Path.Combine(strFolder, "Deutsch_Strings.xls")
             Assert.Empty(ClickAccepting(c.btnBrowseLanguageFile))
             Assert.Empty(MessageBoxesOf(Sub() c.cbSheets.SelectedItem = "sheet1"))
