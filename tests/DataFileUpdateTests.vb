@@ -324,10 +324,9 @@ Public Class DataFileUpdateTests
         Next
     End Sub
 
-    ''' <summary>A path for strName in a new folder of its own. Mono's file dialog deadlocks when it is
-    ''' closed while it still makes thumbnails of images in the folder it shows, as /tmp may hold.</summary>
+    ''' <summary>A path for strName in a new folder of its own (see NewFolder).</summary>
     Private Shared Function NewFilePath(strName As String) As String
-        Return IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName, strName)
+        Return IO.Path.Combine(NewFolder(), strName)
     End Function
 
     ''' <summary>Clicks the file button and picks strFile in the open-file dialog, as a user does.</summary>

@@ -102,7 +102,7 @@ Public Class NorleviaLanguageTests
     ''' </summary>
     <Fact>
     Public Sub ExportedLanguageIsImportedBack()
-        Dim strFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+        Dim strFolder As String = NewFolder()
         Using c = ConnectedScreen(2)
             c.cbLanguage.SelectedIndex = 1
             c.dlgSave.InitialDirectory = strFolder

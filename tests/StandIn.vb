@@ -26,6 +26,13 @@ Friend Module StandIn
         Return strDB
     End Function
 
+    ''' <summary>A new, empty folder under the temp folder, for the files a screen's file dialog
+    ''' shows. Mono's file dialog deadlocks when it is closed while it still makes thumbnails of
+    ''' images in the folder it shows, as /tmp may hold.</summary>
+    Friend Function NewFolder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+    End Function
+
     ''' <summary>Runs strSQL on strDB and returns its rows.</summary>
     Friend Function Execute(strDB As String, strSQL As String) As DataTable
         Dim dt As New DataTable
