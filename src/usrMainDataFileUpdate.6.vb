@@ -60,6 +60,7 @@ Partial Public Class usrMainDataFileUpdate
                 End If
                 lngProductID = _AddProduct(P_Name, P_Desc, P_Strapline, lngParent, True, 0, "V_Price", "A", "y", IIf(P_Type = "o", "o", "d"), intProductSupplierID, P_Type, 0, connNorlevia, strMessage)
                 blnNewProduct = True
+                dicProduct.Add(P_Name, lngProductID)
 
             Else
                 blnNewProduct = False

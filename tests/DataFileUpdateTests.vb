@@ -79,7 +79,10 @@ Public Class DataFileUpdateTests
                                        "code,price", "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
         Assert.Contains("Norlevia images folder doesn't exist", RunCommandLine(args.Concat({"/norleviaimagesfolder:/no/such/folder"}).ToArray()))
         usrMainDataFileUpdate.IMAGE_UPLOADS_FOLDER = Nothing
-        Assert.Contains(" 2 new products", RunCommandLine(args))
+        usrMainDataFileUpdate.intUpdatedProducts = 0 ' a run starts in a new process; other tests have counted updates
+        Dim strOutput As String = RunCommandLine(args)
+        Assert.Contains(" 2 new products", strOutput)
+        Assert.Contains(" 0 existing products updated", strOutput)
         Dim strVersions As String = "SELECT V_CodeNumber, V_Price, P_Name, CAT_Name FROM tblNorleviaVersions JOIN vNorleviaTypeProducts p ON P_ID = V_ProductID AND p.LANG_ID = 1 " &
             "JOIN tblNorleviaProductCategoryLink ON PCAT_ProductID = P_ID JOIN vNorleviaTypeCategories c ON CAT_ID = PCAT_CategoryID AND c.LANG_ID = 1 WHERE V_CodeNumber LIKE 'CLI-%' ORDER BY V_CodeNumber"
         Assert.Equal({"CLI-MUG 4.25 CLI mug CLI kitchen", "CLI-TS-L 11.5 CLI T-shirt CLI shirts", "CLI-TS-S 9.5 CLI T-shirt CLI shirts"},
