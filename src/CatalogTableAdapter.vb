@@ -139,9 +139,8 @@ Public NotInheritable Class CatalogTableAdapter
         ' The procedure arguments are positional, so the parameter names in this text must follow
         ' the procedure's own parameter order. The order of the Parameters collection does not set
         ' it.
-        Me._adapter.DeleteCommand.CommandText = "[spNorleviaCategory_MLForDeleteCheck_Delete] @CategoryType, @CategoryName, @Catego"& _ 
-            "ryDescription, @Original_CategoryType, @Original_CategoryName, @Original_Catego"& _ 
-            "ryDescription"
+        Me._adapter.DeleteCommand.CommandText = "[spNorleviaCategory_MLForDeleteCheck_Delete] @Original_CategoryType, @Original_Ca"& _ 
+            "tegoryName, @Original_CategoryDescription"
         Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
         ' SourceColumn and DataRowVersion are used only when the adapter's Update runs this
         ' command for a changed row. Delete, Insert and Update9 set the values themselves.
