@@ -44,6 +44,7 @@ Friend Module CommandLineRunner
                 End If
             Next
 
+            Try
             If blnFromConsole Then
                 'run as console mode
                 AllocConsole()
@@ -88,7 +89,7 @@ Friend Module CommandLineRunner
                 ElseIf InStr(strArgLower, ResourceStrings.GetString(639830521)) > 0 Then
                     strDBUser = Mid(strArgLower, InStr(strArgLower, ResourceStrings.GetString(639830521)) + 8)
                 ElseIf InStr(strArgLower, ResourceStrings.GetString(639830504)) > 0 Then
-                    strDBPass = Mid(strArgLower, InStr(strArgLower, ResourceStrings.GetString(639830504)) + 8)
+                    strDBPass = Mid(strArg, InStr(strArgLower, ResourceStrings.GetString(639830504)) + 8)
                 ElseIf InStr(strArgLower, ResourceStrings.GetString(639830047)) > 0 Then
                     strDBName = Mid(strArgLower, InStr(strArgLower, ResourceStrings.GetString(639830047)) + 8)
                 ElseIf InStr(strArgLower, ResourceStrings.GetString(639830030)) > 0 Then
@@ -103,7 +104,7 @@ Friend Module CommandLineRunner
                 ElseIf InStr(strArgLower, ResourceStrings.GetString(639830083)) > 0 Then
                     blnHashMode = True
                     blnSkipImport = True
-                    strHashKey = Mid(strArgLower, InStr(strArgLower, ResourceStrings.GetString(639830083)) + 6)
+                    strHashKey = Mid(strArg, InStr(strArgLower, ResourceStrings.GetString(639830083)) + 6)
                 Else
                     'Invalid arguments
                     ShowUsage(ResourceStrings.GetString(639830128) & strArgLower)
@@ -175,6 +176,7 @@ Friend Module CommandLineRunner
                         End If
                     Catch ex As Exception
                         ShowError(ex.Message)
+                        Exit Sub
                     End Try
 
                     Console.WriteLine(String.Empty)
@@ -247,6 +249,7 @@ Friend Module CommandLineRunner
                             Exit Sub
                         End If
 
+                        Try
                         Dim strErrors As String = String.Empty
                         Dim strOleConnection As String
                         If InStr(LCase(strFILENAMEONLY), ResourceStrings.GetString(639740842)) <> 0 Then
@@ -397,12 +400,15 @@ Friend Module CommandLineRunner
                                                     .Connection = sqlConn_UPD
                                                     .CommandText = ResourceStrings.GetString(639741080) & frmDataFileUpdate.SQLSafe(CStr(numPrice)) & ResourceStrings.GetString(639741101) & frmDataFileUpdate.SQLSafe(strVersionCode) & ResourceStrings.GetString(639731374)
                                                     .Connection.Open()
+                                                    Try
                                                     If .ExecuteNonQuery() = 1 Then
                                                         frmDataFileUpdate.intUpdatedVersions += 1
                                                     End If
+                                                    Finally
                                                     If .Connection.State = ConnectionState.Open Then
                                                         .Connection.Close()
                                                     End If
+                                                    End Try
                                                 End With
                                                 intProcessed += 1
                                             Else
@@ -413,12 +419,15 @@ Friend Module CommandLineRunner
                                                         .Connection = sqlConn_UPD
                                                         .CommandText = ResourceStrings.GetString(639741137) & frmDataFileUpdate.SQLSafe(CStr(numStock)) & ResourceStrings.GetString(639741101) & frmDataFileUpdate.SQLSafe(strVersionCode) & ResourceStrings.GetString(639731374)
                                                         .Connection.Open()
+                                                        Try
                                                         If .ExecuteNonQuery() = 1 Then
                                                             frmDataFileUpdate.intUpdatedVersions += 1
                                                         End If
+                                                        Finally
                                                         If .Connection.State = ConnectionState.Open Then
                                                             .Connection.Close()
                                                         End If
+                                                        End Try
                                                     End With
                                                     intProcessed += 1
                                                 Catch ex As Exception
@@ -465,7 +474,9 @@ Friend Module CommandLineRunner
                         Console.WriteLine(ResourceStrings.GetString(639735614) & CStr(frmDataFileUpdate.intAddedVersions) & ResourceStrings.GetString(639741576))
                         Console.WriteLine(ResourceStrings.GetString(639735614) & CStr(frmDataFileUpdate.intUpdatedVersions) & ResourceStrings.GetString(639741620))
                         Application.DoEvents()
+                        Finally
                         frmDataFileUpdate.EnableNorleviaTriggers(sqlConn_UPD)
+                        End Try
                         Application.DoEvents()
                         Console.WriteLine(ResourceStrings.GetString(639741653) & CStr(Now) & ResourceStrings.GetString(639736886) & CStr(Math.Round(DateDiff(DateInterval.Second, datStart, Now) / 60, 2)) & ResourceStrings.GetString(639831847))
                     ElseIf blnHashMode Then
@@ -501,18 +512,23 @@ Friend Module CommandLineRunner
                                         .Connection = sqlConn_UPD
                                         .CommandText = ResourceStrings.GetString(639831956) & strValue & ResourceStrings.GetString(639831972) & CStr(intRecordID) & ResourceStrings.GetString(639741423)
                                         .Connection.Open()
+                                        Try
                                         If .ExecuteNonQuery() = 1 Then
                                             intUpdated += 1
                                         End If
+                                        Finally
                                         If .Connection.State = ConnectionState.Open Then
                                             .Connection.Close()
                                         End If
+                                        End Try
                                     End With
                                 End If
                             Catch ex As Exception
                                 Console.WriteLine(CStr(intRecordID) & ResourceStrings.GetString(639744408) & ResourceStrings.GetString(639832018))
                             End Try
                         End While
+                        rdrHash.Close()
+                        oleHashConn.Close()
                         Console.WriteLine(ResourceStrings.GetString(639832002) & CStr(intUpdated) & ResourceStrings.GetString(639832046))
                     Else
                         Console.WriteLine(ResourceStrings.GetString(639831582))
@@ -532,9 +548,11 @@ Friend Module CommandLineRunner
                 Exit Sub
             End If
 
-            If Not blnFromConsole Then
-                ON_swStreamWriter.Close()
-            End If
+            Finally
+                If ON_swStreamWriter IsNot Nothing Then
+                    ON_swStreamWriter.Close()
+                End If
+            End Try
         End If
     End Sub
 
