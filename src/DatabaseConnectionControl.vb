@@ -116,7 +116,8 @@ Public Class DatabaseConnectionControl
                 End If
 
                 If Not IsFileDatabase() Then
-                    strNewCredentials = "Provider=SQLNCLI.1;Integrated Security=SSPI"
+                    strNewCredentials = "Provider=SQLNCLI.1"
+                    If GetUseWindowsAuth() Then strNewCredentials = strNewCredentials & ";Integrated Security=SSPI"
                 End If
 
                 strNewCredentials = strNewCredentials & ";Data Source=" & GetServerName()
@@ -128,7 +129,7 @@ Public Class DatabaseConnectionControl
                 End If
 
                 If GetUseWindowsAuth() Then
-                    If Not IsFileDatabase() Then
+                    If GetUserInstance() Then
                         strNewCredentials = strNewCredentials & ";User Instance=true"
                     Else
                         strNewCredentials = strNewCredentials & ";User Instance=false"
@@ -145,7 +146,7 @@ Public Class DatabaseConnectionControl
             Case "ACCESS"
                 strNewCredentials = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & GetServerName()
                 If Not String.IsNullOrEmpty(GetPassword()) Then
-                    strNewCredentials = strNewCredentials & ";Jet OLEDB:System database=" & GetPassword()
+                    strNewCredentials = strNewCredentials & ";Jet OLEDB:Database Password=" & GetPassword()
                 End If
 
             Case "MySQL"
@@ -189,8 +190,8 @@ Public Class DatabaseConnectionControl
         'Test connection & write out to XML file if okay.
         If booValidated Then
             epDatabaseDetails.Clear()
-            Dim connection As DbConnection
-            Dim fs As FileStream
+            Dim connection As DbConnection = Nothing
+            Dim fs As FileStream = Nothing
             Dim xmlDoc As XmlDocument
             Dim xmlElement As XmlElement
             Dim xmlAttribute As XmlAttribute
@@ -232,12 +233,14 @@ Public Class DatabaseConnectionControl
                             booFound = True
                             Dim booUserAlreadyExist As Boolean = False
                             Dim booPasswordAlreadyExist As Boolean = False
+                            Dim booUseCredentialsAlreadyExist As Boolean = False
                             For Each nodeServerDetails As XmlNode In node
                                 Select Case nodeServerDetails.Name
 
                                     Case "Database"
                                         nodeServerDetails.InnerText = GetDatabaseName()
                                     Case "UseCredentials"
+                                        booUseCredentialsAlreadyExist = True
                                         nodeServerDetails.InnerText = GetUseWindowsAuth()
                                     Case "User"
                                         booUserAlreadyExist = True
@@ -250,6 +253,12 @@ Public Class DatabaseConnectionControl
 
                                 End Select
                             Next
+
+                            If Not booUseCredentialsAlreadyExist Then
+                                xmlElement = xmlDoc.CreateElement("UseCredentials")
+                                xmlElement.InnerText = GetUseWindowsAuth().ToString
+                                node.AppendChild(xmlElement)
+                            End If
 
                             If Not GetUseWindowsAuth() Then
                                 If Not booUserAlreadyExist And Not GetDatabaseType() = "ACCESS" Then
@@ -337,6 +346,9 @@ Public Class DatabaseConnectionControl
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Connection test failed")
                 End If
 
+            Finally
+                If fs IsNot Nothing Then fs.Close()
+                If connection IsNot Nothing Then connection.Dispose()
             End Try
             Me.Enabled = True
             btnTestConnection.Text = "Test Connection"
@@ -497,7 +509,11 @@ Public Class DatabaseConnectionControl
             Dim xmlDoc As XmlDocument
             xmlDoc = New XmlDocument()
             xmlDoc.XmlResolver = Nothing
-            xmlDoc.Load(fs)
+            Try
+                xmlDoc.Load(fs)
+            Finally
+                fs.Close()
+            End Try
             _nodeConnectionDetails = xmlDoc.GetElementsByTagName("Connection")
             If _nodeConnectionDetails.Count > 0 Then
                 cmbServerName.Items.Clear()
