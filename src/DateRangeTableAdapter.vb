@@ -194,7 +194,7 @@ Public NotInheritable Class DateRangeTableAdapter
             "rUntil = 1 AND [errUntil] IS NULL) OR ([errUntil] = @Original_errUntil)) AND ((@"& _ 
             "IsNull_errLastHit = 1 AND [errLastHit] IS NULL) OR ([errLastHit] = @Original_err"& _ 
             "LastHit)) AND ((@IsNull_errSendEmail = 1 AND [errSendEmail] IS NULL) OR ([errSen"& _ 
-            "dEmail] = @Original_errSendEmail))); SELECT errID FROM tblErrorHits WHERE (errID"& _ 
+            "dEmail] = @Original_errSendEmail))); SELECT errUntil, errLastHit, errSendEmail, errID FROM tblErrorHits WHERE (errID"& _ 
             " = @errID)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         ' UpdateRecord sets these eleven parameters by index 0 to 10, so their order must stay as
