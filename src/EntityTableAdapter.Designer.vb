@@ -122,7 +122,7 @@ Public NotInheritable Class EntityTableAdapter
         Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.DeleteCommand.Connection = Me.GetConnection()
         Me._adapter.DeleteCommand.CommandText = "[dbo].[spAdminLang_LKP_PACKAGE_RATE_DelByPK]"
-        Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.StoredProcedure
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LPCK_ID", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LPCK_ID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECHANGED_Original", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECHANGED", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECREATED_IsNull", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECREATED", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -138,7 +138,7 @@ Public NotInheritable Class EntityTableAdapter
         Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.InsertCommand.Connection = Me.GetConnection()
         Me._adapter.InsertCommand.CommandText = "[dbo].[spAdminLang_LKP_PACKAGE_RATE_Insert]"
-        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.StoredProcedure
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECHANGED", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECHANGED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECREATED", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECREATED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_USER_SNAMECHANGED", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_USER_SNAMECHANGED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -150,7 +150,7 @@ Public NotInheritable Class EntityTableAdapter
         Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.UpdateCommand.Connection = Me.GetConnection()
         Me._adapter.UpdateCommand.CommandText = "[dbo].[spAdminLang_LKP_PACKAGE_RATE_Update]"
-        Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.StoredProcedure
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECHANGED", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECHANGED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_PACK_DTIMECREATED", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_PACK_DTIMECREATED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LKP_USER_SNAMECHANGED", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LKP_USER_SNAMECHANGED", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
