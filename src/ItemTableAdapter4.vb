@@ -158,7 +158,8 @@ Public NotInheritable Class ItemTableAdapter4
             "recated OR @Original_ppl_LangCodeDeprecated IS NULL AND [ppl_LangCodeDeprecated]"& _ 
             " IS NULL) AND ([ppl_CurrencySymbol] = @Original_ppl_CurrencySymbol OR @Original"& _ 
             "_ppl_CurrencySymbol IS NULL AND [ppl_CurrencySymbol] IS NULL) AND ([ppl_Currency"& _ 
-            "FriendlyName] = @Original_ppl_CurrencyFriendlyName))"
+            "FriendlyName] = @Original_ppl_CurrencyFriendlyName OR @Original_ppl_CurrencyFri"& _ 
+            "endlyName IS NULL AND [ppl_CurrencyFriendlyName] IS NULL))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         ' DeleteRecord fills these parameters by position: 0 ID, 1 name, 2 language, 3-4 the notes
         ' pair, 5 the language code, 6 the symbol, and 7-8 the friendly-name pair. The Add order
@@ -210,7 +211,8 @@ Public NotInheritable Class ItemTableAdapter4
             "_ppl_LangCodeDeprecated IS NULL AND [ppl_LangCodeDeprecated] IS NULL) AND ([ppl_C"& _ 
             "urrencySymbol] = @Original_ppl_CurrencySymbol OR @Original_ppl_CurrencySymbol IS"& _ 
             " NULL AND [ppl_CurrencySymbol] IS NULL) AND ([ppl_CurrencyFriendlyName] = @Origi"& _ 
-            "nal_ppl_CurrencyFriendlyName))"
+            "nal_ppl_CurrencyFriendlyName OR @Original_ppl_CurrencyFriendlyName IS NULL AND [p"& _ 
+            "pl_CurrencyFriendlyName] IS NULL))"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         ' UpdateRecord fills these parameters by position. Indexes 0-5 are the new values, 6-14
         ' the original values, and 15 the new key. Inserting or reordering an Add call shifts
