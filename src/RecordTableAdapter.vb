@@ -145,12 +145,12 @@ Public NotInheritable Class RecordTableAdapter
         ' "IS NULL AND ... IS NULL" branches are needed because NULL = NULL is not true in SQL;
         ' without them a row whose original value was NULL could never match. If a column was
         ' changed elsewhere, nothing is deleted and zero rows are reported.
-        Me._adapter.DeleteCommand.CommandText = "DELETE FROM [tki_AdminInterface_Options] WHERE (([ioID] = @Original_ioID) AND (("& _ 
-            "[ioCulture] = @Original_ioCulture) OR ([ioCulture] IS NULL AND @Original_ioCult"& _ 
-            "ure IS NULL)) AND (([ioValues_ID] = @Original_ioValues_ID) OR ([ioValues_ID] IS "& _ 
-            "NULL AND @Original_ioValues_ID IS NULL)) AND (([ioValues_PriceSingleAmount] = @O"& _ 
-            "riginal_ioValues_PriceSingleAmount) OR ([ioValues_PriceSingleAmount] IS NULL AND"& _ 
-            " @Original_ioValues_PriceSingleAmount IS NULL)))"
+        Me._adapter.DeleteCommand.CommandText = "DELETE FROM [ki_AdminInterface_Options] WHERE (([ioID] = @Original_ioID) AND (("& _ 
+            "[ioCulture] = @Original_ioCulture1) OR ([ioCulture] IS NULL AND @Original_ioCult"& _ 
+            "ure1 IS NULL)) AND (([ioValues_ID] = @Original_ioAdjustPriceFixed1) OR ([ioValues_ID] IS "& _ 
+            "NULL AND @Original_ioAdjustPriceFixed1 IS NULL)) AND (([ioValues_PriceSingleAmount] = @O"& _ 
+            "riginal_ioAdjustPriceWeight1) OR ([ioValues_PriceSingleAmount] IS NULL AND"& _ 
+            " @Original_ioAdjustPriceWeight1 IS NULL)))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         ' The order of adding fixes the indexes DeleteRecord writes to. Inserting or removing a
         ' parameter here shifts every later index there. Parameters created with source-column
@@ -169,10 +169,10 @@ Public NotInheritable Class RecordTableAdapter
         Me._adapter.InsertCommand.Connection = Me.GetConnection
         ' No SELECT follows the INSERT, so the adapter does not read the stored row back into the
         ' DataRow after an insert.
-        Me._adapter.InsertCommand.CommandText = "INSERT INTO [tki_AdminInterface_Options] ([ioCulture], [ioName], [ioDescription],"& _ 
-            " [ioValues_ID], [ioValues_PriceSingleAmount], [ioAdjustPriceFixed], [ioAdjustPri"& _ 
-            "ceWeight]) VALUES (@ioCulture, @ioName, @ioDescription, @ioValues_ID, @ioValues_"& _ 
-            "PriceSingleAmount, @ioAdjustPriceFixed, @ioAdjustPriceWeight)"
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO [ki_AdminInterface_Options] ([ioCulture], [ioName], [ioDescription],"& _ 
+            " [ioValues_ID], [ioValues_PriceSingleAmount]"& _ 
+            ") VALUES (@ioCulture, @ioName, @ioDescription, @ioValues_ID, @ioValues_"& _ 
+            "PriceSingleAmount)"
         Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
         ' InsertRecord fills these by index, 0 to 4, in this order.
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ioCulture", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ioCulture", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -188,10 +188,10 @@ Public NotInheritable Class RecordTableAdapter
         Me._adapter.UpdateCommand.CommandText = "UPDATE ki_AdminInterface_Options SET ioCulture = @ioCulture, ioName = @ioName, io"& _ 
             "Description = @ioDescription, ioValues_Id = @ioValues_Id, ioValues_PriceSingleAm"& _ 
             "ount = @ioValues_PriceSingleAmount WHERE (ioID = @Original_ioID) AND (ioCulture "& _ 
-            "= @Original_ioCulture OR @Original_ioCulture IS NULL AND ioCulture IS NULL) AND "& _ 
-            "(ioValues_Id = @Original_ioValues_Id OR @Original_ioValues_Id IS NULL AND ioValu"& _ 
-            "es_Id IS NULL) AND (ioValues_PriceSingleAmount = @Original_ioValues_PriceSingleA"& _ 
-            "mount OR @Original_ioValues_PriceSingleAmount IS NULL AND ioValues_PriceSingleAm"& _ 
+            "= @Original_ioCulture1 OR @Original_ioCulture1 IS NULL AND ioCulture IS NULL) AND "& _ 
+            "(ioValues_Id = @Original_ioAdjustPriceFixed1 OR @Original_ioAdjustPriceFixed1 IS NULL AND ioValu"& _ 
+            "es_Id IS NULL) AND (ioValues_PriceSingleAmount = @Original_ioAdjustPriceWeight1"& _ 
+            " OR @Original_ioAdjustPriceWeight1 IS NULL AND ioValues_PriceSingleAm"& _ 
             "ount IS NULL); SELECT ioID, ioCulture, ioName, ioDescription, ioValues_Id, ioVal"& _ 
             "ues_PriceSingleAmount FROM dbo.ki_AdminInterface_Options WHERE (ioID   = @ioID)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
@@ -233,7 +233,7 @@ Public NotInheritable Class RecordTableAdapter
         Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
         Me._commandCollection(0).Connection = Me.GetConnection
         Me._commandCollection(0).CommandText = "SELECT ioID, ioCulture, ioName, ioDescription, ioValues_Id, ioValues_PriceSingleA"& _ 
-            "mount FROM dbo.ki_AdminInterface_Options WHERE (ioID   = @ioID)"
+            "mount FROM dbo.ki_AdminInterface_Options"
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
     End Sub
     
