@@ -130,13 +130,13 @@ Public NotInheritable Class RecordTableAdapter14
         Me._adapter.DeleteCommand.Connection = Me.Connection
         Me._adapter.DeleteCommand.CommandText = "DELETE FROM tblNorleviaQuantityMixedVolumeDiscount WHERE (pqmvProductID = @Original"& _ 
             "_pqmvProductID) AND (pqmvLanguageID = @Original_pqmvLanguageID) AND (pqmvFromPro"& _ 
-            "dID = @Original_pqmvFromProdID OR @Original_pqmvFromProdID IS NULL AND pqmvFromPr"& _ 
-            "odID IS NULL) AND (pqmvToProdID = @Original_pqmvToProdID OR @Original_pqmvToProdI"& _ 
-            "D IS NULL AND pqmvToProdID IS NULL) AND (pqmvText = @Original_pqmvText OR @Origin"& _ 
-            "al_pqmvText IS NULL AND pqmvText IS NULL) AND (pqmvActive = @Original_pqmvActive "& _ 
-            "OR @Original_pqmvActive IS NULL AND pqmvActive IS NULL) AND (pqmvUseCategories = "& _ 
-            "@Original_pqmvUseCategories OR @Original_pqmvUseCategories IS NULL AND pqmvUseCat"& _ 
-            "egories IS NULL)"
+            "dID = @Original_pqmvFromProdID1 OR @Original_pqmvFromProdID = 1 AND "& _ 
+            "pqmvFromProdID IS NULL) AND (pqmvToProdID = @Original_pqmvToProdID1 OR "& _ 
+            "@Original_pqmvToProdID = 1 AND pqmvToProdID IS NULL) AND (pqmvText = "& _ 
+            "@Original_pqmvText1 OR @Original_pqmvText = 1 AND pqmvText IS NULL) AND "& _ 
+            "(pqmvActive = @Original_pqmvActive1 OR @Original_pqmvActive = 1 AND "& _ 
+            "pqmvActive IS NULL) AND (pqmvUseCategories = @Original_pqmvUseCategories1 OR "& _ 
+            "@Original_pqmvUseCategories = 1 AND pqmvUseCategories IS NULL)"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New SqlClient.SqlParameter("@Original_pqmvProductID", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "pqmvProductID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New SqlClient.SqlParameter("@Original_pqmvLanguageID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "pqmvLanguageID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -176,13 +176,13 @@ Public NotInheritable Class RecordTableAdapter14
             ", pqmvFromProdID = @pqmvFromProdID, pqmvToProdID = @pqmvToProdID, pqmvText = @pq"& _ 
             "mvText, pqmvActive = @pqmvActive, pqmvUseCategories = @pqmvUseCategories WHERE (p"& _ 
             "qmvProductID = @Original_pqmvProductID) AND (pqmvLanguageID = @Original_pqmvLangu"& _ 
-            "ageID) AND (pqmvFromProdID = @Original_pqmvFromProdID OR @Original_pqmvFromProdID"& _ 
-            " IS NULL AND pqmvFromProdID IS NULL) AND (pqmvToProdID = @Original_pqmvToProdID O"& _ 
-            "R @Original_pqmvToProdID IS NULL AND pqmvToProdID IS NULL) AND (pqmvText = @Origi"& _ 
-            "nal_pqmvText OR @Original_pqmvText IS NULL AND pqmvText IS NULL) AND (pqmvActive "& _ 
-            "= @Original_pqmvActive OR @Original_pqmvActive IS NULL AND pqmvActive IS NULL) AN"& _ 
-            "D (pqmvUseCategories = @Original_pqmvUseCategories OR @Original_pqmvUseCategories"& _ 
-            " IS NULL AND pqmvUseCategories IS NULL)"
+            "ageID) AND (pqmvFromProdID = @Original_pqmvFromProdID1 OR @Original_pqmvFromProdID"& _ 
+            " = 1 AND pqmvFromProdID IS NULL) AND (pqmvToProdID = @Original_pqmvToProdID1 OR "& _ 
+            "@Original_pqmvToProdID = 1 AND pqmvToProdID IS NULL) AND (pqmvText = "& _ 
+            "@Original_pqmvText1 OR @Original_pqmvText = 1 AND pqmvText IS NULL) AND "& _ 
+            "(pqmvActive = @Original_pqmvActive1 OR @Original_pqmvActive = 1 AND "& _ 
+            "pqmvActive IS NULL) AND (pqmvUseCategories = @Original_pqmvUseCategories1 OR "& _ 
+            "@Original_pqmvUseCategories = 1 AND pqmvUseCategories IS NULL)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@pqmvLanguageID", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "pqmvLanguageID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@pqmvFromProdID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "pqmvFromProdID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
