@@ -169,7 +169,10 @@ Public NotInheritable Class RecordTableAdapter15
             "_fk], [fr_089_Class], [fr_089_Field_fk], [fr_089_ModifyUser], [fr_089_ModifyDate"& _ 
             "], [fr_089_Default], [fr_089_Active]) VALUES (@fr_089_Lang_fk, @fr_089_Value, @f"& _ 
             "r_089_Live_fk, @fr_089_Key_fk, @fr_089_Class, @fr_089_Field_fk, @fr_089_ModifyUs"& _ 
-            "er, @fr_089_ModifyDate, @fr_089_Default, @fr_089_Active);"
+            "er, @fr_089_ModifyDate, @fr_089_Default, @fr_089_Active); SELECT fr_089_Id, fr_089_L"& _ 
+            "ang_fk, fr_089_Value, fr_089_Live_fk, fr_089_Key_fk, fr_089_Class, fr_089_Field_fk"& _ 
+            ", fr_089_ModifyUser, fr_089_ModifyDate, fr_089_Default, fr_089_Active FROM fr WHE"& _ 
+            "RE (fr_089_Id = SCOPE_IDENTITY())"
         Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@fr_089_Lang_fk", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fr_089_Lang_fk", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@fr_089_Value", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fr_089_Value", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
