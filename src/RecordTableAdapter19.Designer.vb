@@ -115,8 +115,8 @@ Public NotInheritable Class RecordTableAdapter19
         Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.DeleteCommand.Connection = Me.GetConnection()
         Me._adapter.DeleteCommand.CommandText = "DELETE FROM [tblNorleviaProductTaxRate] WHERE (([ProdtaxratePROD_ID] = @Original_" & _
-            "ProdtaxratePROD_ID) AND ([ProdtaxratePRTXR_ID] = @Original_ProdtaxratePRTXR_ID)" & _
-            " AND ([ProdtaxrateTaxable] = @Original_ProdtaxrateTaxable))"
+            "ProdtaxratePROD_ID) AND ((@Original_ProdtaxratePRTXR_ID = 1 AND [ProdtaxratePRTXR_ID] IS NULL) OR ([ProdtaxratePRTXR_ID] = @Original_ProdtaxrateTaxable))" & _
+            " AND ((@Original_ProdtaxrateTaxable1 = 1 AND [ProdtaxrateTaxable] IS NULL) OR ([ProdtaxrateTaxable] = @Original_ProdtaxrateTaxable2)))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ProdtaxratePROD_ID", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ProdtaxratePROD_ID", Global.System.Data.DataRowVersion.Original, False, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ProdtaxratePRTXR_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ProdtaxratePRTXR_ID", Global.System.Data.DataRowVersion.Original, True, Nothing, "", "", ""))
@@ -134,8 +134,8 @@ Public NotInheritable Class RecordTableAdapter19
         Me._adapter.UpdateCommand.Connection = Me.GetConnection()
         Me._adapter.UpdateCommand.CommandText = "UPDATE [tblNorleviaProductTaxRate] SET [ProdtaxratePRTXR_ID] = @ProdtaxratePRTXR_I" & _
             "D, [ProdtaxrateTaxable] = @ProdtaxrateTaxable WHERE (([ProdtaxratePROD_ID] = @Or" & _
-            "iginal_ProdtaxratePROD_ID) AND ([ProdtaxratePRTXR_ID] = @Original_ProdtaxratePR" & _
-            "TXR_ID) AND ([ProdtaxrateTaxable] = @Original_ProdtaxrateTaxable))"
+            "iginal_ProdtaxratePROD_ID) AND ((@Original_ProdtaxratePRTXR_ID = 1 AND [ProdtaxratePRTXR_ID] IS NULL) OR ([ProdtaxratePRTXR_ID] = @Original_ProdtaxrateTaxable" & _
+            ")) AND ((@Original_ProdtaxrateTaxable1 = 1 AND [ProdtaxrateTaxable] IS NULL) OR ([ProdtaxrateTaxable] = @Original_ProdtaxrateTaxable2)))"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProdtaxratePRTXR_ID", Global.System.Data.SqlDbType.Real, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ProdtaxratePRTXR_ID", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProdtaxrateTaxable", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ProdtaxrateTaxable", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
