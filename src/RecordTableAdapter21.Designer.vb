@@ -177,7 +177,7 @@ Public NotInheritable Class RecordTableAdapter21
             "IS NULL AND @Original__ICValueCustom IS NULL)) AND (@Original__ICValueActive = 1"& _ 
             " OR @Original__ICValueActive = 0 AND [_ICValueActive] IS NULL)); SELECT _id, _IC"& _ 
             "ValueID, _ICValueMoneyValue, _ICValueRef, _ICValueLangID, _ICValueName, _ICValue"& _ 
-            "Custom, _ICValueActive FROM tblNorleviaItemCustomValues WHERE (_id = @_id)"
+            "Custom, _ICValueActive FROM tblNorleviaItemCustomValues WHERE (_id = @Select__id)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@_ICValueID", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "_ICValueID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@_ICValueMoneyValue", Global.System.Data.SqlDbType.Real, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "_ICValueMoneyValue", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
