@@ -123,11 +123,11 @@ Public NotInheritable Class RecordTableAdapter26
             " NULL))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngID", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngName", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_strLanguageDisplay", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "strLanguageDisplay", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID1", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID2", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_lngName", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngName", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_strLanguageDisplay", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "strLanguageDisplay", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_fldStatusID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.InsertCommand.Connection = Me.GetConnection
         Me._adapter.InsertCommand.CommandText = "INSERT INTO [mv_tblNorleviaLanguages_Admin] ([lngName], [strLanguageDisplay], [fl"& _ 
@@ -144,17 +144,17 @@ Public NotInheritable Class RecordTableAdapter26
             "[lngName] IS NULL) AND ([strLanguageDisplay] = @Original_strLanguageDisplay) AND"& _ 
             " ([fldStatusID] = @Original_fldStatusID OR @Original_fldStatusID IS NULL AND [fl"& _ 
             "dStatusID] IS NULL)); SELECT lngID, lngName, strLanguageDisplay, fldStatusID FRO"& _ 
-            "M mv_tblNorleviaLanguages_Admin WHERE (lngID = @lngID)"
+            "M mv_tblNorleviaLanguages_Admin WHERE (lngID = @Select_lngID)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@lngName", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@strLanguageDisplay", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "strLanguageDisplay", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@fldStatusID", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngID", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngName", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_strLanguageDisplay", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "strLanguageDisplay", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID1", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID2", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_lngName", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngName", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngName", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_strLanguageDisplay", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "strLanguageDisplay", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_fldStatusID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_fldStatusID", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "fldStatusID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Select_lngID", Global.System.Data.SqlDbType.SmallInt, 2, Global.System.Data.ParameterDirection.Input, 0, 0, "lngID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
     End Sub
     
@@ -170,7 +170,7 @@ Public NotInheritable Class RecordTableAdapter26
         Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
         Me._commandCollection(0).Connection = Me.GetConnection
         Me._commandCollection(0).CommandText = "SELECT lngID, lngName, strLanguageDisplay, fldStatusID FROM mv_tblNorleviaLanguage"& _ 
-            "s_Admin WHERE (lngID = @lngID)"
+            "s_Admin"
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
     End Sub
     
