@@ -129,8 +129,8 @@ Public NotInheritable Class RecordTableAdapter4
         Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.DeleteCommand.Connection = Me.Connection
         Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Item] WHERE (([I_ID] = @Original_I_ID) AND ([IT_Code] = @Original_IT" & _
-            "_Code) AND (([INF_IsUsed] = @Original_INF_IsUsed) OR ([INF_IsUsed] IS NULL AND @O" & _
-            "riginal_INF_IsUsed IS NULL)) AND ([INF_CanDrop] = @Original_INF_CanDrop))"
+            "_Code) AND ((@Original_INF_IsUsed = 1 AND [INF_CanDrop] IS NULL) OR ([INF_CanDrop" & _
+            "] = @Original_INF_CanDrop)))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_I_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "I_ID", Global.System.Data.DataRowVersion.Original, False, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IT_Code", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IT_Code", Global.System.Data.DataRowVersion.Original, False, Nothing, "", "", ""))
@@ -150,9 +150,9 @@ Public NotInheritable Class RecordTableAdapter4
         Me._adapter.UpdateCommand.Connection = Me.Connection
         Me._adapter.UpdateCommand.CommandText = "UPDATE [Item] SET [I_ID] = @I_ID, [IT_Code] = @IT_Code, [INF_CanDrop] = @INF_CanD" & _
             "rop, [INF_RealName] = @INF_RealName WHERE (([I_ID] = @Original_I_ID) AND ([IT_Cod" & _
-            "e] = @Original_IT_Code) AND (([INF_IsUsed] = @Original_INF_IsUsed) OR ([INF_IsUs" & _
-            "ed] IS NULL AND @Original_INF_IsUsed IS NULL)) AND ([INF_CanDrop] = @Original_INF" & _
-            "_CanDrop))"
+            "e] = @Original_IT_Code) AND ((@Original_INF_IsUsed = 1 AND [INF_CanDrop] IS NULL" & _
+            ") OR ([INF_CanDrop] = @Original_INF" & _
+            "_CanDrop)))"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@I_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "I_ID", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IT_Code", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IT_Code", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
