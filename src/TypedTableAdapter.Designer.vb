@@ -130,22 +130,22 @@ Public NotInheritable Class TypedTableAdapter
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Last_Run", Global.System.Data.SqlDbType.Real, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM101", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.InsertCommand.Connection = Me.GetConnection()
-        Me._adapter.InsertCommand.CommandText = "INSERT INTO [NorleviaJobs] ([IDM07], [Lg_IDM102], [Sh_IDM102]) VALUES (@IDM07, @Lg"& _ 
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO [NorleviaJobs] ([IDM07], [Lg_IDM102], [Lg_IDM101]) VALUES (@IDM07, @Lg"& _ 
             "_IDM102, @Lg_IDM101)"
         Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDM07", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM102", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sh_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDM07", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IDM07", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM102", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM101", Global.System.Data.SqlDbType.Real, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM101", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand
         Me._adapter.UpdateCommand.Connection = Me.GetConnection()
-        Me._adapter.UpdateCommand.CommandText = "UPDATE [NorleviaJobs] SET [IDM07] = @IDM07, [Lg_IDM102] = @Lg_IDM102, [Sh_IDM102] "& _ 
-            "= @Sh_IDM102, [Lg_IDM101] = @Lg_IDM101 WHERE (([IDM07] = @Original_IDM07) AND (("& _ 
+        Me._adapter.UpdateCommand.CommandText = "UPDATE [NorleviaJobs] SET [IDM07] = @IDM07, [Lg_IDM102] = @Lg_IDM102, [Lg_IDM101] "& _ 
+            "= @Lg_IDM101 WHERE (([IDM07] = @Original_IDM07) AND (("& _ 
             "@IsNull_Lg_IDM102 = 1 AND [Lg_IDM102] IS NULL) OR ([Lg_IDM102] = @Original_Lg_ID"& _ 
             "M102)) AND ((@IsNull_Sh_IDM102 = 1 AND [Sh_IDM102] IS NULL) OR ([Sh_IDM102] = @Or"& _ 
             "iginal_Sh_IDM102)))"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDM07", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM102", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Sh_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDM07", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IDM07", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM102", Global.System.Data.SqlDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM102", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Lg_IDM101", Global.System.Data.SqlDbType.Real, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM101", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IDM07", Global.System.Data.SqlDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IDM07", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Lg_IDM102", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Lg_IDM102", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
