@@ -152,7 +152,7 @@ Public NotInheritable Class TypedTableAdapter2
         Me._adapter.UpdateCommand.CommandText = "UPDATE [tblNorleviaComponentLanguages] SET [TCL_LANGUAGECODE] = @TCL_LANGUAGECODE,"& _ 
             " [TCL_COMPONENTID] = @TCL_COMPONENTID, [TCL_LANGUAGEID] = @TCL_LANGUAGEID, [TCL_"& _ 
             "CREATEDDATE] = @TCL_CREATEDDATE, [TCL_CREATEDBY] = @TCL_CREATEDBY WHERE"& _ 
-            " ([TCL_ID] = @TCL_ID) AND ((@IsNull_TCL_LANGUAGECODE = 1 AND [TCL_LANGUAGECO"& _ 
+            " ([TCL_ID] = @Original_TCL_ID) AND ((@IsNull_TCL_LANGUAGECODE = 1 AND [TCL_LANGUAGECO"& _ 
             "DE] IS NULL) OR ([TCL_LANGUAGECODE] = @Original_TCL_LANGUAGECODE)) AND ((@IsNull"& _ 
             "_TCL_COMPONENTID = 1 AND [TCL_COMPONENTID] IS NULL) OR ([TCL_COMPONENTID] = @Ori"& _ 
             "ginal_TCL_COMPONENTID)) AND ((@IsNull_TCL_LANGUAGEID = 1 AND [TCL_LANGUAGEID] IS"& _ 
