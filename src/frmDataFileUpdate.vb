@@ -275,6 +275,8 @@ Public Class frmDataFileUpdate
                             snlVRRP = CDbl(FixNullFromDB(drVersions("RRP")))
                             snlVTaxRate = CDbl(FixNullFromDB(drVersions("TaxRate")))
                             strVName = CStr(FixNullFromDB(drVersions("VersionName")))
+                            lngCategory = 0
+                            lngProduct = 0
 
                             If IsValidName(strVName) Then
 
@@ -408,7 +410,8 @@ Public Class frmDataFileUpdate
                                                 Next
 
                                             Catch attrex As Exception
-
+                                                LogEvent("Error, option group import at row " + CStr(intCounter) + ": " + attrex.Message, Color.Red, FontStyle.Regular)
+                                                intErrorCount = intErrorCount + 1
                                             End Try
                                         End If
 
@@ -426,8 +429,8 @@ Public Class frmDataFileUpdate
                                                               strCodeNum, _
                                                               lngProduct, _
                                                               snlVPrice, _
-                                                              snlVWeight, _
                                                               snlVStockLevel, _
+                                                              snlVWeight, _
                                                               snlVRRP, _
                                                               snlVTaxRate, _
                                                               sqlConn, _
@@ -440,8 +443,8 @@ Public Class frmDataFileUpdate
 
                                     If ImportImagesCheckBox.Checked AndAlso IsValidName(strVersionImage) Then
                                         ProcessImage(strVersionImage, _
-                                                     lngCategory, _
-                                                     "Category", blnUpdateOK, lngProduct)
+                                                     lngVersion, _
+                                                     "", blnUpdateOK, lngProduct)
                                     End If
 
                                     intProductUpdateCount = intProductUpdateCount + 1
@@ -454,7 +457,7 @@ Public Class frmDataFileUpdate
 
                             Else
 
-                                Throw New Exception("Problem with Category/Product data at row " + drVersions.ToString())
+                                Throw New Exception("Problem with Category/Product data at row " + CStr(intCounter))
 
                             End If
 
@@ -481,7 +484,7 @@ Public Class frmDataFileUpdate
                                                 "WHERE nvrVariantCodeNumber = @CodeNumber"
                                 cmd.Parameters.AddWithValue("@Value", Trim(CStr(snlVPrice)))
                                 cmd.Parameters.AddWithValue("@CodeNumber", Trim(strCodeNum))
-                                cmd.Connection.Open()
+                                If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
 
                                 If cmd.ExecuteNonQuery() = 1 Then
                                     intUpdatedVersions = intUpdatedVersions + 1
@@ -508,7 +511,7 @@ Public Class frmDataFileUpdate
                                                     "WHERE nvrVariantCodeNumber = @CodeNumber"
                                     cmd.Parameters.AddWithValue("@Value", Trim(CStr(snlVWeight)))
                                     cmd.Parameters.AddWithValue("@CodeNumber", Trim(strCodeNum))
-                                    cmd.Connection.Open()
+                                    If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
 
                                     If cmd.ExecuteNonQuery() = 1 Then
                                         intUpdatedVersions = intUpdatedVersions + 1
@@ -530,7 +533,7 @@ Public Class frmDataFileUpdate
 
                     Else
 
-                        Throw New Exception("Missing product name at row " + drVersions.ToString())
+                        Throw New Exception("Missing product name at row " + CStr(intCounter))
 
                     End If
 
@@ -717,9 +720,8 @@ Public Class frmDataFileUpdate
 
         Try
             cmd.Connection.Open()
-            cmd.ExecuteNonQuery()
+            strCurrencySymbol = CStr(FixNullFromDB(cmd.ExecuteScalar()))
             UpdateButton.Enabled = True
-            strCurrencySymbol = ""
             UpdateButton.Enabled = True
             ImportImagesCheckBox.Enabled = True
         Catch ex As Exception
@@ -827,7 +829,13 @@ Public Class frmDataFileUpdate
 
                 End If
             Catch ex
-                'Do nothing
+                intNoOfColumns = 0
+                FileDetailsLabel.Text = String.Empty
+                txtDataFile.Text = String.Empty
+                DestinationGroupBox.Enabled = False
+                UpdateButton.Enabled = False
+                MessageBox.Show("The selected file could not be read: " + ex.Message, "Select File", _
+                                MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
         End If
     End Sub
@@ -1350,6 +1358,7 @@ Public Class frmDataFileUpdate
 
             Return intNewID
         Catch ex As Exception
+            LogEvent("Error adding attribute value '" + strAttributeValue + "': " + ex.Message, Color.Red, FontStyle.Regular)
             Return 0
         Finally
             If sqlConn.State = ConnectionState.Open Then
@@ -1418,11 +1427,14 @@ Public Class frmDataFileUpdate
 
         If Not dicCategory.ContainsKey(CAT_Name) Then
             cmd.CommandText = "" + SQLSafe(CAT_Name) + ""
-            cmd.Connection.Open()
-            lngCategoryID = CInt(cmd.ExecuteScalar())
-            If cmd.Connection.State = ConnectionState.Open Then
-                cmd.Connection.Close()
-            End If
+            Try
+                cmd.Connection.Open()
+                lngCategoryID = CInt(cmd.ExecuteScalar())
+            Finally
+                If cmd.Connection.State = ConnectionState.Open Then
+                    cmd.Connection.Close()
+                End If
+            End Try
 
             If lngCategoryID = 0 Then
                 lngCategoryID = AddCategory(CAT_Name, CAT_Desc, lngParent, True, "d"c, "d"c, "", "A"c, Nothing, "A"c, 0, connNorlevia, strMessage)
@@ -1609,8 +1621,9 @@ Public Class frmDataFileUpdate
         daFile = New OleDbDataAdapter(cmdFile)
         tblFile = New DataTable()
         daFile.Fill(tblFile)
+        connFile.Close()
         intColumns = tblFile.Columns.Count
-        ExportProgressBar.Maximum = tblFile.Rows.Count - 1
+        ExportProgressBar.Maximum = Math.Max(0, tblFile.Rows.Count - 1)
         Return tblFile.Rows.Count - 1
     End Function
 
@@ -1777,7 +1790,7 @@ Public Class frmDataFileUpdate
     End Sub
 
     Private Sub LogFileLinkLabel_Click(sender As Object, e As EventArgs) Handles LogFileLinkLabel.Click
-        Shell(DatabaseImporter.LogFilePath, AppWinStyle.MinimizedFocus, False, -1)
+        System.Diagnostics.Process.Start(DatabaseImporter.LogFilePath)
     End Sub
 
     Private Sub BrowseUploadsButton_Click(sender As Object, e As EventArgs) Handles BrowseUploadsButton.Click
