@@ -160,7 +160,7 @@ Public Class frmEditConnection
                     If chkUserInstance.Checked Then
                         ' With a user instance the database name box holds the path of the MDF
                         ' file, not a catalog name.
-                        strConnectionString &= ";AttachDbFilename=[" & DatabaseName & "]"
+                        strConnectionString &= ";AttachDbFilename=" & DatabaseName & ";User Instance=True"
                     Else
                         strConnectionString &= ";Initial Catalog=" & DatabaseName
                     End If
@@ -409,7 +409,7 @@ Public Class frmEditConnection
             ' Refill an empty prefix with 1, since validation requires a numeric prefix for this
             ' role.
             If String.IsNullOrEmpty(txtTablePrefix.Text) Then txtTablePrefix.Text = "1"
-            cmbDatabaseType.Enabled = True
+            cmbDatabaseType.Enabled = (Not _SQLServerOnly)
         Else
             ' Only a Fendevia source may use Access or MySQL; the Norlevia roles are fixed to SQL
             ' Server.
@@ -512,6 +512,7 @@ Public Class frmEditConnection
         ' Every check runs, so all missing fields are flagged at once instead of stopping at the
         ' first.
         Dim NoError As Boolean = True
+        epDatabaseDetails.Clear()
         ' Check if all necessary details have been entered
         If String.IsNullOrEmpty(ConnectionName) Then
             epDatabaseDetails.SetError(txtName, "Required!")
