@@ -228,8 +228,8 @@ Public Class usrMainExecuteSQL
         Dim objCommand As New SqlCommand
         Dim i, intPercent As Integer
         Dim objTransaction As SqlTransaction
-        ' The reader, connection and transaction are opened before the Try, so a failure there
-        ' reaches the caller without the rollback or logging below.
+        ' The reader, connection and transaction are opened before the main Try, so a failure there
+        ' is reported without the rollback or logging below.
         Dim objReader As New System.IO.StreamReader(strFileName)
 
         ' Chr(0) is the split marker, so a NUL character already in the script also splits it.
@@ -237,9 +237,22 @@ Public Class usrMainExecuteSQL
 
         objCommand.CommandType = CommandType.Text
         objCommand.Connection = objConnection
-        objConnection.Open()
+        Try
+            objConnection.Open()
 
-        objTransaction = objConnection.BeginTransaction()
+            objTransaction = objConnection.BeginTransaction()
+        Catch ex As Exception
+            objReader.Close()
+            objReader = Nothing
+            objConnection.Close()
+
+            If strErrorMessage Is Nothing Then
+                MsgBox(ex.Message)
+            Else
+                strErrorMessage = ex.Message
+            End If
+            Exit Sub
+        End Try
         objCommand.Transaction = objTransaction
 
         Try
