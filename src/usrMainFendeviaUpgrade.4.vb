@@ -209,6 +209,8 @@ Partial Public Class usrMainFendeviaUpgrade
 
           Dim strSearchField As String
 
+          formerID = 0
+
           If nodeTable.Name = ResourceStrings.GetString(639730769) Then
             strSearchField = CStr(drCurrentRow(ResourceStrings.GetString(639736785)))
 
@@ -304,6 +306,10 @@ Partial Public Class usrMainFendeviaUpgrade
 
       Next nxCurrentColumn
 
+      If rowHasBeenProcessedSuccessfully Then
+        tableID += 1
+      End If
+
       'Update progress meter
       Me.MainProgress.Value = rowCounter
 
@@ -330,11 +336,8 @@ Partial Public Class usrMainFendeviaUpgrade
       tempTable.Rows.Clear()
     End If
 
-    ' rowHasBeenProcessedSuccessfully is set afresh for every row, so tableID reflects only the
-    ' last source row. The status column depends on it.
-    If rowHasBeenProcessedSuccessfully Then
-      tableID += 1
-    End If
+    ' tableID counts the source rows with at least one column added. The status column depends
+    ' on it.
     'Add record report
     Me.ResultsView.Items.Add(CStr(Me.ResultsView.Items.Count + 1))
     Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(tableName)
@@ -493,6 +496,7 @@ Partial Public Class usrMainFendeviaUpgrade
     End If
 
     If PrepareDatabase(sqlConnection) = False Then
+      sqlConnection.Dispose()
       Exit Sub
     End If
 
