@@ -205,8 +205,7 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' <summary>
     ''' Copies source-code files into App_Data\&lt;section id&gt;\&lt;source code id&gt;\. The
     ''' section id comes from the database. cnSQL must be closed on entry, because it is opened and
-    ''' closed again for every file. GetFiles sits outside the Try, so a missing source folder is
-    ''' not caught here.
+    ''' closed again for every file. A missing source folder is logged and skipped.
     ''' </summary>
     Private Sub CopyFilesWithDatabaseLookup(ByVal strPath As String, ByVal cnSQL As SqlClient.SqlConnection, ByVal bolOel As Boolean)
         'Log Folder title
@@ -218,6 +217,10 @@ Partial Public Class usrMainFendeviaUpgrade
         Dim intSCTagId As Integer
         Dim strFilename As String
         Dim cmdSQL As SqlCommand
+        If Not Directory.Exists(_exportLogText & strPath) Then
+            LogMessage("Source directory does not exist", "logErr")
+            Exit Sub
+        End If
         For Each strFilePath In Directory.GetFiles(_exportLogText & strPath)
             If Not strFilePath.ToLower.Contains("thumbs.db") Then
                 ' A new command per file keeps @scID from being added twice to the same parameter
@@ -352,10 +355,11 @@ Partial Public Class usrMainFendeviaUpgrade
 
         If dlgOpen.ShowDialog = DialogResult.OK Then
             _detectedSourceVersion = String.Empty
+            Dim fsStream As FileStream = Nothing
             Try
                 ' FileShare.ReadWrite lets the file be read while another process holds it open
                 ' for writing.
-                Dim fsStream As New FileStream(dlgOpen.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+                fsStream = New FileStream(dlgOpen.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
 
                 Dim xmlDoc As New XmlDocument()
                 xmlDoc.Load(fsStream)
@@ -384,6 +388,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 fsStream.Close()
 
             Catch ex As System.Exception
+                If fsStream IsNot Nothing Then fsStream.Close()
                 MsgBox("Error reading library version: " & ex.Message)
                 _detectedSourceVersion = String.Empty
                 Exit Sub
@@ -483,7 +488,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
     Private Sub LaunchExternalProcess(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileLinkLabel.LinkClicked
         Try
-            Shell("notepad.exe" & DatabaseImporter.LogFilePath & "\", AppWinStyle.MinimizedFocus)
+            System.Diagnostics.Process.Start(DatabaseImporter.LogFilePath)
         Catch ex As System.Exception
             MsgBox("Unable to open the log file, " & ex.Message & ", try opening it manually at " & DatabaseImporter.LogFilePath & "\", MsgBoxStyle.Critical, "Warning")
         End Try
