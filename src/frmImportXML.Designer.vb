@@ -210,7 +210,7 @@ Partial Class frmImportXML
         Me.DatabaseDetailsControl.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.DatabaseDetailsControl.Name = "DatabaseDetailsControl"
         Me.DatabaseDetailsControl.SetPassword("")
-        Me.DatabaseDetailsControl.SetPort(21)
+        Me.DatabaseDetailsControl.SetPort(1433)
         Me.DatabaseDetailsControl.SetServerName("")
         Me.DatabaseDetailsControl.Size = New System.Drawing.Size(640, 182)
         Me.DatabaseDetailsControl.SetFileDatabase(True)
