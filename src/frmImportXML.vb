@@ -109,10 +109,10 @@ Public Class frmImportXML
             XML_FILE = Me.FileNameTextBox.Text.Trim
         End If
 
-        If WebConfigTextBox.Text.Trim = String.Empty Then
+        If Me.WebConfigGroupBox.Enabled AndAlso WebConfigTextBox.Text.Trim = String.Empty Then
             Me.WebConfigErrorProvider.SetError(Me.WebConfigTextBox, "/frmImportXMLValues/EmptyFileName")
             Exit Sub
-        ElseIf File.Exists(Me.WebConfigTextBox.Text.Trim) = False Then
+        ElseIf Me.WebConfigGroupBox.Enabled AndAlso File.Exists(Me.WebConfigTextBox.Text.Trim) = False Then
             Me.WebConfigErrorProvider.SetError(Me.WebConfigTextBox, "/frmImportXMLValues/FileDoesntExist")
             Exit Sub
         End If
@@ -595,9 +595,14 @@ Public Class frmImportXML
     Private Sub DisplayMessage(ByVal strMessage As String, ByVal ImageSrc As String, ByVal blnDeleteOriginal As Boolean)
         DisplayMessage("/frmImportXMLValues/importimagemessagespace" & strMessage & "/frmImportXMLValues/ellipse")
 
-        ' A missing source folder throws here, outside the Try, and nothing in this method or in
-        ' the caller catches it.
-        Dim strFiles() As String = System.IO.Directory.GetFiles(IMAGE_SOURCE_FOLDER & strMessage)
+        ' A missing source folder is logged as failed and that folder is skipped.
+        Dim strFiles() As String
+        Try
+            strFiles = System.IO.Directory.GetFiles(IMAGE_SOURCE_FOLDER & strMessage)
+        Catch ex As Exception
+            DisplayMessage("/frmImportXMLValues/failed_period" & IMAGE_SOURCE_FOLDER & strMessage & "/frmImportXMLValues/messagereturnstringbr" & ex.Message & vbLf)
+            Exit Sub
+        End Try
         For Each strFile As String In strFiles
             If Not strFile.ToLower.Contains("/frmImportXMLValues/thumbs") Then
                 Try
@@ -629,7 +634,13 @@ Public Class frmImportXML
     Private Sub DisplayMessage(ByVal strMessage As String, ByVal tblImages As DataTable, ByVal blnDeleteOriginal As Boolean)
         DisplayMessage("/frmImportXMLValues/importimagemessagespace" & strMessage & "/frmImportXMLValues/ellipse")
 
-        Dim strFiles() As String = System.IO.Directory.GetFiles(IMAGE_SOURCE_FOLDER & strMessage)
+        Dim strFiles() As String
+        Try
+            strFiles = System.IO.Directory.GetFiles(IMAGE_SOURCE_FOLDER & strMessage)
+        Catch ex As Exception
+            DisplayMessage("/frmImportXMLValues/failed_period" & IMAGE_SOURCE_FOLDER & strMessage & "/frmImportXMLValues/messagereturnstringbr" & ex.Message & vbLf)
+            Exit Sub
+        End Try
         For Each strFile As String In strFiles
             If Not strFile.ToLower.Contains("/frmImportXMLValues/thumbs") Then
                 Try
@@ -865,7 +876,7 @@ Public Class frmImportXML
 
         If odFindFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                Dim fs As New FileStream(odFindFile.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+                Using fs As New FileStream(odFindFile.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                 Dim xmlDoc As New XmlDocument
                 ' With no resolver, external entities and DTD references in the file are not
                 ' fetched.
@@ -887,7 +898,7 @@ Public Class frmImportXML
                     Next
                 End If
 
-                fs.Close()
+                End Using
             Catch ex As Exception
                 MsgBox("/frmImportXMLValues/webconfigerror" & ex.Message)
                 HASHSALT = String.Empty
@@ -999,12 +1010,7 @@ Public Class frmImportXML
     Private Sub ExecuteSQLSyntaxFile(ByVal cnDataSource As SqlConnection, ByVal SQLFile As String, Optional ByRef ReturnMessage As String = Nothing)
 
         Dim versionCommand As New SqlCommand
-        Dim srSyntaxFile As StreamReader
-        If SQLFile <> "NorleviaSPs" Then
-            srSyntaxFile = New StreamReader(strResourcesPath & "/DropConstraints.sql")
-        Else
-            srSyntaxFile = New StreamReader(strResourcesPath & "/DropSPs.sql")
-        End If
+        Dim srSyntaxFile As New StreamReader(strResourcesPath & "/" & SQLFile & ".sql")
 
 
         ' NUL is used as the split character, so a script that itself contains a NUL character
@@ -1016,13 +1022,18 @@ Public Class frmImportXML
         versionCommand.CommandType = CommandType.Text
         versionCommand.Connection = cnDataSource
 
-        If cnDataSource.State = ConnectionState.Closed Then
-            cnDataSource.Open()
-        End If
+        Try
+            If cnDataSource.State = ConnectionState.Closed Then
+                cnDataSource.Open()
+            End If
 
-        ' The connection is opened above if needed, because BeginTransaction requires an open
-        ' connection.
-        transMain = cnDataSource.BeginTransaction
+            ' The connection is opened above if needed, because BeginTransaction requires an open
+            ' connection.
+            transMain = cnDataSource.BeginTransaction
+        Catch
+            srSyntaxFile.Close()
+            Throw
+        End Try
         versionCommand.Transaction = transMain
         Dim arrSepSQL As String()
         Try
@@ -1111,6 +1122,7 @@ Public Class frmImportXML
             strDestVersion = drSource("/frmImportXMLValues/dbversion") & ""
         End If
         drSource.Close()
+        cnDest.Close()
         scVersion.Dispose()
 
         Try
