@@ -151,7 +151,7 @@ Partial Class frmNorleviaLanguage
         Me.UsrNorleviaDbDetails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.UsrNorleviaDbDetails.Name = "usrNorleviaDBDetails"
         Me.UsrNorleviaDbDetails.SetPassword(String.Empty)
-        Me.UsrNorleviaDbDetails.SetPort(21)
+        Me.UsrNorleviaDbDetails.SetPort(1433)
         Me.UsrNorleviaDbDetails.SetServerName(String.Empty)
         Me.UsrNorleviaDbDetails.Size = New System.Drawing.Size(650, 170)
         Me.UsrNorleviaDbDetails.SetFileDatabase(True)
