@@ -192,7 +192,7 @@ Public Class frmNorleviaLanguage
         Dim LSNameIndex As String = CType(Me.CbLsName.SelectedItem, LanguageItem).strText
 
         ' If no description column is chosen then drop it from the insert command
-        If CType(Me.CbLsDescription.SelectedItem, LanguageItem).intValue = 0 Then
+        If Me.CbLsDescription.SelectedIndex = 0 Then
             insertCommand = insertCommand.Replace(GetResourceString("ImpExpPro10"), String.Empty)
             blnIncludeAllLanguage = False
         End If
@@ -202,6 +202,9 @@ Public Class frmNorleviaLanguage
         Try 'open Connection
             objSqlConnection.Open()
         Catch sqlEx As Exception
+            MessageBox.Show(sqlEx.Message, GetResourceString("TitleErr513"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Me.BtnMainP2.Visible = True
+            Exit Sub
         End Try
 
         Dim intResult As Integer = 0
@@ -298,6 +301,7 @@ Public Class frmNorleviaLanguage
         Me.LnkLogFile.Visible = False
 
         Dim strNewReportTitle As String = TxtSaveAs.Text
+        If String.IsNullOrEmpty(strNewReportTitle) Then Exit Sub
         System.IO.File.Copy(strLanguagesTempFile, strNewReportTitle, True)
         Dim insertCommand As String = Nothing
 
@@ -308,10 +312,12 @@ Public Class frmNorleviaLanguage
 
         CN.Open()
 
+        Try
         cmdSpreadSheet = New OdbcCommand(insertCommand, CN)
 
         ' Step 1 Load the language strings of the chosen language
         Dim objDataTable As DataTable = Me.GetLanguageStrings(CType(Me.CbLanguage.SelectedItem, LanguageItem).intValue)
+        If objDataTable Is Nothing Then Exit Sub
 
         ' Step 2 Start a "for each" loop on the main load command and generate insert commands 
         Dim iCount As Integer = 0
@@ -320,8 +326,10 @@ Public Class frmNorleviaLanguage
             cmdSpreadSheet.ExecuteNonQuery()
         Next
 
-        ' Step 3 Close the connection
-        CN.Close()
+        Finally
+            ' Step 3 Close the connection
+            CN.Close()
+        End Try
         MessageBox.Show(GetResourceString("ImpExpPro37"), GetResourceString("ImpExpPro38"), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -405,7 +413,7 @@ Public Class frmNorleviaLanguage
     ''' <param name="e">Autmatic to list control</param>
     Private Sub listErrors_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListErrors.SelectedIndexChanged
         ' write the recall item in the text box
-        RtxtErrors.Text = ListErrors.SelectedItem.ToString
+        If ListErrors.SelectedItem IsNot Nothing Then RtxtErrors.Text = ListErrors.SelectedItem.ToString
 
     End Sub
 
@@ -500,7 +508,7 @@ Public Class frmNorleviaLanguage
     ''' unsafe char in the input it replaced by safe string</returns>
     Public Function SQLSafe(ByVal strInput As String) As String
         Dim output As String
-        output = Replace(strInput, ";", "%3B")
+        output = Replace(Replace(strInput, ";", "%3B"), "'", "''")
         Return output
     End Function
 
@@ -536,7 +544,7 @@ Public Class frmNorleviaLanguage
     ''' <param name="e">Automatic</param>
     Private Sub cbLanguage_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CbLanguage.SelectedIndexChanged
         'if selected
-        If CType(Me.CbLanguage.SelectedItem, LanguageItem).intValue > 0 Then
+        If Me.CbLanguage.SelectedItem IsNot Nothing AndAlso CType(Me.CbLanguage.SelectedItem, LanguageItem).intValue > 0 Then
             Me.Spliter.Enabled = True
             Me.LblLsValue.Text = GetResourceString("CatBuilder-dd-lblpbExport1") & CType(Me.CbLanguage.SelectedItem, LanguageItem).strText & GetResourceString("CatBuilder-dd-lblpbExport2")
             Me.LblLsDescription.Text = GetResourceString("CatBuilder-dd-lblLSDescription1") & CType(Me.CbLanguage.SelectedItem, LanguageItem).strText & GetResourceString("CatBuilder-dd-lblpbExport2")
@@ -598,9 +606,9 @@ Public Class frmNorleviaLanguage
                 'Select default
                 Select Case listItemContinar.strText
                     Case GetResourceString("TBLKL.LanguageStringName")
-                        Me.CbFrontBack.SelectedItem = listItemContinar
-                    Case GetResourceString("TBLKL.FrontBack")
                         Me.CbLsName.SelectedItem = listItemContinar
+                    Case GetResourceString("TBLKL.FrontBack")
+                        Me.CbFrontBack.SelectedItem = listItemContinar
                 End Select
             Next
             Me.CbLsDescription.Items.Insert(0, New LanguageItem(0, GetResourceString("frmStringsShared")))
