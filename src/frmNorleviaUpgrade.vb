@@ -148,8 +148,8 @@ Partial Public Class frmNorleviaUpgrade
         MainPage4Button.Visible = True
         SummaryPage3Button.Visible = True
         SummaryPage4Button.Visible = True
-        ' Only table transfer failures are added to ErrorsList. Script and temp table failures
-        ' show a message box but do not count here.
+        ' Table transfer failures are added to ErrorsList. Script and temp table failures
+        ' show a message box and also add an entry here.
         If ErrorsList.Items.Count > 0 Then
             ErrorsPage2Button.Visible = True
             ErrorsPage4Button.Visible = True
@@ -256,6 +256,7 @@ Partial Public Class frmNorleviaUpgrade
         ChangeTab("pnlTransfer")
         'Reset the flag in case this process has been repeated
         blnTransferOptionControlType = False
+        intTablesProcessed = 0
 
         Dim sourceConnection, destinationConnection As SqlClient.SqlConnection
         Dim startTime As DateTime = Now
@@ -275,11 +276,14 @@ Partial Public Class frmNorleviaUpgrade
 
         'Runs the selected upgrade scripts on the destination database
         If Not RunUpgradeScripts(destinationConnection) Then
+            ErrorsList.Items.Add("Upgrade scripts failed; the upgrade was stopped.")
             Exit Sub
         End If
 
         'Create temporary tables
         If Not CreateTempTables(destinationConnection) Then
+            ErrorsList.Items.Add("Temporary tables could not be created; the upgrade was stopped.")
+            destinationConnection.Close()
             Exit Sub
         End If
 
@@ -296,6 +300,11 @@ Partial Public Class frmNorleviaUpgrade
             End If
             objCmd.ExecuteNonQuery()
         End If
+        objCmd = New SqlClient.SqlCommand("DROP TABLE SessionCodes; DROP TABLE ModifiedCategories", destinationConnection)
+        If destinationConnection.State = ConnectionState.Closed Then
+            destinationConnection.Open()
+        End If
+        objCmd.ExecuteNonQuery()
 
         UpdateReferences(destinationConnection)
 
@@ -486,7 +495,7 @@ Partial Public Class frmNorleviaUpgrade
 
         CurrentTableLabel.Text = "Beginning transfer"
         ' This maximum applies only while the order list is built; it is replaced per table below.
-        CurrentTableProgressBar.Maximum = frmImportSettings.clbTables.CheckedItems.Count
+        CurrentTableProgressBar.Maximum = frmImportSettings.clbTables.Items.Count
 
         CurrentTableProgressBar.Value = 0
 
@@ -517,6 +526,8 @@ Partial Public Class frmNorleviaUpgrade
             End With
         Next
 
+        ExportProgressBar.Maximum = intTablesProcessed + tblOrder.Rows.Count
+
         'Data table to have results added to it
         Dim dataAuxiliary As DataTable = Nothing
 
@@ -528,6 +539,7 @@ Partial Public Class frmNorleviaUpgrade
 
             'Store name of table
             Dim tableName As String = CStr(tblName.Item("itemString"))
+            dataAuxiliary = New DataTable
 
             Try
 
@@ -579,7 +591,7 @@ Partial Public Class frmNorleviaUpgrade
                     sqlSourceCMD.Fill(dataAuxiliary)
 
                     'Checks for errors, on a per table basis, increase efficiency
-                    If tableName.ToLower = "tblnorleviaproductoptiongroups" Then
+                    If tableName.ToLower = "tblnorleviaoptiongroups" Then
                         'Remove the option groups of the old control types
                         For Each tblProductOptionGroups As DataRow In dataAuxiliary.Select()
                             ' Select() returns a separate array of rows, so removing rows from
