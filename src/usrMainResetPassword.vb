@@ -56,7 +56,9 @@ Public Class usrMainResetPassword
 
         Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.ConnectionString)
         Dim myCommand As New SqlCommand
+        Dim idr As SqlDataReader = Nothing
 
+        Try
         With myCommand
             .CommandType = CommandType.Text
             .CommandText = "SELECT * FROM tblNorleviaAdminTooLUser"
@@ -65,7 +67,6 @@ Public Class usrMainResetPassword
 
             .Connection.Open()
 
-            Dim idr As SqlDataReader
             idr = .ExecuteReader
 
             If idr.Read Then
@@ -83,6 +84,13 @@ Public Class usrMainResetPassword
             .Connection.Close()
             .Dispose()
         End With
+        Catch ex As Exception
+            MsgBox("There was an error when reading the admin tool user:" & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "E R R O R")
+        Finally
+            If idr IsNot Nothing Then idr.Close()
+            myConnection.Close()
+            myCommand.Dispose()
+        End Try
 
     End Sub
 
@@ -125,6 +133,7 @@ Public Class usrMainResetPassword
                     Dim myConnection As New SqlClient.SqlConnection(DatabaseDetails.ConnectionString)
                     Dim myCommand As New SqlCommand
 
+                    Try
                     With myCommand
                         .CommandType = CommandType.Text
                         ' The row is matched on the username read by CheckExists, taken back from
@@ -137,11 +146,15 @@ Public Class usrMainResetPassword
 
                         .Connection.Open()
 
-                        .ExecuteNonQuery()
+                        If .ExecuteNonQuery() = 0 Then Throw New ApplicationException("No user named " & UsernameValue.Text & " was found to update.")
 
                         .Connection.Close()
                         .Dispose()
                     End With
+                    Finally
+                        myConnection.Close()
+                        myCommand.Dispose()
+                    End Try
 
                     ' Shown only after the update ran without error. Otherwise the label keeps "-"
                     ' and the clipboard handlers ignore it.
@@ -204,10 +217,11 @@ Public Class usrMainResetPassword
             xNode As XmlNode
         ' Cleared before reading so that any failure below leaves Reset refusing to run.
         HASHSALT = String.Empty
+        Dim fs As FileStream = Nothing
 
         Try
             'read the web.config file
-            Dim fs As New FileStream(ConfigFilePath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            fs = New FileStream(ConfigFilePath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             Dim InputXml As New XmlDocument()
             ' With no resolver, loading the file never fetches external DTDs or entities.
             InputXml.XmlResolver = Nothing
@@ -238,6 +252,7 @@ Public Class usrMainResetPassword
         Catch ex As Exception
             MsgBox("Problem identifying Hash Salt in web.config, error: " + ex.Message)
             HASHSALT = String.Empty
+            If fs IsNot Nothing Then fs.Close()
             Exit Sub
         End Try
 
