@@ -123,12 +123,16 @@ Public NotInheritable Class RecordTableAdapter8
         Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.DeleteCommand.Connection = Me.Connection
         Me._adapter.DeleteCommand.CommandText = "DELETE FROM [norleviaLNG_Languages] WHERE (([lngID] = @Original_lngID) AND ([lngAc"& _ 
-            "tive] = @Original_lngActive) AND ([lngCultureCode_] IS NULL) AND ([lngCultureCod"& _ 
-            "e] IS NULL) AND ([lngCultureName_] IS NULL) AND ([lngCultureName] IS NULL) AND ("& _ 
-            "[lngFlag_] IS NULL) AND ([lngFlag] IS NULL) AND ([lngDeveloper_] IS NULL) AND (["& _ 
-            "lngDeveloper] IS NULL) AND ([lngVersion_] IS NULL) AND ([lngVersion] IS NULL) AN"& _ 
-            "D ([lngCopyRight_] IS NULL) AND ([lngCopyRight] IS NULL) AND ([lngTranslatorsURL"& _ 
-            "_] IS NULL) AND ([lngTranslatorsURL] IS NULL))"
+            "tive] = @Original_lngActive) AND ((@Original_lngCultureCode_ = 1 AND [lngCultureCod"& _ 
+            "e] IS NULL) OR ([lngCultureCode] = @Original_lngCultureCode)) AND ((@Original_lngCu"& _ 
+            "ltureName_ = 1 AND [lngCultureName] IS NULL) OR ([lngCultureName] = @Original_lngCu"& _ 
+            "ltureName)) AND ((@Original_lngFlag_ = 1 AND [lngFlag] IS NULL) OR ([lngFlag] = @Or"& _ 
+            "iginal_lngFlag)) AND ((@Original_lngDeveloper_ = 1 AND [lngDeveloper] IS NULL) OR ("& _ 
+            "[lngDeveloper] = @Original_lngDeveloper)) AND ((@Original_lngVersion_ = 1 AND [lngV"& _ 
+            "ersion] IS NULL) OR ([lngVersion] = @Original_lngVersion)) AND ((@Original_lngCopyR"& _ 
+            "ight_ = 1 AND [lngCopyRight] IS NULL) OR ([lngCopyRight] = @Original_lngCopyRight)) "& _ 
+            "AND ((@Original_lngTranslatorsURL_ = 1 AND [lngTranslatorsURL] IS NULL) OR ([lngTra"& _ 
+            "nslatorsURL] = @Original_lngTranslatorsURL)))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_lngActive", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngActive", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -167,12 +171,16 @@ Public NotInheritable Class RecordTableAdapter8
             "ngCultureCode, [lngCultureName] = @lngCultureName, [lngFlag] = @lngFlag, [lngDev"& _ 
             "eloper] = @lngDeveloper, [lngVersion] = @lngVersion, [lngCopyRight] = @lngCopyRi"& _ 
             "ght, [lngTranslatorsURL] = @lngTranslatorsURL WHERE (([lngID] = @Original_lngID)"& _ 
-            " AND ([lngActive] = @Original_lngActive) AND ([lngCultureCode_] IS NULL) AND ([l"& _ 
-            "ngCultureCode] IS NULL) AND ([lngCultureName_] IS NULL) AND ([lngCultureName] IS"& _ 
-            " NULL) AND ([lngFlag_] IS NULL) AND ([lngFlag] IS NULL) AND ([lngDeveloper_] IS "& _ 
-            "NULL) AND ([lngDeveloper] IS NULL) AND ([lngVersion_] IS NULL) AND ([lngVersion]"& _ 
-            " IS NULL) AND ([lngCopyRight_] IS NULL) AND ([lngCopyRight] IS NULL) AND ([lngTr"& _ 
-            "anslatorsURL_] IS NULL) AND ([lngTranslatorsURL] IS NULL))"
+            " AND ([lngActive] = @Original_lngActive) AND ((@Original_lngCultureCode_ = 1 AND [l"& _ 
+            "ngCultureCode] IS NULL) OR ([lngCultureCode] = @Original_lngCultureCode)) AND ((@Or"& _ 
+            "iginal_lngCultureName_ = 1 AND [lngCultureName] IS NULL) OR ([lngCultureName] = @Or"& _ 
+            "iginal_lngCultureName)) AND ((@Original_lngFlag_ = 1 AND [lngFlag] IS NULL) OR ([ln"& _ 
+            "gFlag] = @Original_lngFlag)) AND ((@Original_lngDeveloper_ = 1 AND [lngDeveloper] I"& _ 
+            "S NULL) OR ([lngDeveloper] = @Original_lngDeveloper)) AND ((@Original_lngVersion_ ="& _ 
+            " 1 AND [lngVersion] IS NULL) OR ([lngVersion] = @Original_lngVersion)) AND ((@Origi"& _ 
+            "nal_lngCopyRight_ = 1 AND [lngCopyRight] IS NULL) OR ([lngCopyRight] = @Original_ln"& _ 
+            "gCopyRight)) AND ((@Original_lngTranslatorsURL_ = 1 AND [lngTranslatorsURL] IS NULL"& _ 
+            ") OR ([lngTranslatorsURL] = @Original_lngTranslatorsURL)))"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@lngActive", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngActive", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@lngCultureCode", Global.System.Data.SqlDbType.Char, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "lngCultureCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
