@@ -78,6 +78,7 @@ Partial Public Class usrMainDataFileUpdate
                 Catch ex As Exception
                     numErrors += 1
                     AppendLog(vbCrLf & " Error on clearing Norlevia Product Data. Process cancelled. --- " & ex.Message, "error")
+                    If sngNorleviaVersion < 2 Then EnableNorleviaTriggers(NorleviaClient)
                     Exit Sub
                 End Try
             End If
@@ -123,6 +124,7 @@ Partial Public Class usrMainDataFileUpdate
                 numErrors += 1
                 AppendLog(vbCrLf & " Make sure the file is not in use" & vbCrLf & ex.Message, "error")
                 MessageBox.Show(" Make sure the file is not in use" & vbCrLf & ex.Message, "File error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If sngNorleviaVersion < 2 Then EnableNorleviaTriggers(NorleviaClient)
                 Exit Sub
             End Try
 
@@ -146,7 +148,7 @@ Partial Public Class usrMainDataFileUpdate
                 numTotalDataRecords = ReadCSVFile(strFilePath, strFileName, intNoOfColumns, cbDataSheets.SelectedItem, False)
             End If
 
-            pbExport.Maximum = numTotalDataRecords
+            pbExport.Maximum = Math.Max(0, numTotalDataRecords)
             reader = command.ExecuteReader
 
 
@@ -281,6 +283,8 @@ Partial Public Class usrMainDataFileUpdate
 
                                 ' CAT5 is the top level. Rows with no valid CAT5 name skip the
                                 ' category and product steps.
+                                lngCategoryID = 0
+                                lngProductID = 0
                                 strCategoryName = FixNullFromDB(reader("CAT5_Name1"))
 
                                 'Check if category name is valid otherwise exit loop
@@ -302,7 +306,7 @@ Partial Public Class usrMainDataFileUpdate
                                     'We need to save the strCategoryID as we build down through the categories,
                                     'appending each until we reach the lowest. This forms the version code
                                     If lngCategoryID > 0 And chkImportImages.Checked = True And IsValidName(strCategoryImage) Then
-                                        ProcessImage(IMAGE_SOURCE_FOLDER, strCategoryImage, lngCategoryID, "c", False, 0, "")
+                                        ProcessImage(IMAGE_SOURCE_FOLDER, strCategoryImage, lngCategoryID, "c", blnKeepUpdatingExistingData, 0, "")
                                     End If
 
                                     'Now loop through categories 4 through 1
@@ -352,10 +356,10 @@ Partial Public Class usrMainDataFileUpdate
                                         ' "b". Later non-"b" rows cannot clear the flag.
                                         If chProductType = "o" Then
                                             If Not (htAddBaseVersionsRecords.ContainsKey(strProductName)) Then
-                                                htAddBaseVersionsRecords.Add(strProductName, IIf(chVersionType = "b", True, False))
+                                                htAddBaseVersionsRecords.Add(strProductName, IIf(LCase(chVersionType) = "b", True, False))
                                             Else
                                                 If Not htAddBaseVersionsRecords.Item(strProductName) Then
-                                                    htAddBaseVersionsRecords.Item(strProductName) = IIf(chVersionType = "b", True, False)
+                                                    htAddBaseVersionsRecords.Item(strProductName) = IIf(LCase(chVersionType) = "b", True, False)
                                                 End If
                                             End If
                                         End If
@@ -383,7 +387,7 @@ Partial Public Class usrMainDataFileUpdate
                                                     Dim strAttributeValue As String
 
                                                     'Delete the attribute values to product that are already in the table for update mode
-                                                    If FixNullFromDB(reader("Attributes")).Contains("||") Then
+                                                    If InStr(FixNullFromDB(reader("Attributes")), "||") > 0 Then
                                                         _DeleteAttributeValues(lngProductID, NorleviaClient, tmpStr)
                                                     End If
 
@@ -408,7 +412,7 @@ Partial Public Class usrMainDataFileUpdate
                                                         End If
                                                     Next
                                                 Catch ex As Exception
-
+                                                    Throw
                                                 End Try
 
                                             End If
@@ -447,10 +451,10 @@ Partial Public Class usrMainDataFileUpdate
                                                         End If
                                                     Next
 
-                                                    If sProductOptionGroupStr.EndsWith(";") Then sProductOptionGroupStr = sProductOptionGroupStr.TrimEnd(New Char() {";"c})
+                                                    If Not String.IsNullOrEmpty(sProductOptionGroupStr) AndAlso sProductOptionGroupStr.EndsWith(";") Then sProductOptionGroupStr = sProductOptionGroupStr.TrimEnd(New Char() {";"c})
                                                     ' TrimEnd strips every trailing ";", so
                                                     ' "G::A;;H::B;;" becomes "G::A;;H::B".
-                                                    If sOptionCodes.EndsWith(";;") Then sOptionCodes = sOptionCodes.TrimEnd(New Char() {";"c})
+                                                    If Not String.IsNullOrEmpty(sOptionCodes) AndAlso sOptionCodes.EndsWith(";;") Then sOptionCodes = sOptionCodes.TrimEnd(New Char() {";"c})
 
                                                 End If
                                             End If
@@ -476,7 +480,7 @@ Partial Public Class usrMainDataFileUpdate
                                             If IsValidName(strNewProductImage) Then
                                                 'Add this product version's image
 
-                                                ProcessImage(IMAGE_SOURCE_FOLDER, strNewProductImage, lngCategoryID, "c", blnKeepUpdatingExistingData, lngProductID, "")
+                                                ProcessImage(IMAGE_SOURCE_FOLDER, strNewProductImage, intAddedVersionID, "v", blnKeepUpdatingExistingData, lngProductID, "")
 
                                             End If
 
@@ -545,8 +549,11 @@ Partial Public Class usrMainDataFileUpdate
                                     command2.Connection.Open()
                                     ' Counted as updated only when exactly one version matched.
                                     ' The row still counts as processed when none match.
-                                    If command2.ExecuteNonQuery = 1 Then intUpdatedVersions += 1
-                                    If command2.Connection.State = ConnectionState.Open Then command2.Connection.Close()
+                                    Try
+                                        If command2.ExecuteNonQuery = 1 Then intUpdatedVersions += 1
+                                    Finally
+                                        If command2.Connection.State = ConnectionState.Open Then command2.Connection.Close()
+                                    End Try
                                     command2 = Nothing
                                     numOKDataRecords += 1
                                 Else
@@ -565,6 +572,7 @@ Partial Public Class usrMainDataFileUpdate
                                     Catch ex As Exception
                                         ' Any failure in this block, including a database error,
                                         ' is reported with this message and the row is skipped.
+                                        If NorleviaConnection.State = ConnectionState.Open Then NorleviaConnection.Close()
                                         Throw New Exception("Can't find neither V_Quantity nor V_Price fields")
                                     End Try
                                     numOKDataRecords += 1
@@ -666,8 +674,8 @@ Partial Public Class usrMainDataFileUpdate
 
             'Re-enable Norlevia triggers and relationships
             If sngNorleviaVersion < 2 Then
-                ' Matches the disabling at the start and runs only when the import was not left
-                ' early.
+                ' Matches the disabling at the start. The early exits above re-enable them
+                ' themselves.
                 EnableNorleviaTriggers(NorleviaClient)
             End If
 
