@@ -54,7 +54,7 @@ Partial Public Class usrMainDataFileUpdate
         Dim commSource As New OleDbCommand("SELECT * FROM [" & cbOptionsSheets.SelectedItem & "$]", connFile)
         ' Maximum is an Integer property, so the Long record count is converted when it is
         ' assigned here.
-        pbExport.Maximum = numTotalOptionRecords
+        pbExport.Maximum = Math.Max(0, numTotalOptionRecords)
         Dim readSource As OleDbDataReader = commSource.ExecuteReader()
 
         Dim strOptionGroupName As String
@@ -475,7 +475,9 @@ Partial Public Class usrMainDataFileUpdate
                 End If
 
             Catch ex As Exception
-
+                ResetImportFileStep()
+                MessageBox.Show("The selected file could not be read." & vbNewLine & _
+                              ex.Message, "File error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
         End If
 
