@@ -469,9 +469,9 @@ Partial Public Class usrMainDataFileUpdate
 
 
     ''' <summary>
-    ''' Looks a category up by name in language 1, or creates it if absent. Results are cached in
-    ''' dicCategory, so each name reaches the database at most once per dictionary. The connection
-    ''' must be passed closed.
+    ''' Looks a category up by name in language 1, or creates it if absent. Nonzero results are
+    ''' cached in dicCategory, so each name found or added reaches the database only once per
+    ''' dictionary. The connection must be passed closed.
     ''' </summary>
     Public Shared Function RetrieveOrAddCATID(ByVal CAT_Name As String, ByVal CAT_Desc As String, ByVal connNorlevia As SqlConnection, _
                 ByVal lngParent As String, ByRef dicCategory As Dictionary(Of String, Long), ByRef strMessage As String, ByVal numUpdateOption As Integer) As Long
@@ -487,11 +487,14 @@ Partial Public Class usrMainDataFileUpdate
             cmdTest.CommandText = "SELECT CAT_ID FROM vNorleviaTypeCategories WHERE CAT_Name=@CAT_Name" & " AND LANG_ID=1"
             cmdTest.Parameters.AddWithValue("@CAT_Name", CAT_Name)
             cmdTest.Connection.Open()
-            ' ExecuteScalar returns Nothing when no row matches, and CInt(Nothing) is 0, so 0
-            ' means "not found". If several categories share the name, the first row returned
-            ' wins.
-            CAT_ID = CInt(cmdTest.ExecuteScalar())
-            If cmdTest.Connection.State = ConnectionState.Open Then cmdTest.Connection.Close()
+            Try
+                ' ExecuteScalar returns Nothing when no row matches, and CInt(Nothing) is 0, so 0
+                ' means "not found". If several categories share the name, the first row returned
+                ' wins.
+                CAT_ID = CInt(cmdTest.ExecuteScalar())
+            Finally
+                If cmdTest.Connection.State = ConnectionState.Open Then cmdTest.Connection.Close()
+            End Try
 
             If CAT_ID = 0 Then
                 CAT_ID = _AddCategory(CAT_Name, CAT_Desc, lngParent, True, "d"c, "d"c, "d", "A"c, Nothing, "A"c, 0, connNorlevia, strMessage)
@@ -502,9 +505,9 @@ Partial Public Class usrMainDataFileUpdate
                     CAT_ID = _UpdateCategory(CAT_Name, CAT_ID, CAT_Desc, lngParent, True, "d"c, "d"c, "d", "A"c, Nothing, "A"c, 0, connNorlevia, strMessage)
                 End If
             End If
-            ' Whatever ID was obtained is cached as is. A 0 from a failed add or update would be
-            ' reused for this name on later rows.
-            dicCategory.Add(CAT_Name, CAT_ID)
+            ' Only a nonzero ID is cached. A 0 from a failed add or update is not cached, so the
+            ' name is tried again on later rows.
+            If CAT_ID <> 0 Then dicCategory.Add(CAT_Name, CAT_ID)
             AppendLog(strMessage, "info")
         Else
             CAT_ID = dicCategory(CAT_Name)
