@@ -32,10 +32,13 @@ Partial Public Class usrMainDataFileUpdate
             sqlComm.Parameters.Clear()
             sqlComm.Parameters.AddWithValue("@P_Name", P_Name)
             sqlComm.Connection.Open()
-            ' retrieve the id of the product 
-            lngProductID = CInt(sqlComm.ExecuteScalar)
+            Try
+                ' retrieve the id of the product 
+                lngProductID = CInt(sqlComm.ExecuteScalar)
+            Finally
+                If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
+            End Try
             ' if we couldn't found a product id that mean we should create a new product
-            If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
             If lngProductID = 0 Then
 
                 Dim intProductSupplierID As Integer = 0
@@ -60,7 +63,7 @@ Partial Public Class usrMainDataFileUpdate
                 End If
                 lngProductID = _AddProduct(P_Name, P_Desc, P_Strapline, lngParent, True, 0, "V_Price", "A", "y", IIf(P_Type = "o", "o", "d"), intProductSupplierID, P_Type, 0, connNorlevia, strMessage)
                 blnNewProduct = True
-                dicProduct.Add(P_Name, lngProductID)
+                If lngProductID <> 0 Then dicProduct.Add(P_Name, lngProductID)
 
             Else
                 blnNewProduct = False
@@ -157,9 +160,12 @@ Partial Public Class usrMainDataFileUpdate
         sqlComm.Parameters.Clear()
         sqlComm.Parameters.AddWithValue("@V_Codenumber", V_Codenumber)
         sqlComm.Connection.Open()
-        ' retrieve the id of the version
-        lngVersionID = CInt(sqlComm.ExecuteScalar)
-        If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
+        Try
+            ' retrieve the id of the version
+            lngVersionID = CInt(sqlComm.ExecuteScalar)
+        Finally
+            If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
+        End Try
 
         If lngVersionID = 0 Then
             'add new version
@@ -212,15 +218,18 @@ Partial Public Class usrMainDataFileUpdate
             sqlComm.Parameters.Clear()
             sqlComm.Parameters.AddWithValue("@ATTRIB_Name", Attribute_Name)
             sqlComm.Connection.Open()
-            ' retrieve the id of the Attribute 
-            lngAttributeID = CInt(sqlComm.ExecuteScalar)
+            Try
+                ' retrieve the id of the Attribute 
+                lngAttributeID = CInt(sqlComm.ExecuteScalar)
+            Finally
+                If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
+            End Try
             ' if we couldn't found a Attribute id that mean we should create a new Attribute
-            If sqlComm.Connection.State = ConnectionState.Open Then sqlComm.Connection.Close()
             If lngAttributeID = 0 Then
                 ' create a new Attribute
                 lngAttributeID = _AddNewAttribute(Attribute_Name, "t", True, False, True, False, 0, "o", False, connNorlevia, strMessage)
             End If
-            dicAttribute.Add(Attribute_Name, lngAttributeID)
+            If lngAttributeID <> 0 Then dicAttribute.Add(Attribute_Name, lngAttributeID)
         Else
             'Attribute is already in the dictionary, so we're good to go
             lngAttributeID = dicAttribute.Item(Attribute_Name)
@@ -584,7 +593,7 @@ Partial Public Class usrMainDataFileUpdate
         End If
         ' set the # of columns on the datagridView
         intNoofColumns = dt.Columns.Count
-        pbExport.Maximum = dt.Rows.Count - 1
+        pbExport.Maximum = Math.Max(0, dt.Rows.Count - 1)
 
         'Close CSV con
         CSVCon.Close()
