@@ -23,6 +23,7 @@ Partial Public Class usrMainDataFileUpdate
             ' HDR=Yes takes the first row as column names. IMEX=1 with MAXSCANROWS=1 makes Jet
             ' judge each column's type from one row and read mixed columns as text.
             strSourceFile = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & filePath & "\" & fileName & ";Extended Properties='Excel 8.0;HDR=Yes;MAXSCANROWS=1;IMEX=1'"
+            If LCase(fileName).EndsWith(".xlsx") Then strSourceFile = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filePath & "\" & fileName & ";Extended Properties='Excel 12.0 Xml;HDR=Yes;MAXSCANROWS=1;IMEX=1'"
         Else
             ' For text files the Data Source is the folder, not the file. The file name becomes
             ' the table name in the SELECT below. CharacterSet=65001 reads the file as UTF-8.
@@ -60,6 +61,8 @@ Partial Public Class usrMainDataFileUpdate
         Catch ex As Exception
             MessageBox.Show("File/Sheet name must contain only letters, numbers, dashes, underscores, symbols(# $ @ &) and/or spaces.", "Invalid file/sheet")
             Exit Function
+        Finally
+            objConnection.Dispose()
         End Try
 
         ' Only the data sheet sets this flag, so reading the options sheet keeps the value the
@@ -169,11 +172,11 @@ Partial Public Class usrMainDataFileUpdate
     Public Shared Function ProcessImage(ByVal strImageSourceFolder As String, ByVal strImageFile As String, ByVal lngID As Long, ByVal strImageType As String, Optional ByVal blnOverwrite As Boolean = False, Optional ByVal lngParentID As Long = 0, Optional ByVal strOrder As String = "") As Boolean
 
         ' A value starting with "http" is downloaded into the source folder first, under a new
-        ' name such as "p-12-0-<guid>.jpg". The extension is the last three characters of the URL.
+        ' name such as "p-12-0-<guid>.jpg". The extension is taken from the path part of the URL.
         If Microsoft.VisualBasic.Left(strImageFile, 4).ToLower = "http" Then
 
             Dim strImageFileLocation As String = strImageFile
-            Dim strImageExt As String = Microsoft.VisualBasic.Right(strImageFileLocation, 3).ToLower
+            Dim strImageExt As String = Path.GetExtension(New Uri(strImageFileLocation).AbsolutePath).TrimStart("."c).ToLower
             Dim WClient As WebClient = New WebClient
 
             strImageFile = strImageType & "-" & CStr(lngID) & "-" & CStr(lngParentID) & "-" & Guid.NewGuid.ToString & "." & strImageExt
