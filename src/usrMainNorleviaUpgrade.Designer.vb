@@ -438,7 +438,7 @@ Partial Class usrMainNorleviaUpgrade
         Me.usrDestinationDetails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.usrDestinationDetails.Name = "usrDestinationDetails"
         Me.usrDestinationDetails.Password = ""
-        Me.usrDestinationDetails.Port = 21
+        Me.usrDestinationDetails.Port = 1433
         Me.usrDestinationDetails.ServerName = ""
         Me.usrDestinationDetails.Size = New System.Drawing.Size(705, 162)
         Me.usrDestinationDetails.SQLServerOnly = True
