@@ -166,6 +166,7 @@ Public Class usrMainNorleviaUpgrade
                 Dim cmmCreateNorleviaLanguageElementFieldNames As New SqlCommand("UPDATE [tblNorleviaLanguageStrings] SET [LS_ClassName] = 'Media' WHERE [LS_Name] = 'ContentText_Download'", connDestination)
                 If connDestination.State = ConnectionState.Closed Then connDestination.Open()
                 cmmCreateNorleviaLanguageElementFieldNames.ExecuteNonQuery()
+                connDestination.Close()
             End If
 
             'Display end time
@@ -175,6 +176,9 @@ Public Class usrMainNorleviaUpgrade
             AppendText(vbNewLine & " ====== Data Upgrade finished on " & Now() & ". Total Elapsed Time: " & Math.Round(DateDiff(DateInterval.Second, dteMigrateBegin, Now()) / 60, 2) & " mins. ====== " & vbNewLine & vbNewLine, "info")
             rtxtDetails.ScrollToCaret()
         End If
+
+        connSource.Dispose()
+        connDestination.Dispose()
     End Sub
 
     Private Function ClearNorleviaDatabase(connSQL As SqlConnection, ByVal blnUseTriggers As Boolean) As Boolean
@@ -273,6 +277,7 @@ Public Class usrMainNorleviaUpgrade
             pbExport.Value = numCurrentStep
 
             Dim strTableName As String = drRow("TABLE_NAME")
+            tblCurrentNorleviaDataToImport = Nothing
 
             Try
                 Dim objOldData As Object
@@ -602,6 +607,7 @@ Public Class usrMainNorleviaUpgrade
     ''' </summary>
     Private Sub SourceConnectionChanged() Handles usrSourceDetails.ConnectionChanged
         btnNextToStep2.Enabled = False
+        blnOptionsInitialized = False
         lblStep1Info.Text = String.Empty
     End Sub
 
@@ -736,6 +742,7 @@ Public Class usrMainNorleviaUpgrade
         Next
 
         UnCheckSpecificTablesForClear()
+        blnOptionsInitialized = True
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -840,9 +847,8 @@ Public Class usrMainNorleviaUpgrade
         Dim xmlDepend As XmlNode
 
         If blnClear Then aryTables.Clear()
-        ' This relative path is resolved against the process's current directory, not
-        ' strResourcesPath.
-        xmlXDoc.Load("KDT_Resources\NorleviaDependencies.xml")
+        ' This path is built from strResourcesPath, not the process's current directory.
+        xmlXDoc.Load(strResourcesPath & "NorleviaDependencies.xml")
         xmlDepends = xmlXDoc.SelectNodes(strTableName)
         If xmlDepends.Count > 0 Then
             For Each xmlDepend In xmlDepends.Item(0).ChildNodes
@@ -869,7 +875,7 @@ Public Class usrMainNorleviaUpgrade
         Dim xmlDepends As XmlNodeList
         Dim strNodeName As String = ""
         If blnClear Then aryTables.Clear()
-        xmlXDoc.Load("KDT_Resources\NorleviaDependencies.xml")
+        xmlXDoc.Load(strResourcesPath & "NorleviaDependencies.xml")
 
         xmlDepends = xmlXDoc.GetElementsByTagName(strTableName)
         For i As Integer = 1 To xmlDepends.Count
