@@ -47,6 +47,7 @@ Public Class usrMenu
     Private Sub btnSavedConnections_Click(sender As Object, e As EventArgs) Handles btnSavedConnections.Click
         Dim objfrmConnections As New frmConnections
         objfrmConnections.ShowDialog()
+        objfrmConnections.Dispose()
     End Sub
 
     Private Sub lblAbout_Click(sender As Object, e As EventArgs) Handles lblAbout.Click
