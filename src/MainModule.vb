@@ -337,9 +337,8 @@ Module MainModule
                     End If
 
                 Catch ex As Exception
-                    ' A read error is only reported, and execution carries on to the image check
-                    ' and the import.
                     WriteErrortoScreen(ex.Message)
+                    Exit Sub
                 End Try
 
                 Console.WriteLine("")
@@ -616,11 +615,11 @@ Module MainModule
 
                                 Dim strVN1, strVD1, strVI, strTaxExtra, strNewSupplier As String
                                 ' Variables declared in a loop body without an initializer keep
-                                ' their value from the previous row, as VB locals do. Only strPN1,
-                                ' strOptionGroupReturn and strOptionOptionReturn are reset for
-                                ' every row. So CC, PC, VC and the read values carry over from the
+                                ' their value from the previous row, as VB locals do. Only CC, PC,
+                                ' strPN1, strOptionGroupReturn and strOptionOptionReturn are reset
+                                ' for every row. So VC and the read values carry over from the
                                 ' last row whenever the current row leaves them unassigned.
-                                Dim CC, PC, VC As Long
+                                Dim CC As Long = 0, PC As Long = 0, VC As Long
                                 Dim snglTAXRATE, snglTAXRATE2, snglWEIGHT, snglPRICE, snglRRP, snglQty As Double
                                 Dim intCounter2 As Short
                                 Dim strA1, strA2 As String
@@ -672,9 +671,7 @@ Module MainModule
                                             CC = RetrieveOrAddCATID(strCN5, strCD5, NorleviaConnection, "0", refCATList, strStoredProcedure, intOperation)
                                             'If category exists and image is valid
                                             If CC > 0 And Not String.IsNullOrEmpty(IMAGE_UPLOADS_FOLDER) And IsValidName(strCI5) Then
-                                                ' Fifth-level category images never get the offset,
-                                                ' unlike levels 1 to 4.
-                                                ProcessImage(IMAGE_SOURCE_FOLDER, strCI5, CC, "c", False, 0, "")
+                                                ProcessImage(IMAGE_SOURCE_FOLDER, strCI5, CC, "c", blnPlusOffset, 0, "")
                                             End If
 
                                             '--------------------- Level 1 to 4 ---------------------------------
@@ -729,10 +726,10 @@ Module MainModule
                                                     ' back to false. Names still false after the loop
                                                     ' get a base version added automatically.
                                                     If refProductHasRightCodeNumber.ContainsKey(sPN) = False Then
-                                                        refProductHasRightCodeNumber.Add(sPN, IIf(VPT = "b", True, False))
+                                                        refProductHasRightCodeNumber.Add(sPN, IIf(LCase(VPT) = "b", True, False))
                                                     Else
                                                         If refProductHasRightCodeNumber(sPN) = False Then
-                                                            refProductHasRightCodeNumber(sPN) = IIf(VPT = "b", True, False)
+                                                            refProductHasRightCodeNumber(sPN) = IIf(LCase(VPT) = "b", True, False)
                                                         End If
                                                     End If
                                                 End If
@@ -760,8 +757,8 @@ Module MainModule
                                                         ' more than 32 fields. Its format is Name{{Value}}
                                                         ' items joined by "||". Example:
                                                         ' "Colour{{Red}}||Size{{L}}" gives ("Colour", "Red")
-                                                        ' and ("Size", "L"). Any error in this block is
-                                                        ' swallowed, and the row continues.
+                                                        ' and ("Size", "L"). Any error in this block skips
+                                                        ' the row.
                                                         Try
                                                             Dim strAttributeName, strAttributeValue As String
 
@@ -787,7 +784,7 @@ Module MainModule
                                                             Next
 
                                                         Catch exAttribute As Exception
-
+                                                            Throw
                                                         End Try
 
                                                     End If
@@ -836,14 +833,14 @@ Module MainModule
                                                             Next
 
                                                             'Cleanup last char
-                                                            If strOptionGroupReturn.EndsWith(";") Then
+                                                            If Not String.IsNullOrEmpty(strOptionGroupReturn) AndAlso strOptionGroupReturn.EndsWith(";") Then
                                                                 ' TrimEnd removes every trailing ";". Example:
                                                                 ' "Size::L;;Colour::Red;;" becomes
                                                                 ' "Size::L;;Colour::Red".
                                                                 strOptionGroupReturn = strOptionGroupReturn.TrimEnd(";")
                                                             End If
 
-                                                            If strOptionOptionReturn.EndsWith(";;") Then
+                                                            If Not String.IsNullOrEmpty(strOptionOptionReturn) AndAlso strOptionOptionReturn.EndsWith(";;") Then
                                                                 strOptionOptionReturn = strOptionOptionReturn.TrimEnd(";")
                                                             End If
 
@@ -866,7 +863,7 @@ Module MainModule
                                                 'Version Added Successfully, so now make sure Image folder is specified by user and Image name is valid
                                                 ' OR allow blank image field to use same image from product main
                                                 If Not String.IsNullOrEmpty(IMAGE_UPLOADS_FOLDER) And IsValidName(strVI) Then
-                                                    ProcessImage(IMAGE_SOURCE_FOLDER, strVI, CC, "c", blnPlusOffset, PC, "")
+                                                    ProcessImage(IMAGE_SOURCE_FOLDER, strVI, VC, "v", blnPlusOffset, PC, "")
                                                 End If
 
                                                 'Try to add product options
@@ -952,13 +949,16 @@ Module MainModule
                                             ' The shared connection is opened and closed for each
                                             ' row, so it must be closed whenever this is reached.
                                             cmdprice.Connection.Open()
+                                            Try
                                             If cmdprice.ExecuteNonQuery = 1 Then
                                                 'Increments counters in Version --------------
                                                 intUpdatedVersions = intUpdatedVersions + 1 ' Number of updated versions
                                             End If
+                                            Finally
                                             If cmdprice.Connection.State = ConnectionState.Open Then
                                                 cmdprice.Connection.Close()
                                             End If
+                                            End Try
                                             cmdprice = Nothing
 
                                             refCountVersions = refCountVersions + 1
@@ -987,13 +987,16 @@ Module MainModule
                                                 cmdQty.Parameters.AddWithValue("@V_CodeNumber", strV_Codenumber)
 
                                                 cmdQty.Connection.Open()
+                                                Try
                                                 If cmdQty.ExecuteNonQuery = 1 Then
                                                     'Increments counters in Version --------------
                                                     intUpdatedVersions = intUpdatedVersions + 1 ' Number of updated versions
                                                 End If
+                                                Finally
                                                 If cmdQty.Connection.State = ConnectionState.Open Then
                                                     cmdQty.Connection.Close()
                                                 End If
+                                                End Try
                                                 cmdQty = Nothing
 
                                             Catch
@@ -1126,13 +1129,14 @@ Module MainModule
 
                         Dim strSalt As String = ""
 
-                        ' This path opens both .xls and .xlsx through Jet with Excel 8.0
-                        ' properties, not the ACE provider the import uses.
+                        ' This path opens .xls through Jet with Excel 8.0 properties and .xlsx
+                        ' through the ACE provider the import uses.
                         If LCase(strFileName).EndsWith(".xls") OrElse LCase(strFileName).EndsWith(".xlsx") Then
                             ' the user has selected an excel file
 
                             strprovider = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFilePath & _
                                             "\" & strFileName & ";Extended Properties='Excel 8.0;HDR=Yes;MAXSCANROWS=1;IMEX=1'"
+                            If LCase(strFileName).EndsWith(".xlsx") Then strprovider = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & strFilePath & "\" & strFileName & ";Extended Properties='Excel 12.0 Xml;HDR=Yes;MAXSCANROWS=1;IMEX=1'"
 
                         Else
                             ' the user has selected a csv file
@@ -1200,13 +1204,16 @@ Module MainModule
                                     cmdpwd.Parameters.AddWithValue("@U_ID", intUID)
 
                                     cmdpwd.Connection.Open()
+                                    Try
                                     If cmdpwd.ExecuteNonQuery = 1 Then
                                         'Increments counter of updated passwords --------------
                                         intUpdatedPasswords = intUpdatedPasswords + 1 ' Number of updated passwords
                                     End If
+                                    Finally
                                     If cmdpwd.Connection.State = ConnectionState.Open Then
                                         cmdpwd.Connection.Close()
                                     End If
+                                    End Try
                                     cmdpwd = Nothing
                                 End If
 
@@ -1214,6 +1221,8 @@ Module MainModule
                                 Console.WriteLine(intUID & " skipped.")
                             End Try
                         End While
+                        dtr.Close()
+                        cnData.Close()
 
                         Console.WriteLine(vbCrLf & "Update done! " & intUpdatedPasswords & " updated.")
                     Else
