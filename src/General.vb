@@ -446,9 +446,14 @@ Public Class General
             ' Set the command connection
             .Connection = conn
             ' Open connection
-            If conn.State = ConnectionState.Closed Then conn.Open()
-            ' All batches run in one transaction, so any failure rolls the whole script back.
-            transaction = conn.BeginTransaction
+            Try
+                If conn.State = ConnectionState.Closed Then conn.Open()
+                ' All batches run in one transaction, so any failure rolls the whole script back.
+                transaction = conn.BeginTransaction
+            Catch
+                fileStream.Close()
+                Throw
+            End Try
             .Transaction = transaction
 
             Try
