@@ -45,6 +45,7 @@ Public Class frmConnections
             ' ShowDialog blocks until the editor closes, so the list refreshes only after any
             ' save.
             frm.ShowDialog()
+            frm.Dispose()
             RefreshList()
         End If
     End Sub
@@ -54,6 +55,7 @@ Public Class frmConnections
         ' Nothing tells the editor to create a new connection rather than edit one.
         frm.objDTConnection = Nothing
         frm.ShowDialog()
+        frm.Dispose()
         RefreshList()
     End Sub
 
