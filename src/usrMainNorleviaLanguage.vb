@@ -320,7 +320,9 @@ Public Class usrMainNorleviaLanguage
         Try
             connSQL.Open()
         Catch ex As Exception
-
+            numErrors += 1
+            AppendLog("Error:" & ex.Message & vbCrLf & vbCrLf, Color.Red, FontStyle.Italic)
+            Exit Sub
         End Try
         Dim cmd As SqlCommand
         Dim intReturnValue As Integer = 0
