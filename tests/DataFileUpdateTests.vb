@@ -73,10 +73,10 @@ Public Class DataFileUpdateTests
         Assert.Contains(" v" & CSng(Val(DB_VERSION)) & " [ok]", s)
         Assert.Contains("File doesn't exist -> " & strCsv, s)
 
-        ' The full layout (29+ columns; the row after the header is skipped). A missing images
-        ' folder stops the run before anything is written.
+        ' The full layout (29+ columns; the row after the header is skipped; a row without a
+        ' category is skipped). A missing images folder stops the run before anything is written.
         IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price,V_Quantity,V_Type,CAT5_Name1,CAT3_Name1,P_Name1,Supplier,V_Name1,V_Desc1,V_Image,V_Weight,V_RRP,T_TaxRate,T_TaxRate2,V_TaxExtra,CAT5_Desc1,CAT5_Image,CAT4_Name1,CAT4_Desc1,CAT4_Image,CAT3_Desc1,CAT3_Image,CAT2_Name1,CAT2_Desc1,CAT2_Image,CAT1_Name1,CAT1_Desc1,CAT1_Image,P_Desc1,P_Image,P_Strapline1",
-                                       "code,price", "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
+                                       "code,price", "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-LAMP,5,1,v,,,CLI lamp,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
         Assert.Contains("Norlevia images folder doesn't exist", RunCommandLine(args.Concat({"/norleviaimagesfolder:/no/such/folder"}).ToArray()))
         usrMainDataFileUpdate.IMAGE_UPLOADS_FOLDER = Nothing
         usrMainDataFileUpdate.intUpdatedProducts = 0 ' a run starts in a new process; other tests have counted updates
@@ -448,6 +448,38 @@ Public Class DataFileUpdateTests
         Assert.Equal({"CP-1 c", "SH-B b", "SH-L-B c", "SH-S-R c"}, Execute(strDB, "SELECT V_CodeNumber, V_Type FROM tblNorleviaVersions WHERE V_CodeNumber NOT LIKE '%_Base' ORDER BY V_CodeNumber").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
         Dim lngCap As Long = CLng(Scalar(strDB, "SELECT V_ProductID FROM tblNorleviaVersions WHERE V_CodeNumber='CP-1'"))
         Assert.Equal("b", Scalar(strDB, "SELECT V_Type FROM tblNorleviaVersions WHERE V_CodeNumber='" & lngCap & "_Base'"))
+    End Sub
+
+    ''' <summary>A "B" version type is a base version, a row without category or product is skipped
+    ''' rather than put under the row before's product, and an option version with no options is imported.</summary>
+    <Fact>
+    Public Sub Screen_EachRowIsJudgedOnItsOwnCells()
+        Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
+        Dim strCsv As String = NewFilePath("rows.csv")
+        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns,
+            SheetRow("JK-B", "40", "B", "Clothing", "Jackets", "Jacket J1", "", ""),
+            SheetRow("LP-2", "6", "v", "", "", "Lamp L2", "", ""),
+            SheetRow("LP-3", "7", "v", "Garden", "Lamps", "", "", ""),
+            SheetRow("MG-C", "8", "c", "Kitchen", "Mugs", "Mug M1", "", "")}.Select(Function(r) String.Join(",", r)))
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            ImportFile(c, strDB, strCsv, 1)
+        End Using
+        ' Only Mug M1 gets a base version added.
+        Assert.Equal({"JK-B", "MG-C"}, Execute(strDB, "SELECT V_CodeNumber FROM tblNorleviaVersions WHERE V_CodeNumber NOT LIKE '%_Base' ORDER BY V_CodeNumber").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal(1L, usrMainDataFileUpdate.intAddedBaseVersions)
+    End Sub
+
+    <Fact>
+    Public Sub Screen_AFileWithOnlyItsHeadingRowImportsNothingAndFinishes()
+        Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
+        Dim strCsv As String = NewFilePath("products.csv")
+        IO.File.WriteAllLines(strCsv, {String.Join(",", DataColumns)})
+        Using c As New usrMainDataFileUpdate()
+            c.LoadUserControl()
+            Assert.Equal({"Transfer Finished: The update is complete"}, ImportFile(c, strDB, strCsv, 1))
+        End Using
+        Assert.Equal(0L, CLng(Scalar(strDB, "SELECT COUNT(*) FROM tblNorleviaVersions")))
     End Sub
 
 #End Region

@@ -137,4 +137,38 @@ Public Class ExecuteSqlResetPasswordTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ResetPasswordWithoutAnAdminUserReportsNoReset()
+        Dim strDB As String = NewNorleviaDb("er", "2.9")
+        Execute(strDB, "DELETE FROM tblNorleviaAdminTooLUser")
+        Using c As New usrMainResetPassword()
+            c.LoadUserControl()
+            Dim strConfig As String = WebConfig("s4lt")
+            Assert.Empty(MessageBoxesOf(Sub() LoadHashSalt(c, strConfig)))
+            c.DatabaseDetails.ServerName = SERVER
+            c.DatabaseDetails.DatabaseName = strDB
+            c.DatabaseDetails.UserName = "sa"
+            c.DatabaseDetails.Password = "pw"
+            Assert.Empty(MessageBoxesOf(AddressOf c.DatabaseDetails.TestConnection))
+            Assert.Equal("Missing Username", c.UsernameValue.Text)
+
+            Assert.StartsWith("E R R O R : PASSWORD RESET ISSUE: ", Assert.Single(MessageBoxesOf(Sub() Click(c.ResetButton))))
+            Assert.Equal("-", c.PasswordValue.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteSqlReportsARejectedLoginInTheLog()
+        Dim t As String = ExecTestTable()
+        Using c As New usrMainExecuteSQL()
+            Connect(c.UsrDatabaseDetails)
+            c.txtFileName.Text = ScriptFile("UPDATE " & t & " SET Name = N'two' WHERE ID = 1")
+            ' The server refuses the login to a database it does not hold.
+            c.UsrDatabaseDetails.DatabaseName = "er_missing"
+            Assert.Empty(MessageBoxesOf(Sub() Click(c.btnExecuteSQL)))
+            Assert.Contains("Error while execute you query:", c.txtLog.Text)
+            Assert.Equal("1=one,3=three", ExecTestRows(t))
+        End Using
+    End Sub
+
 End Class

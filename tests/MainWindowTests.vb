@@ -83,4 +83,18 @@ Public Class MainWindowTests
         Assert.Contains("/MODE:[ignore|update|deleteall]", strText)
         Assert.Contains("UNKNOWN PARAMETER ->/bogus:1", strText)
     End Sub
+
+    <Fact>
+    Public Sub EditConnectionAttachesTheMdfFileAsAUserInstance()
+        Using frm As New frmEditConnection
+            frm.objDTConnection = Nothing
+            frm.SQLServerOnly = True
+            frm.ServerName = ".\SQLEXPRESS"
+            frm.UseWindowsAuthentication = True
+            frm.UseUserInstance = True
+            frm.DatabaseName = "C:\data\shop.mdf"
+            Assert.Equal("Data Source=.\SQLEXPRESS;AttachDbFilename=C:\data\shop.mdf;User Instance=True;Integrated Security=True", frm.ConnectionString)
+        End Using
+    End Sub
+
 End Class

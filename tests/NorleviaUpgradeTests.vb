@@ -30,8 +30,8 @@ Public Class NorleviaUpgradeTests
 
 
     ''' <summary>Steps 1 to 4 as a user takes them: test source, Next, test destination, Next,
-    ''' import option, Upgrade. Returns the message boxes shown.</summary>
-    Private Shared Function RunUpgrade(strSource As String, strDestination As String, intOption As Integer) As List(Of String)
+    ''' import option, then beforeUpgrade's steps, Upgrade. Returns the message boxes shown.</summary>
+    Private Shared Function RunUpgrade(strSource As String, strDestination As String, intOption As Integer, Optional beforeUpgrade As Action(Of usrMainNorleviaUpgrade) = Nothing) As List(Of String)
         Using frm As New Form, c As New usrMainNorleviaUpgrade
             frm.Controls.Add(c)
             frm.Show()
@@ -46,6 +46,7 @@ Public Class NorleviaUpgradeTests
                                           item.Item3.PerformClick()
                                       Next
                                       c.cmbImportOptions.SelectedIndex = intOption
+                                      If beforeUpgrade IsNot Nothing Then beforeUpgrade(c)
                                       c.btnUpgrade.PerformClick()
                                   End Sub)
         End Using
@@ -83,6 +84,22 @@ Public Class NorleviaUpgradeTests
 
         RunUpgrade(strSource, strDestination, 2)
         Assert.Equal("11,m;12,o;99,", Rows(strDestination, "SELECT P_ID, P_Type FROM tblNorleviaProducts ORDER BY P_ID"))
+    End Sub
+
+    <Fact>
+    Public Sub BackToStep2AndForwardKeepsTheTableTicksAndImportOption()
+        Dim strSource As String = NewNorleviaDb("upg", "1.3"), strDestination As String = NewNorleviaDb("upg", "2.9")
+        Rows(strSource, SOURCE_ROWS)
+        Assert.Equal({"Transfer complete: Transfer complete"}, RunUpgrade(strSource, strDestination, 1,
+            Sub(c)
+                c.chkXMLTables.SetItemChecked(c.chkXMLTables.Items.IndexOf("tblNorleviaNews"), False)
+                c.btnBackToStep2.PerformClick()
+                c.btnNextToStep3.PerformClick()
+                Assert.False(c.chkXMLTables.GetItemChecked(c.chkXMLTables.Items.IndexOf("tblNorleviaNews")))
+                Assert.Equal(1, c.cmbImportOptions.SelectedIndex)
+            End Sub).ToArray())
+        Assert.Equal("11;12", Rows(strDestination, "SELECT P_ID FROM tblNorleviaProducts ORDER BY P_ID"))
+        Assert.Equal("0", Rows(strDestination, "SELECT COUNT(*) FROM tblNorleviaNews"))
     End Sub
 
     <Fact>
