@@ -163,7 +163,7 @@ Friend Module CommandLineRunner
                         End If
                         Console.WriteLine(String.Empty)
                         Console.Write(ResourceStrings.GetString(639830541) & strFILENAMEONLY & ResourceStrings.GetString(639830573))
-                        Console.Write(CStr(MyInstances.Current2().GetDataFileUpdateForm().ReadCSVFile(strFILELOCATION, strFILENAMEONLY, frmDataFileUpdate.intNoOfColumns)) & ResourceStrings.GetString(639737991))
+                        Console.Write(CStr(My.Forms.frmDataFileUpdate.ReadCSVFile(strFILELOCATION, strFILENAMEONLY, frmDataFileUpdate.intNoOfColumns)) & ResourceStrings.GetString(639737991))
                         Console.WriteLine(String.Empty)
                         If frmDataFileUpdate.intNoOfColumns >= 29 Then
                             Console.WriteLine(ResourceStrings.GetString(639830560) & CStr(frmDataFileUpdate.intNoOfColumns) & ResourceStrings.GetString(639738053))

@@ -303,7 +303,7 @@ Partial Public Class usrMainFendeviaUpgrade
     End Sub
 
     Private Sub ShowSettingsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunButton.Click
-        MyInstances.Current2.SettingsForm.ShowDialog()
+        My.Forms.frmNorlaZo.ShowDialog()
     End Sub
 
     Private Sub SelectUpgradeTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorsP2Button.Click, ErrorsP4Button.Click
