@@ -325,7 +325,7 @@ Public Class DatabaseConnectionControl
 
                 xmlDoc.Save(_xmlFile)
                 Dim sts As My.MySettings
-                sts = AppSettings.GetSettings()
+                sts = My.Settings
                 sts.LastUsedDatabaseName = GetDatabaseName()
                 sts.LastUsedServerName = GetServerName()
                 sts.LastUsedCredentials = GetUseWindowsAuth()
@@ -487,7 +487,7 @@ Public Class DatabaseConnectionControl
 
     Private Sub ConnectionDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sts As My.MySettings
-        sts = AppSettings.GetSettings()
+        sts = My.Settings
         SetDatabaseType(sts.LastUsedServerType)
         SetServerName(sts.LastUsedServerName)
         SetUserInstance(sts.LastUsedUserInstanceChecked)

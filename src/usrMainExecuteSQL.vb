@@ -163,7 +163,7 @@ Public Class usrMainExecuteSQL
         btnExecuteSQL.Enabled = False
 
         ' Display previusly saved script file path
-        txtFileName.Text = AppSettings.GetSettings().LastUsedSQLScript
+        txtFileName.Text = My.Settings.LastUsedSQLScript
 
     End Sub
 
@@ -172,9 +172,9 @@ Public Class usrMainExecuteSQL
     ''' </summary>
     Private Sub usrMainExecuteSQL_Closing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleDestroyed
         ' Save last used script file path
-        AppSettings.GetSettings().LastUsedSQLScript = txtFileName.Text
+        My.Settings.LastUsedSQLScript = txtFileName.Text
         ' Save setting
-        AppSettings.GetSettings().Save()
+        My.Settings.Save()
     End Sub
 
     Private Sub lnkLogFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lnkLogFile.Click
