@@ -53,7 +53,7 @@ Partial Class frmMySQLError
         '
         'IconBox
         '
-        Me.IconBox.Image = CType(ImageResources.GetBitmap3(), System.Drawing.Image)
+        Me.IconBox.Image = Global.NorlaZo.My.Resources.Resources.Info
         Me.IconBox.Location = New System.Drawing.Point(7, 18)
         Me.IconBox.Name = "PictureBox1"
         Me.IconBox.Size = New System.Drawing.Size(53, 50)
