@@ -74,7 +74,7 @@ Module MainModule
         End If
 
         Console.WriteLine(" =============================================")
-        Console.WriteLine(" NORLAZO V" & 2.908D & " COMMAND LINE MODE")
+        Console.WriteLine(" NORLAZO V" & General.DATATOOL_VERSION & " COMMAND LINE MODE")
         Console.WriteLine(" =============================================")
         Console.WriteLine("")
 

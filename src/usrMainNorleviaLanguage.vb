@@ -179,7 +179,6 @@ Public Class usrMainNorleviaLanguage
 
     Private Sub usrConnectionDetails_ConnectionSuccess() Handles usrConnectionDetails.ConnectionSuccess
         'we make label6 select to remove it's selected from database name text input
-        'issue 19584291
         Label6.Select()
 
         ' This connection is kept and reused by ImportXls and GetLanguageStrings.

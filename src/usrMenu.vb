@@ -26,7 +26,7 @@ Public Class usrMenu
         'Here we could call for updates, or do custom version updating if we need
 
         'Version label, so we can see the current version
-        lblVersion.Text = "v" & FormatNumber(2.908D, 3)
+        lblVersion.Text = "v" & FormatNumber(General.DATATOOL_VERSION, 3)
 
         'Load saved connections in here as this is like the splash/first screen the user sees
         DTConnectionManager.LoadConnections()
