@@ -515,7 +515,7 @@ Public Class frmNorleviaLanguage
     ''' <summary>
     ''' Go to view errors
     ''' </summary>
-    Private Sub btnErrorsP2_Click(ByVal sender As System.Object, ByVal e1 As System.EventArgs) Handles BtnErrorsP2.Click
+    Private Sub btnErrorsP2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnErrorsP2.Click
         TcMainContainer.SelectedTab = TbErrors
 
     End Sub

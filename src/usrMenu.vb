@@ -22,7 +22,7 @@ Public Class usrMenu
     ''' <summary>
     ''' FormatNumber with 3 decimals shows the version as "v2.908".
     ''' </summary>
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub usrMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Here we could call for updates, or do custom version updating if we need
 
         'Version label, so we can see the current version

@@ -154,7 +154,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetEnumerator() As IEnumerator
-            Return CType(_reader, IEnumerable).GetEnumerator()
+            Return _reader.GetEnumerator()
         End Function
 
     End Class
