@@ -15,35 +15,35 @@ Partial Public Class usrMainFendeviaUpgrade
 
     ''' <summary>
     ''' Tests the old database by counting tblNorleviaSiteConfig. A MySQL source is reached through
-    ''' ODBC, and any other source through OleDb. _isExporting is True only if that query
+    ''' ODBC, and any other source through OleDb. _isSourceValid is True only if that query
     ''' succeeded.
     ''' </summary>
-    Private Sub RunUpgradeScripts() Handles ValueSource.ConnectionSuccess
+    Private Sub SourceConnectionSuccess() Handles usrSourceDetails.ConnectionSuccess
         Dim strProviderTest As String = "SELECT COUNT(*) FROM tblNorleviaSiteConfig"
-        If ValueSource.DatabaseType = "MySQL" Then
+        If usrSourceDetails.DatabaseType = "MySQL" Then
             _isUpgradeRunning = False
-            _legacyConnection = New Odbc.OdbcConnection(ValueSource.ConnectionString)
-            Dim cmdODBC As New Odbc.OdbcCommand(strProviderTest, _legacyConnection)
+            _odbcConnection = New Odbc.OdbcConnection(usrSourceDetails.ConnectionString)
+            Dim cmdODBC As New Odbc.OdbcCommand(strProviderTest, _odbcConnection)
             Try
                 cmdODBC.Connection.Open()
                 cmdODBC.ExecuteNonQuery()
-                _isExporting = True
+                _isSourceValid = True
             Catch ex As System.Exception
-                _isExporting = False
+                _isSourceValid = False
             Finally
                 If cmdODBC.Connection.State = ConnectionState.Open Then
                     cmdODBC.Connection.Close()
                 End If
             End Try
         Else
-            _accessConnection = New OleDb.OleDbConnection(ValueSource.ConnectionString)
+            _accessConnection = New OleDb.OleDbConnection(usrSourceDetails.ConnectionString)
             Dim cmdOleDb As New OleDb.OleDbCommand(strProviderTest, _accessConnection)
             Try
                 cmdOleDb.Connection.Open()
                 cmdOleDb.ExecuteNonQuery()
-                _isExporting = True
+                _isSourceValid = True
             Catch ex As System.Exception
-                _isExporting = False
+                _isSourceValid = False
             Finally
                 If cmdOleDb.Connection.State = ConnectionState.Open Then
                     cmdOleDb.Connection.Close()
@@ -51,7 +51,7 @@ Partial Public Class usrMainFendeviaUpgrade
             End Try
 
             'if JetOle and can't connect, try again
-            If ValueSource.DatabaseType = "Access" And Not _isExporting Then
+            If usrSourceDetails.DatabaseType = "Access" And Not _isSourceValid Then
                 Try
                     cmdOleDb.CommandText = "SELECT COUNT(*) FROM tblNorleviaSiteConfig"
                     cmdOleDb.Connection.Open()
@@ -72,19 +72,19 @@ Partial Public Class usrMainFendeviaUpgrade
         If _isUpgradeRunning Then
             MsgBox("Soemthing wrong in DB version", MsgBoxStyle.Exclamation, "Warning")
         Else
-            If _isExporting Then
+            If _isSourceValid Then
                 'we can upgrade db
-                CountLabel.Text = "Click Update Database Button to start the upgrade process."
+                lblConnectionStatus.Text = "Click Update Database Button to start the upgrade process."
                 ' frmImportXML.strResourcesPath has no trailing separator, so one is put before
                 ' the template names.
-                UserNameBox.Text = frmImportXML.strResourcesPath & "\data"
-                PasswordBox.Text = frmImportXML.strResourcesPath & "\Media"
+                txtTemplateXmlPath.Text = frmImportXML.strResourcesPath & "\data"
+                txtLanguageTemplateXmlPath.Text = frmImportXML.strResourcesPath & "\Media"
 
-                ResultGroup.Enabled = True
+                grpDestination.Enabled = True
             Else
                 ' When the old database could not be queried, the options are enabled instead of
                 ' the update button.
-                OptionsGroup.Enabled = True
+                grpTemplates.Enabled = True
             End If
         End If
     End Sub
@@ -93,17 +93,17 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' The start, new-database and log controls are enabled only after the target SQL Server
     ''' answers the same count query.
     ''' </summary>
-    Private Sub ConnectSqlAndEnableControls() Handles ModeSource.ConnectionSuccess
-        Dim cnSQL As New SqlConnection(ModeSource.ConnectionString)
+    Private Sub ConnectSqlAndEnableControls() Handles usrDestinationDetails.ConnectionSuccess
+        Dim cnSQL As New SqlConnection(usrDestinationDetails.ConnectionString)
         Dim cmdSQL As New SqlCommand("SELECT COUNT(*) FROM tblNorleviaSiteConfig", cnSQL)
         Try
             cmdSQL.Connection.Open()
             cmdSQL.ExecuteNonQuery()
 
-            StartButton.Enabled = True
-            EnableCheck.Enabled = True
-            LogGroup.Enabled = True
-            CountLabel.Text &= " Tested OK"
+            btnStartUpgrade.Enabled = True
+            chkCopyFiles.Enabled = True
+            grpWebConfig.Enabled = True
+            lblConnectionStatus.Text &= " Tested OK"
 
         Catch ex As System.Exception
             MsgBox("the smarticket is wrong", MsgBoxStyle.Exclamation, "Warning")
@@ -114,28 +114,28 @@ Partial Public Class usrMainFendeviaUpgrade
         End Try
     End Sub
 
-    Private Sub BrowseForXmlFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub BrowseForXmlFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseLanguageTemplateXml.Click
 
         ImportDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
         ImportDialog.FileName = String.Empty
         ImportDialog.ShowDialog()
-        PasswordBox.Text = ImportDialog.FileName
+        txtLanguageTemplateXmlPath.Text = ImportDialog.FileName
 
     End Sub
-    Private Sub BrowseForSecondFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectButton.Click
+    Private Sub BrowseForSecondFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseTemplateXml.Click
 
         ImportDialog.Filter = "XML Files (*.xml,*.config)|*.xml;*.config"
         ImportDialog.FileName = String.Empty
         ImportDialog.ShowDialog()
-        UserNameBox.Text = ImportDialog.FileName
+        txtTemplateXmlPath.Text = ImportDialog.FileName
 
     End Sub
 
-    Private Sub ToggleDependentControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCheck.CheckedChanged
-        If EnableCheck.Checked Then
-            ConnectionGroup.Enabled = True
+    Private Sub ToggleDependentControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCopyFiles.CheckedChanged
+        If chkCopyFiles.Checked Then
+            grpFileFolders.Enabled = True
         Else
-            ConnectionGroup.Enabled = False
+            grpFileFolders.Enabled = False
             ' Old error icons are cleared so they do not stay next to controls that are now
             ' disabled.
             WarningProvider.Clear()
@@ -143,7 +143,7 @@ Partial Public Class usrMainFendeviaUpgrade
     End Sub
 
     ''' <summary>
-    ''' Copies every file from _exportLogText &amp; strPath into a subfolder of _statusText &amp;
+    ''' Copies every file from _sourceDataFolder &amp; strPath into a subfolder of _targetMediaFolder &amp;
     ''' strDestPath named by the file-name prefix. Paths are joined by plain concatenation, so
     ''' callers must supply the separators. With bolOel False, files already at the destination are
     ''' left as they are.
@@ -153,11 +153,11 @@ Partial Public Class usrMainFendeviaUpgrade
         LogMessage(vbCrLf & "Processing " & strPath & " folder" & vbCrLf, "logInfo")
 
         Dim strFilePath As String
-        If Directory.Exists(_exportLogText & strPath) Then
+        If Directory.Exists(_sourceDataFolder & strPath) Then
             Dim strDestFolder As String
             Dim strFilename As String
 
-            For Each strFilePath In Directory.GetFiles(_exportLogText & strPath)
+            For Each strFilePath In Directory.GetFiles(_sourceDataFolder & strPath)
                 Dim flgVersion As String
                 ' This tests the whole lower-cased path, so any path containing "thumbs.db" is
                 ' skipped.
@@ -174,7 +174,7 @@ Partial Public Class usrMainFendeviaUpgrade
                             flgVersion = "_"
                         End If
 
-                        strDestFolder = _statusText & strDestPath & Strings.Left(strFilename, strFilename.LastIndexOf(flgVersion)) & "\"
+                        strDestFolder = _targetMediaFolder & strDestPath & Strings.Left(strFilename, strFilename.LastIndexOf(flgVersion)) & "\"
 
                         If Not Directory.Exists(strDestFolder) Then
                             'add new folder
@@ -217,11 +217,11 @@ Partial Public Class usrMainFendeviaUpgrade
         Dim intSCTagId As Integer
         Dim strFilename As String
         Dim cmdSQL As SqlCommand
-        If Not Directory.Exists(_exportLogText & strPath) Then
+        If Not Directory.Exists(_sourceDataFolder & strPath) Then
             LogMessage("Source directory does not exist", "logErr")
             Exit Sub
         End If
-        For Each strFilePath In Directory.GetFiles(_exportLogText & strPath)
+        For Each strFilePath In Directory.GetFiles(_sourceDataFolder & strPath)
             If Not strFilePath.ToLower.Contains("thumbs.db") Then
                 ' A new command per file keeps @scID from being added twice to the same parameter
                 ' collection.
@@ -241,7 +241,7 @@ Partial Public Class usrMainFendeviaUpgrade
                     ' file goes under App_Data\0\.
                     intSCTagId = CInt(cmdSQL.ExecuteScalar())
 
-                    strDestFolder = _statusText & "\App_Data\" & intSCTagId & "\"
+                    strDestFolder = _targetMediaFolder & "\App_Data\" & intSCTagId & "\"
 
                     ' The section folder must already exist; only the per-id subfolder is created
                     ' here.
@@ -272,19 +272,19 @@ Partial Public Class usrMainFendeviaUpgrade
     End Sub
 
     ''' <summary>
-    ''' Callers pass the key, not the page name. "Settings" opens ImportTab, "Working" opens
-    ''' SettingsTab and "PostProcessing" opens ExportTab. Unknown keys leave the page unchanged.
+    ''' Callers pass the key, not the page name. "Settings" opens tbProgress, "Working" opens
+    ''' tbErrors and "PostProcessing" opens tbSetup. Unknown keys leave the page unchanged.
     ''' </summary>
     Public Sub ChangeTab(ByVal strTab As String)
         Select Case strTab
             Case "Settings"
-                Me.MainTabs.SelectedTab = Me.ImportTab
+                Me.tcMain.SelectedTab = Me.tbProgress
             Case "Databases"
-                Me.MainTabs.SelectedTab = Me.ResultsTab
+                Me.tcMain.SelectedTab = Me.tbReport
             Case "Working"
-                Me.MainTabs.SelectedTab = Me.SettingsTab
+                Me.tcMain.SelectedTab = Me.tbErrors
             Case "PostProcessing"
-                Me.MainTabs.SelectedTab = Me.ExportTab
+                Me.tcMain.SelectedTab = Me.tbSetup
         End Select
 
     End Sub
@@ -298,27 +298,27 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' the control is shown.
     ''' </summary>
     Private Sub ApplyCompactLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        MainTabs.Location = New Point(MainTabs.Location.X, 50)
-        ValueSource.ConnectionType = "Fendevia Database (Source)"
+        tcMain.Location = New Point(tcMain.Location.X, 50)
+        usrSourceDetails.ConnectionType = "Fendevia Database (Source)"
     End Sub
 
     Private Sub ShowSettingsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunButton.Click
         My.Forms.frmNorlaZo.ShowDialog()
     End Sub
 
-    Private Sub SelectUpgradeTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorsP2Button.Click, ErrorsP4Button.Click
+    Private Sub ShowErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorsP2Button.Click, ErrorsP4Button.Click
         ChangeTab("Working")
     End Sub
 
-    Private Sub SelectImportTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click, MainP3Button.Click, MainP4Button.Click
+    Private Sub ShowMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainP2Button.Click, MainP3Button.Click, MainP4Button.Click
         ChangeTab("PostProcessing")
     End Sub
 
-    Private Sub SelectSettingsTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click, ReportP3Button.Click
+    Private Sub ShowReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportP2Button.Click, ReportP3Button.Click
         ChangeTab("Databases")
     End Sub
 
-    Private Sub SelectSummaryTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryP3Button.Click, SummaryP4Button.Click
+    Private Sub ShowProgress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryP3Button.Click, SummaryP4Button.Click
         ChangeTab("Settings")
     End Sub
 
@@ -341,7 +341,7 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' element whose first attribute is "smarticket". Attributes are read by position, so their
     ''' order in the file matters.
     ''' </summary>
-    Private Sub LoadSourceVersionFromXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub LoadSourceVersionFromXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseWebConfig.Click
         Dim dlgOpen As New OpenFileDialog
         With dlgOpen
             .Title = "Select Webinator upgrade Web.Config file"
@@ -399,23 +399,23 @@ Partial Public Class usrMainFendeviaUpgrade
                 MsgBox("You are trying to upgrade from an outdated version." & vbCrLf & "To upgrade to the latest CactusShop first upgrade to the latest webinator on the old database.", MsgBoxStyle.Exclamation, "Warning")
             ElseIf String.IsNullOrEmpty(Trim(_detectedSourceVersion)) Then
                 MsgBox("There was error getting your webinator version, please correct install or select correct file", MsgBoxStyle.Exclamation, "Warning")
-                ServerBox.Text = String.Empty
+                txtWebConfigPath.Text = String.Empty
             Else
                 'OK carry on
-                With ServerBox
+                With txtWebConfigPath
                     .Focus()
                     .Text = dlgOpen.FileName
                     .SelectionStart = .TextLength
                     .ScrollToCaret()
                 End With
-                StartButton.Focus()
+                btnStartUpgrade.Focus()
                 ValidationProvider.Clear()
 
             End If
         End If
     End Sub
 
-    Private Sub BrowseForSourceFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestButton.Click
+    Private Sub BrowseForSourceFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseSourceFolder.Click
         Dim dlgOpen As New FolderBrowserDialog
 
         With dlgOpen
@@ -426,7 +426,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
         If dlgOpen.ShowDialog = DialogResult.OK Then
             WarningProvider.Clear()
-            With PortBox
+            With txtSourceDataFolder
                 .Focus()
                 .Text = dlgOpen.SelectedPath
                 .SelectionStart = .TextLength
@@ -435,7 +435,7 @@ Partial Public Class usrMainFendeviaUpgrade
         End If
     End Sub
 
-    Private Sub BrowseForTargetFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub BrowseForTargetFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseTargetFolder.Click
         Dim dlgOpen As New FolderBrowserDialog
 
         With dlgOpen
@@ -445,7 +445,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
         If dlgOpen.ShowDialog = DialogResult.OK Then
             WarningProvider.Clear()
-            With DatabaseBox
+            With txtTargetMediaFolder
                 .Focus()
                 .Text = dlgOpen.SelectedPath
                 .SelectionStart = .TextLength
@@ -465,14 +465,14 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' </summary>
     Private Sub LogMessage(ByVal strMsg As String, ByVal bType As String)
         'manage the log maximum lines
-        If NotesBox.Lines.Length >= DatabaseImporter.MaxLogLines Then
-            NotesBox.Text = String.Empty
+        If rtbLog.Lines.Length >= DatabaseImporter.MaxLogLines Then
+            rtbLog.Text = String.Empty
         End If
 
         'Add the log text to the window
-        If Not NotesBox Is Nothing Then
-            NotesBox.AppendText(strMsg)
-            NotesBox.ScrollToCaret()
+        If Not rtbLog Is Nothing Then
+            rtbLog.AppendText(strMsg)
+            rtbLog.ScrollToCaret()
         End If
 
         'log only info and errors for the moment
@@ -486,7 +486,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
     End Sub
 
-    Private Sub LaunchExternalProcess(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileLinkLabel.LinkClicked
+    Private Sub LogFileLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogFileLinkLabel.LinkClicked
         Try
             System.Diagnostics.Process.Start(DatabaseImporter.LogFilePath)
         Catch ex As System.Exception

@@ -8,57 +8,57 @@ Partial Class usrMainFendeviaUpgrade
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(usrMainFendeviaUpgrade))
-        Me.StartButton = New System.Windows.Forms.Button()
-        Me.MainTabs = New System.Windows.Forms.TabControl()
-        Me.ExportTab = New System.Windows.Forms.TabPage()
+        Me.btnStartUpgrade = New System.Windows.Forms.Button()
+        Me.tcMain = New System.Windows.Forms.TabControl()
+        Me.tbSetup = New System.Windows.Forms.TabPage()
         Me.RunButton = New System.Windows.Forms.Button()
-        Me.CountLabel = New System.Windows.Forms.Label()
-        Me.EnableCheck = New System.Windows.Forms.CheckBox()
-        Me.ConnectionGroup = New System.Windows.Forms.GroupBox()
-        Me.CloseButton = New System.Windows.Forms.Button()
-        Me.DatabaseBox = New System.Windows.Forms.TextBox()
-        Me.DatabaseLabel = New System.Windows.Forms.Label()
-        Me.TestButton = New System.Windows.Forms.Button()
-        Me.PortBox = New System.Windows.Forms.TextBox()
-        Me.PortLabel = New System.Windows.Forms.Label()
-        Me.LogGroup = New System.Windows.Forms.GroupBox()
-        Me.ServerBox = New System.Windows.Forms.TextBox()
-        Me.BrowseButton = New System.Windows.Forms.Button()
+        Me.lblConnectionStatus = New System.Windows.Forms.Label()
+        Me.chkCopyFiles = New System.Windows.Forms.CheckBox()
+        Me.grpFileFolders = New System.Windows.Forms.GroupBox()
+        Me.btnBrowseTargetFolder = New System.Windows.Forms.Button()
+        Me.txtTargetMediaFolder = New System.Windows.Forms.TextBox()
+        Me.lblTargetMediaFolder = New System.Windows.Forms.Label()
+        Me.btnBrowseSourceFolder = New System.Windows.Forms.Button()
+        Me.txtSourceDataFolder = New System.Windows.Forms.TextBox()
+        Me.lblSourceDataFolder = New System.Windows.Forms.Label()
+        Me.grpWebConfig = New System.Windows.Forms.GroupBox()
+        Me.txtWebConfigPath = New System.Windows.Forms.TextBox()
+        Me.btnBrowseWebConfig = New System.Windows.Forms.Button()
         Me.FooterPanel = New System.Windows.Forms.Panel()
-        Me.OptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.PasswordLabel = New System.Windows.Forms.Label()
-        Me.SelectButton = New System.Windows.Forms.Button()
-        Me.UserNameLabel = New System.Windows.Forms.Label()
-        Me.CancelButton = New System.Windows.Forms.Button()
-        Me.PasswordBox = New System.Windows.Forms.TextBox()
-        Me.UserNameBox = New System.Windows.Forms.TextBox()
-        Me.CredentialsGroup = New System.Windows.Forms.GroupBox()
-        Me.ValueSource = New NorlaZo.usrDatabaseDetails()
-        Me.ResultGroup = New System.Windows.Forms.GroupBox()
-        Me.ModeSource = New NorlaZo.usrDatabaseDetails()
-        Me.ImportTab = New System.Windows.Forms.TabPage()
+        Me.grpTemplates = New System.Windows.Forms.GroupBox()
+        Me.lblTemplateXmlPath = New System.Windows.Forms.Label()
+        Me.btnBrowseTemplateXml = New System.Windows.Forms.Button()
+        Me.lblLanguageTemplateXmlPath = New System.Windows.Forms.Label()
+        Me.btnBrowseLanguageTemplateXml = New System.Windows.Forms.Button()
+        Me.txtLanguageTemplateXmlPath = New System.Windows.Forms.TextBox()
+        Me.txtTemplateXmlPath = New System.Windows.Forms.TextBox()
+        Me.grpSource = New System.Windows.Forms.GroupBox()
+        Me.usrSourceDetails = New NorlaZo.usrDatabaseDetails()
+        Me.grpDestination = New System.Windows.Forms.GroupBox()
+        Me.usrDestinationDetails = New NorlaZo.usrDatabaseDetails()
+        Me.tbProgress = New System.Windows.Forms.TabPage()
         Me.LogFileLinkLabel = New System.Windows.Forms.LinkLabel()
-        Me.HelpButton = New System.Windows.Forms.Button()
+        Me.ReportP2Button = New System.Windows.Forms.Button()
         Me.ErrorsP2Button = New System.Windows.Forms.Button()
-        Me.ResetButton = New System.Windows.Forms.Button()
+        Me.MainP2Button = New System.Windows.Forms.Button()
         Me.DetailProgressLabel = New System.Windows.Forms.Label()
         Me.MainProgressLabel = New System.Windows.Forms.Label()
         Me.MainProgress = New System.Windows.Forms.ProgressBar()
         Me.DetailProgress = New System.Windows.Forms.ProgressBar()
-        Me.NotesBox = New System.Windows.Forms.RichTextBox()
-        Me.SettingsTab = New System.Windows.Forms.TabPage()
+        Me.rtbLog = New System.Windows.Forms.RichTextBox()
+        Me.tbErrors = New System.Windows.Forms.TabPage()
         Me.ReportP3Button = New System.Windows.Forms.Button()
         Me.SummaryP3Button = New System.Windows.Forms.Button()
         Me.MainP3Button = New System.Windows.Forms.Button()
-        Me.ItemList = New System.Windows.Forms.ListBox()
-        Me.LogBox = New System.Windows.Forms.RichTextBox()
-        Me.ResultsTab = New System.Windows.Forms.TabPage()
+        Me.lstErrors = New System.Windows.Forms.ListBox()
+        Me.txtErrorDetail = New System.Windows.Forms.RichTextBox()
+        Me.tbReport = New System.Windows.Forms.TabPage()
         Me.ErrorsP4Button = New System.Windows.Forms.Button()
         Me.SummaryP4Button = New System.Windows.Forms.Button()
         Me.MainP4Button = New System.Windows.Forms.Button()
-        Me.SourcePathBox = New System.Windows.Forms.TextBox()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.ResultsView = New System.Windows.Forms.ListView()
+        Me.txtTablesTransferred = New System.Windows.Forms.TextBox()
+        Me.lblTablesTransferred = New System.Windows.Forms.Label()
+        Me.lvReport = New System.Windows.Forms.ListView()
         Me.NameColumn = New System.Windows.Forms.ColumnHeader()
         Me.PriceColumn = New System.Windows.Forms.ColumnHeader()
         Me.StockColumn = New System.Windows.Forms.ColumnHeader()
@@ -75,61 +75,61 @@ Partial Class usrMainFendeviaUpgrade
         Me.ButtonPanel = New System.Windows.Forms.Panel()
         Me.NoticeLabel = New System.Windows.Forms.Label()
         Me.HintLabel = New System.Windows.Forms.Label()
-        Me.MainTabs.SuspendLayout()
-        Me.ExportTab.SuspendLayout()
-        Me.ConnectionGroup.SuspendLayout()
-        Me.LogGroup.SuspendLayout()
+        Me.tcMain.SuspendLayout()
+        Me.tbSetup.SuspendLayout()
+        Me.grpFileFolders.SuspendLayout()
+        Me.grpWebConfig.SuspendLayout()
         Me.FooterPanel.SuspendLayout()
-        Me.OptionsGroup.SuspendLayout()
-        Me.CredentialsGroup.SuspendLayout()
-        Me.ResultGroup.SuspendLayout()
-        Me.ImportTab.SuspendLayout()
-        Me.SettingsTab.SuspendLayout()
-        Me.ResultsTab.SuspendLayout()
+        Me.grpTemplates.SuspendLayout()
+        Me.grpSource.SuspendLayout()
+        Me.grpDestination.SuspendLayout()
+        Me.tbProgress.SuspendLayout()
+        Me.tbErrors.SuspendLayout()
+        Me.tbReport.SuspendLayout()
         CType(Me.ValidationProvider, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WarningProvider, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ButtonPanel.SuspendLayout()
         Me.SuspendLayout()
         '
-        'StartButton
+        'btnStartUpgrade
         '
-        Me.StartButton.Enabled = False
-        Me.StartButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.StartButton.Location = New System.Drawing.Point(569, 472)
-        Me.StartButton.Name = "btn_Close"
-        Me.StartButton.Size = New System.Drawing.Size(94, 33)
-        Me.StartButton.TabIndex = 0
-        Me.StartButton.Text = "Close"
-        Me.StartButton.UseVisualStyleBackColor = True
+        Me.btnStartUpgrade.Enabled = False
+        Me.btnStartUpgrade.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.btnStartUpgrade.Location = New System.Drawing.Point(569, 472)
+        Me.btnStartUpgrade.Name = "btn_Close"
+        Me.btnStartUpgrade.Size = New System.Drawing.Size(94, 33)
+        Me.btnStartUpgrade.TabIndex = 0
+        Me.btnStartUpgrade.Text = "Close"
+        Me.btnStartUpgrade.UseVisualStyleBackColor = True
         '
-        'MainTabs
+        'tcMain
         '
-        Me.MainTabs.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
-        Me.MainTabs.Controls.Add(Me.ExportTab)
-        Me.MainTabs.Controls.Add(Me.ImportTab)
-        Me.MainTabs.Controls.Add(Me.SettingsTab)
-        Me.MainTabs.Controls.Add(Me.ResultsTab)
-        Me.MainTabs.Location = New System.Drawing.Point(6, 77)
-        Me.MainTabs.Name = "TabControl1"
-        Me.MainTabs.SelectedIndex = 0
-        Me.MainTabs.Size = New System.Drawing.Size(671, 567)
-        Me.MainTabs.TabIndex = 2
+        Me.tcMain.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
+        Me.tcMain.Controls.Add(Me.tbSetup)
+        Me.tcMain.Controls.Add(Me.tbProgress)
+        Me.tcMain.Controls.Add(Me.tbErrors)
+        Me.tcMain.Controls.Add(Me.tbReport)
+        Me.tcMain.Location = New System.Drawing.Point(6, 77)
+        Me.tcMain.Name = "TabControl1"
+        Me.tcMain.SelectedIndex = 0
+        Me.tcMain.Size = New System.Drawing.Size(671, 567)
+        Me.tcMain.TabIndex = 2
         '
-        'ExportTab
+        'tbSetup
         '
-        Me.ExportTab.BackColor = System.Drawing.Color.Transparent
-        Me.ExportTab.Controls.Add(Me.RunButton)
-        Me.ExportTab.Controls.Add(Me.CountLabel)
-        Me.ExportTab.Controls.Add(Me.EnableCheck)
-        Me.ExportTab.Controls.Add(Me.ConnectionGroup)
-        Me.ExportTab.Controls.Add(Me.LogGroup)
-        Me.ExportTab.Controls.Add(Me.StartButton)
-        Me.ExportTab.Controls.Add(Me.FooterPanel)
-        Me.ExportTab.Location = New System.Drawing.Point(4, 25)
-        Me.ExportTab.Name = "TabPage1"
-        Me.ExportTab.Size = New System.Drawing.Size(663, 538)
-        Me.ExportTab.TabIndex = 3
-        Me.ExportTab.Text = "Setup"
+        Me.tbSetup.BackColor = System.Drawing.Color.Transparent
+        Me.tbSetup.Controls.Add(Me.RunButton)
+        Me.tbSetup.Controls.Add(Me.lblConnectionStatus)
+        Me.tbSetup.Controls.Add(Me.chkCopyFiles)
+        Me.tbSetup.Controls.Add(Me.grpFileFolders)
+        Me.tbSetup.Controls.Add(Me.grpWebConfig)
+        Me.tbSetup.Controls.Add(Me.btnStartUpgrade)
+        Me.tbSetup.Controls.Add(Me.FooterPanel)
+        Me.tbSetup.Location = New System.Drawing.Point(4, 25)
+        Me.tbSetup.Name = "TabPage1"
+        Me.tbSetup.Size = New System.Drawing.Size(663, 538)
+        Me.tbSetup.TabIndex = 3
+        Me.tbSetup.Text = "Setup"
         '
         'RunButton
         '
@@ -142,294 +142,294 @@ Partial Class usrMainFendeviaUpgrade
         Me.RunButton.UseVisualStyleBackColor = True
         Me.RunButton.Visible = False
         '
-        'CountLabel
+        'lblConnectionStatus
         '
-        Me.CountLabel.BackColor = System.Drawing.Color.Transparent
-        Me.CountLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel.Location = New System.Drawing.Point(338, 472)
-        Me.CountLabel.Name = "Label3"
-        Me.CountLabel.Size = New System.Drawing.Size(225, 35)
-        Me.CountLabel.TabIndex = 8
+        Me.lblConnectionStatus.BackColor = System.Drawing.Color.Transparent
+        Me.lblConnectionStatus.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblConnectionStatus.Location = New System.Drawing.Point(338, 472)
+        Me.lblConnectionStatus.Name = "Label3"
+        Me.lblConnectionStatus.Size = New System.Drawing.Size(225, 35)
+        Me.lblConnectionStatus.TabIndex = 8
         '
-        'EnableCheck
+        'chkCopyFiles
         '
-        Me.EnableCheck.AutoSize = True
-        Me.EnableCheck.BackColor = System.Drawing.Color.Transparent
-        Me.EnableCheck.Enabled = False
-        Me.EnableCheck.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EnableCheck.Location = New System.Drawing.Point(15, 391)
-        Me.EnableCheck.Name = "chk_SEO"
-        Me.EnableCheck.Size = New System.Drawing.Size(120, 17)
-        Me.EnableCheck.TabIndex = 18
-        Me.EnableCheck.Text = "SEO Tagging Step"
-        Me.EnableCheck.UseVisualStyleBackColor = False
+        Me.chkCopyFiles.AutoSize = True
+        Me.chkCopyFiles.BackColor = System.Drawing.Color.Transparent
+        Me.chkCopyFiles.Enabled = False
+        Me.chkCopyFiles.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkCopyFiles.Location = New System.Drawing.Point(15, 391)
+        Me.chkCopyFiles.Name = "chk_SEO"
+        Me.chkCopyFiles.Size = New System.Drawing.Size(120, 17)
+        Me.chkCopyFiles.TabIndex = 18
+        Me.chkCopyFiles.Text = "SEO Tagging Step"
+        Me.chkCopyFiles.UseVisualStyleBackColor = False
         '
-        'ConnectionGroup
+        'grpFileFolders
         '
-        Me.ConnectionGroup.BackColor = System.Drawing.SystemColors.Control
-        Me.ConnectionGroup.Controls.Add(Me.CloseButton)
-        Me.ConnectionGroup.Controls.Add(Me.DatabaseBox)
-        Me.ConnectionGroup.Controls.Add(Me.DatabaseLabel)
-        Me.ConnectionGroup.Controls.Add(Me.TestButton)
-        Me.ConnectionGroup.Controls.Add(Me.PortBox)
-        Me.ConnectionGroup.Controls.Add(Me.PortLabel)
-        Me.ConnectionGroup.Enabled = False
-        Me.ConnectionGroup.Location = New System.Drawing.Point(3, 392)
-        Me.ConnectionGroup.Name = "GroupBox2"
-        Me.ConnectionGroup.Size = New System.Drawing.Size(660, 67)
-        Me.ConnectionGroup.TabIndex = 17
-        Me.ConnectionGroup.TabStop = False
+        Me.grpFileFolders.BackColor = System.Drawing.SystemColors.Control
+        Me.grpFileFolders.Controls.Add(Me.btnBrowseTargetFolder)
+        Me.grpFileFolders.Controls.Add(Me.txtTargetMediaFolder)
+        Me.grpFileFolders.Controls.Add(Me.lblTargetMediaFolder)
+        Me.grpFileFolders.Controls.Add(Me.btnBrowseSourceFolder)
+        Me.grpFileFolders.Controls.Add(Me.txtSourceDataFolder)
+        Me.grpFileFolders.Controls.Add(Me.lblSourceDataFolder)
+        Me.grpFileFolders.Enabled = False
+        Me.grpFileFolders.Location = New System.Drawing.Point(3, 392)
+        Me.grpFileFolders.Name = "GroupBox2"
+        Me.grpFileFolders.Size = New System.Drawing.Size(660, 67)
+        Me.grpFileFolders.TabIndex = 17
+        Me.grpFileFolders.TabStop = False
         '
-        'CloseButton
+        'btnBrowseTargetFolder
         '
-        Me.CloseButton.BackColor = System.Drawing.Color.Transparent
-        Me.CloseButton.Location = New System.Drawing.Point(583, 35)
-        Me.CloseButton.Name = "btnStep04Process"
-        Me.CloseButton.Size = New System.Drawing.Size(57, 23)
-        Me.CloseButton.TabIndex = 5
-        Me.CloseButton.Text = "Start"
-        Me.CloseButton.UseVisualStyleBackColor = False
+        Me.btnBrowseTargetFolder.BackColor = System.Drawing.Color.Transparent
+        Me.btnBrowseTargetFolder.Location = New System.Drawing.Point(583, 35)
+        Me.btnBrowseTargetFolder.Name = "btnStep04Process"
+        Me.btnBrowseTargetFolder.Size = New System.Drawing.Size(57, 23)
+        Me.btnBrowseTargetFolder.TabIndex = 5
+        Me.btnBrowseTargetFolder.Text = "Start"
+        Me.btnBrowseTargetFolder.UseVisualStyleBackColor = False
         '
-        'DatabaseBox
+        'txtTargetMediaFolder
         '
-        Me.DatabaseBox.Location = New System.Drawing.Point(345, 38)
-        Me.DatabaseBox.Name = "txtMap8_1_1"
-        Me.DatabaseBox.Size = New System.Drawing.Size(232, 20)
-        Me.DatabaseBox.TabIndex = 4
+        Me.txtTargetMediaFolder.Location = New System.Drawing.Point(345, 38)
+        Me.txtTargetMediaFolder.Name = "txtMap8_1_1"
+        Me.txtTargetMediaFolder.Size = New System.Drawing.Size(232, 20)
+        Me.txtTargetMediaFolder.TabIndex = 4
         '
-        'DatabaseLabel
+        'lblTargetMediaFolder
         '
-        Me.DatabaseLabel.AutoSize = True
-        Me.DatabaseLabel.Location = New System.Drawing.Point(342, 22)
-        Me.DatabaseLabel.Name = "mapto8_1_1"
-        Me.DatabaseLabel.Size = New System.Drawing.Size(177, 13)
-        Me.DatabaseLabel.TabIndex = 3
-        Me.DatabaseLabel.Text = "SECOND: Version 8.1.1 database (B)"
+        Me.lblTargetMediaFolder.AutoSize = True
+        Me.lblTargetMediaFolder.Location = New System.Drawing.Point(342, 22)
+        Me.lblTargetMediaFolder.Name = "mapto8_1_1"
+        Me.lblTargetMediaFolder.Size = New System.Drawing.Size(177, 13)
+        Me.lblTargetMediaFolder.TabIndex = 3
+        Me.lblTargetMediaFolder.Text = "SECOND: Version 8.1.1 database (B)"
         '
-        'TestButton
+        'btnBrowseSourceFolder
         '
-        Me.TestButton.BackColor = System.Drawing.Color.Transparent
-        Me.TestButton.Location = New System.Drawing.Point(244, 36)
-        Me.TestButton.Name = "btnRemove"
-        Me.TestButton.Size = New System.Drawing.Size(57, 23)
-        Me.TestButton.TabIndex = 2
-        Me.TestButton.Text = "Start"
-        Me.TestButton.UseVisualStyleBackColor = False
+        Me.btnBrowseSourceFolder.BackColor = System.Drawing.Color.Transparent
+        Me.btnBrowseSourceFolder.Location = New System.Drawing.Point(244, 36)
+        Me.btnBrowseSourceFolder.Name = "btnRemove"
+        Me.btnBrowseSourceFolder.Size = New System.Drawing.Size(57, 23)
+        Me.btnBrowseSourceFolder.TabIndex = 2
+        Me.btnBrowseSourceFolder.Text = "Start"
+        Me.btnBrowseSourceFolder.UseVisualStyleBackColor = False
         '
-        'PortBox
+        'txtSourceDataFolder
         '
-        Me.PortBox.Location = New System.Drawing.Point(6, 37)
-        Me.PortBox.Name = "MapFromFendevia"
-        Me.PortBox.Size = New System.Drawing.Size(232, 20)
-        Me.PortBox.TabIndex = 1
+        Me.txtSourceDataFolder.Location = New System.Drawing.Point(6, 37)
+        Me.txtSourceDataFolder.Name = "MapFromFendevia"
+        Me.txtSourceDataFolder.Size = New System.Drawing.Size(232, 20)
+        Me.txtSourceDataFolder.TabIndex = 1
         '
-        'PortLabel
+        'lblSourceDataFolder
         '
-        Me.PortLabel.AutoSize = True
-        Me.PortLabel.Location = New System.Drawing.Point(6, 22)
-        Me.PortLabel.Name = "Label2"
-        Me.PortLabel.Size = New System.Drawing.Size(180, 13)
-        Me.PortLabel.TabIndex = 0
-        Me.PortLabel.Text = "FIRST: Orginal Fendevia database"
+        Me.lblSourceDataFolder.AutoSize = True
+        Me.lblSourceDataFolder.Location = New System.Drawing.Point(6, 22)
+        Me.lblSourceDataFolder.Name = "Label2"
+        Me.lblSourceDataFolder.Size = New System.Drawing.Size(180, 13)
+        Me.lblSourceDataFolder.TabIndex = 0
+        Me.lblSourceDataFolder.Text = "FIRST: Orginal Fendevia database"
         '
-        'LogGroup
+        'grpWebConfig
         '
-        Me.LogGroup.BackColor = System.Drawing.Color.Transparent
-        Me.LogGroup.Controls.Add(Me.ServerBox)
-        Me.LogGroup.Controls.Add(Me.BrowseButton)
-        Me.LogGroup.Enabled = False
-        Me.LogGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LogGroup.Location = New System.Drawing.Point(3, 466)
-        Me.LogGroup.Name = "GroupBox4"
-        Me.LogGroup.Size = New System.Drawing.Size(317, 47)
-        Me.LogGroup.TabIndex = 16
-        Me.LogGroup.TabStop = False
-        Me.LogGroup.Text = "STEP 03:"
+        Me.grpWebConfig.BackColor = System.Drawing.Color.Transparent
+        Me.grpWebConfig.Controls.Add(Me.txtWebConfigPath)
+        Me.grpWebConfig.Controls.Add(Me.btnBrowseWebConfig)
+        Me.grpWebConfig.Enabled = False
+        Me.grpWebConfig.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grpWebConfig.Location = New System.Drawing.Point(3, 466)
+        Me.grpWebConfig.Name = "GroupBox4"
+        Me.grpWebConfig.Size = New System.Drawing.Size(317, 47)
+        Me.grpWebConfig.TabIndex = 16
+        Me.grpWebConfig.TabStop = False
+        Me.grpWebConfig.Text = "STEP 03:"
         '
-        'ServerBox
+        'txtWebConfigPath
         '
-        Me.ServerBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ServerBox.Location = New System.Drawing.Point(7, 19)
-        Me.ServerBox.Name = "MapTo8_0_6"
-        Me.ServerBox.Size = New System.Drawing.Size(231, 20)
-        Me.ServerBox.TabIndex = 0
+        Me.txtWebConfigPath.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtWebConfigPath.Location = New System.Drawing.Point(7, 19)
+        Me.txtWebConfigPath.Name = "MapTo8_0_6"
+        Me.txtWebConfigPath.Size = New System.Drawing.Size(231, 20)
+        Me.txtWebConfigPath.TabIndex = 0
         '
-        'BrowseButton
+        'btnBrowseWebConfig
         '
-        Me.BrowseButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowseButton.Location = New System.Drawing.Point(244, 18)
-        Me.BrowseButton.Name = "btnMap806"
-        Me.BrowseButton.Size = New System.Drawing.Size(57, 23)
-        Me.BrowseButton.TabIndex = 1
-        Me.BrowseButton.Text = "Start"
-        Me.BrowseButton.UseVisualStyleBackColor = True
+        Me.btnBrowseWebConfig.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBrowseWebConfig.Location = New System.Drawing.Point(244, 18)
+        Me.btnBrowseWebConfig.Name = "btnMap806"
+        Me.btnBrowseWebConfig.Size = New System.Drawing.Size(57, 23)
+        Me.btnBrowseWebConfig.TabIndex = 1
+        Me.btnBrowseWebConfig.Text = "Start"
+        Me.btnBrowseWebConfig.UseVisualStyleBackColor = True
         '
         'FooterPanel
         '
         Me.FooterPanel.BackColor = System.Drawing.SystemColors.Control
-        Me.FooterPanel.Controls.Add(Me.OptionsGroup)
-        Me.FooterPanel.Controls.Add(Me.CredentialsGroup)
-        Me.FooterPanel.Controls.Add(Me.ResultGroup)
+        Me.FooterPanel.Controls.Add(Me.grpTemplates)
+        Me.FooterPanel.Controls.Add(Me.grpSource)
+        Me.FooterPanel.Controls.Add(Me.grpDestination)
         Me.FooterPanel.Location = New System.Drawing.Point(3, 0)
         Me.FooterPanel.Name = "Panel1"
         Me.FooterPanel.Size = New System.Drawing.Size(682, 393)
         Me.FooterPanel.TabIndex = 14
         '
-        'OptionsGroup
+        'grpTemplates
         '
-        Me.OptionsGroup.Controls.Add(Me.PasswordLabel)
-        Me.OptionsGroup.Controls.Add(Me.SelectButton)
-        Me.OptionsGroup.Controls.Add(Me.UserNameLabel)
-        Me.OptionsGroup.Controls.Add(Me.CancelButton)
-        Me.OptionsGroup.Controls.Add(Me.PasswordBox)
-        Me.OptionsGroup.Controls.Add(Me.UserNameBox)
-        Me.OptionsGroup.Enabled = False
-        Me.OptionsGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.OptionsGroup.Location = New System.Drawing.Point(555, 196)
-        Me.OptionsGroup.Name = "GroupBox8"
-        Me.OptionsGroup.Size = New System.Drawing.Size(657, 78)
-        Me.OptionsGroup.TabIndex = 12
-        Me.OptionsGroup.TabStop = False
-        Me.OptionsGroup.Text = "GroupBox8"
-        Me.OptionsGroup.Visible = False
+        Me.grpTemplates.Controls.Add(Me.lblTemplateXmlPath)
+        Me.grpTemplates.Controls.Add(Me.btnBrowseTemplateXml)
+        Me.grpTemplates.Controls.Add(Me.lblLanguageTemplateXmlPath)
+        Me.grpTemplates.Controls.Add(Me.btnBrowseLanguageTemplateXml)
+        Me.grpTemplates.Controls.Add(Me.txtLanguageTemplateXmlPath)
+        Me.grpTemplates.Controls.Add(Me.txtTemplateXmlPath)
+        Me.grpTemplates.Enabled = False
+        Me.grpTemplates.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.grpTemplates.Location = New System.Drawing.Point(555, 196)
+        Me.grpTemplates.Name = "GroupBox8"
+        Me.grpTemplates.Size = New System.Drawing.Size(657, 78)
+        Me.grpTemplates.TabIndex = 12
+        Me.grpTemplates.TabStop = False
+        Me.grpTemplates.Text = "GroupBox8"
+        Me.grpTemplates.Visible = False
         '
-        'PasswordLabel
+        'lblTemplateXmlPath
         '
-        Me.PasswordLabel.AutoSize = True
-        Me.PasswordLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
-        Me.PasswordLabel.Location = New System.Drawing.Point(63, 57)
-        Me.PasswordLabel.Name = "Label1"
-        Me.PasswordLabel.Size = New System.Drawing.Size(118, 13)
-        Me.PasswordLabel.TabIndex = 6
-        Me.PasswordLabel.Text = ""
+        Me.lblTemplateXmlPath.AutoSize = True
+        Me.lblTemplateXmlPath.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
+        Me.lblTemplateXmlPath.Location = New System.Drawing.Point(63, 57)
+        Me.lblTemplateXmlPath.Name = "Label1"
+        Me.lblTemplateXmlPath.Size = New System.Drawing.Size(118, 13)
+        Me.lblTemplateXmlPath.TabIndex = 6
+        Me.lblTemplateXmlPath.Text = ""
         '
-        'SelectButton
+        'btnBrowseTemplateXml
         '
-        Me.SelectButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
-        Me.SelectButton.Location = New System.Drawing.Point(574, 51)
-        Me.SelectButton.Name = "btnBrowseFolder"
-        Me.SelectButton.Size = New System.Drawing.Size(59, 23)
-        Me.SelectButton.TabIndex = 3
-        Me.SelectButton.Text = "Browse"
-        Me.SelectButton.UseVisualStyleBackColor = True
+        Me.btnBrowseTemplateXml.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
+        Me.btnBrowseTemplateXml.Location = New System.Drawing.Point(574, 51)
+        Me.btnBrowseTemplateXml.Name = "btnBrowseFolder"
+        Me.btnBrowseTemplateXml.Size = New System.Drawing.Size(59, 23)
+        Me.btnBrowseTemplateXml.TabIndex = 3
+        Me.btnBrowseTemplateXml.Text = "Browse"
+        Me.btnBrowseTemplateXml.UseVisualStyleBackColor = True
         '
-        'UserNameLabel
+        'lblLanguageTemplateXmlPath
         '
-        Me.UserNameLabel.AutoSize = True
-        Me.UserNameLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
-        Me.UserNameLabel.Location = New System.Drawing.Point(8, 25)
-        Me.UserNameLabel.Name = "Label6"
-        Me.UserNameLabel.Size = New System.Drawing.Size(174, 13)
-        Me.UserNameLabel.TabIndex = 7
-        Me.UserNameLabel.Text = ""
+        Me.lblLanguageTemplateXmlPath.AutoSize = True
+        Me.lblLanguageTemplateXmlPath.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
+        Me.lblLanguageTemplateXmlPath.Location = New System.Drawing.Point(8, 25)
+        Me.lblLanguageTemplateXmlPath.Name = "Label6"
+        Me.lblLanguageTemplateXmlPath.Size = New System.Drawing.Size(174, 13)
+        Me.lblLanguageTemplateXmlPath.TabIndex = 7
+        Me.lblLanguageTemplateXmlPath.Text = ""
         '
-        'CancelButton
+        'btnBrowseLanguageTemplateXml
         '
-        Me.CancelButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
-        Me.CancelButton.Location = New System.Drawing.Point(574, 20)
-        Me.CancelButton.Name = "Button5"
-        Me.CancelButton.Size = New System.Drawing.Size(59, 23)
-        Me.CancelButton.TabIndex = 1
-        Me.CancelButton.Text = "Browse"
-        Me.CancelButton.UseVisualStyleBackColor = True
+        Me.btnBrowseLanguageTemplateXml.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
+        Me.btnBrowseLanguageTemplateXml.Location = New System.Drawing.Point(574, 20)
+        Me.btnBrowseLanguageTemplateXml.Name = "Button5"
+        Me.btnBrowseLanguageTemplateXml.Size = New System.Drawing.Size(59, 23)
+        Me.btnBrowseLanguageTemplateXml.TabIndex = 1
+        Me.btnBrowseLanguageTemplateXml.Text = "Browse"
+        Me.btnBrowseLanguageTemplateXml.UseVisualStyleBackColor = True
         '
-        'PasswordBox
+        'txtLanguageTemplateXmlPath
         '
-        Me.PasswordBox.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.PasswordBox.Location = New System.Drawing.Point(183, 21)
-        Me.PasswordBox.Name = "txt_domain"
-        Me.PasswordBox.ReadOnly = True
-        Me.PasswordBox.Size = New System.Drawing.Size(385, 21)
-        Me.PasswordBox.TabIndex = 0
+        Me.txtLanguageTemplateXmlPath.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.txtLanguageTemplateXmlPath.Location = New System.Drawing.Point(183, 21)
+        Me.txtLanguageTemplateXmlPath.Name = "txt_domain"
+        Me.txtLanguageTemplateXmlPath.ReadOnly = True
+        Me.txtLanguageTemplateXmlPath.Size = New System.Drawing.Size(385, 21)
+        Me.txtLanguageTemplateXmlPath.TabIndex = 0
         '
-        'UserNameBox
+        'txtTemplateXmlPath
         '
-        Me.UserNameBox.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.UserNameBox.Location = New System.Drawing.Point(183, 53)
-        Me.UserNameBox.Name = "txt_Link"
-        Me.UserNameBox.ReadOnly = True
-        Me.UserNameBox.Size = New System.Drawing.Size(385, 21)
-        Me.UserNameBox.TabIndex = 2
+        Me.txtTemplateXmlPath.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.txtTemplateXmlPath.Location = New System.Drawing.Point(183, 53)
+        Me.txtTemplateXmlPath.Name = "txt_Link"
+        Me.txtTemplateXmlPath.ReadOnly = True
+        Me.txtTemplateXmlPath.Size = New System.Drawing.Size(385, 21)
+        Me.txtTemplateXmlPath.TabIndex = 2
         '
-        'CredentialsGroup
+        'grpSource
         '
-        Me.CredentialsGroup.Controls.Add(Me.ValueSource)
-        Me.CredentialsGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.CredentialsGroup.Location = New System.Drawing.Point(0, 3)
-        Me.CredentialsGroup.Name = "gbDatabase"
-        Me.CredentialsGroup.Size = New System.Drawing.Size(660, 187)
-        Me.CredentialsGroup.TabIndex = 13
-        Me.CredentialsGroup.TabStop = False
-        Me.CredentialsGroup.Text = "STEP 01: SQL SERVER"
+        Me.grpSource.Controls.Add(Me.usrSourceDetails)
+        Me.grpSource.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.grpSource.Location = New System.Drawing.Point(0, 3)
+        Me.grpSource.Name = "gbDatabase"
+        Me.grpSource.Size = New System.Drawing.Size(660, 187)
+        Me.grpSource.TabIndex = 13
+        Me.grpSource.TabStop = False
+        Me.grpSource.Text = "STEP 01: SQL SERVER"
         '
-        'ValueSource
+        'usrSourceDetails
         '
-        Me.ValueSource.BackColor = System.Drawing.Color.Transparent
-        Me.ValueSource.DatabaseName = String.Empty
-        Me.ValueSource.DatabaseType = ""
-        Me.ValueSource.Location = New System.Drawing.Point(12, 12)
-        Me.ValueSource.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.ValueSource.Name = "rbSqlServer2008"
-        Me.ValueSource.Password = String.Empty
-        Me.ValueSource.Port = 21
-        Me.ValueSource.ServerName = String.Empty
-        Me.ValueSource.Size = New System.Drawing.Size(628, 169)
-        Me.ValueSource.SQLServerOnly = False
-        Me.ValueSource.FendeviaConnection = True
-        Me.ValueSource.TabIndex = 0
-        Me.ValueSource.UserName = String.Empty
-        Me.ValueSource.UseUserInstance = False
-        Me.ValueSource.UseWindowsAuthentication = False
+        Me.usrSourceDetails.BackColor = System.Drawing.Color.Transparent
+        Me.usrSourceDetails.DatabaseName = String.Empty
+        Me.usrSourceDetails.DatabaseType = ""
+        Me.usrSourceDetails.Location = New System.Drawing.Point(12, 12)
+        Me.usrSourceDetails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.usrSourceDetails.Name = "rbSqlServer2008"
+        Me.usrSourceDetails.Password = String.Empty
+        Me.usrSourceDetails.Port = 21
+        Me.usrSourceDetails.ServerName = String.Empty
+        Me.usrSourceDetails.Size = New System.Drawing.Size(628, 169)
+        Me.usrSourceDetails.SQLServerOnly = False
+        Me.usrSourceDetails.FendeviaConnection = True
+        Me.usrSourceDetails.TabIndex = 0
+        Me.usrSourceDetails.UserName = String.Empty
+        Me.usrSourceDetails.UseUserInstance = False
+        Me.usrSourceDetails.UseWindowsAuthentication = False
         '
-        'ResultGroup
+        'grpDestination
         '
-        Me.ResultGroup.Controls.Add(Me.ModeSource)
-        Me.ResultGroup.Enabled = False
-        Me.ResultGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ResultGroup.Location = New System.Drawing.Point(0, 196)
-        Me.ResultGroup.Name = "GroupBox3"
-        Me.ResultGroup.Size = New System.Drawing.Size(660, 187)
-        Me.ResultGroup.TabIndex = 15
-        Me.ResultGroup.TabStop = False
-        Me.ResultGroup.Text = "STEP 02:"
+        Me.grpDestination.Controls.Add(Me.usrDestinationDetails)
+        Me.grpDestination.Enabled = False
+        Me.grpDestination.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.grpDestination.Location = New System.Drawing.Point(0, 196)
+        Me.grpDestination.Name = "GroupBox3"
+        Me.grpDestination.Size = New System.Drawing.Size(660, 187)
+        Me.grpDestination.TabIndex = 15
+        Me.grpDestination.TabStop = False
+        Me.grpDestination.Text = "STEP 02:"
         '
-        'ModeSource
+        'usrDestinationDetails
         '
-        Me.ModeSource.BackColor = System.Drawing.Color.Transparent
-        Me.ModeSource.DatabaseName = String.Empty
-        Me.ModeSource.DatabaseType = ""
-        Me.ModeSource.Location = New System.Drawing.Point(12, 12)
-        Me.ModeSource.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
-        Me.ModeSource.Name = "rbNorlevia_Data"
-        Me.ModeSource.Password = String.Empty
-        Me.ModeSource.Port = 21
-        Me.ModeSource.ServerName = String.Empty
-        Me.ModeSource.Size = New System.Drawing.Size(837, 224)
-        Me.ModeSource.SQLServerOnly = True
-        Me.ModeSource.ConnectionType = "Norlevia Database (Destination)"
-        Me.ModeSource.TabIndex = 0
-        Me.ModeSource.UserName = String.Empty
-        Me.ModeSource.UseUserInstance = False
-        Me.ModeSource.UseWindowsAuthentication = False
+        Me.usrDestinationDetails.BackColor = System.Drawing.Color.Transparent
+        Me.usrDestinationDetails.DatabaseName = String.Empty
+        Me.usrDestinationDetails.DatabaseType = ""
+        Me.usrDestinationDetails.Location = New System.Drawing.Point(12, 12)
+        Me.usrDestinationDetails.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
+        Me.usrDestinationDetails.Name = "rbNorlevia_Data"
+        Me.usrDestinationDetails.Password = String.Empty
+        Me.usrDestinationDetails.Port = 21
+        Me.usrDestinationDetails.ServerName = String.Empty
+        Me.usrDestinationDetails.Size = New System.Drawing.Size(837, 224)
+        Me.usrDestinationDetails.SQLServerOnly = True
+        Me.usrDestinationDetails.ConnectionType = "Norlevia Database (Destination)"
+        Me.usrDestinationDetails.TabIndex = 0
+        Me.usrDestinationDetails.UserName = String.Empty
+        Me.usrDestinationDetails.UseUserInstance = False
+        Me.usrDestinationDetails.UseWindowsAuthentication = False
         '
-        'ImportTab
+        'tbProgress
         '
-        Me.ImportTab.BackColor = System.Drawing.Color.Transparent
-        Me.ImportTab.Controls.Add(Me.LogFileLinkLabel)
-        Me.ImportTab.Controls.Add(Me.HelpButton)
-        Me.ImportTab.Controls.Add(Me.ErrorsP2Button)
-        Me.ImportTab.Controls.Add(Me.ResetButton)
-        Me.ImportTab.Controls.Add(Me.DetailProgressLabel)
-        Me.ImportTab.Controls.Add(Me.MainProgressLabel)
-        Me.ImportTab.Controls.Add(Me.MainProgress)
-        Me.ImportTab.Controls.Add(Me.DetailProgress)
-        Me.ImportTab.Controls.Add(Me.NotesBox)
-        Me.ImportTab.Location = New System.Drawing.Point(4, 25)
-        Me.ImportTab.Name = "TabPage2"
-        Me.ImportTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.ImportTab.Size = New System.Drawing.Size(663, 538)
-        Me.ImportTab.TabIndex = 4
-        Me.ImportTab.Text = "View Progress"
+        Me.tbProgress.BackColor = System.Drawing.Color.Transparent
+        Me.tbProgress.Controls.Add(Me.LogFileLinkLabel)
+        Me.tbProgress.Controls.Add(Me.ReportP2Button)
+        Me.tbProgress.Controls.Add(Me.ErrorsP2Button)
+        Me.tbProgress.Controls.Add(Me.MainP2Button)
+        Me.tbProgress.Controls.Add(Me.DetailProgressLabel)
+        Me.tbProgress.Controls.Add(Me.MainProgressLabel)
+        Me.tbProgress.Controls.Add(Me.MainProgress)
+        Me.tbProgress.Controls.Add(Me.DetailProgress)
+        Me.tbProgress.Controls.Add(Me.rtbLog)
+        Me.tbProgress.Location = New System.Drawing.Point(4, 25)
+        Me.tbProgress.Name = "TabPage2"
+        Me.tbProgress.Padding = New System.Windows.Forms.Padding(3)
+        Me.tbProgress.Size = New System.Drawing.Size(663, 538)
+        Me.tbProgress.TabIndex = 4
+        Me.tbProgress.Text = "View Progress"
         '
         'LogFileLinkLabel
         '
@@ -443,16 +443,16 @@ Partial Class usrMainFendeviaUpgrade
         Me.LogFileLinkLabel.Text = "Click on this link to view the log file"
         Me.LogFileLinkLabel.Visible = False
         '
-        'HelpButton
+        'ReportP2Button
         '
-        Me.HelpButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.HelpButton.Location = New System.Drawing.Point(100, 505)
-        Me.HelpButton.Name = "btn_Reset"
-        Me.HelpButton.Size = New System.Drawing.Size(94, 33)
-        Me.HelpButton.TabIndex = 10
-        Me.HelpButton.Text = "Restart"
-        Me.HelpButton.UseVisualStyleBackColor = True
-        Me.HelpButton.Visible = False
+        Me.ReportP2Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.ReportP2Button.Location = New System.Drawing.Point(100, 505)
+        Me.ReportP2Button.Name = "btn_Reset"
+        Me.ReportP2Button.Size = New System.Drawing.Size(94, 33)
+        Me.ReportP2Button.TabIndex = 10
+        Me.ReportP2Button.Text = "Restart"
+        Me.ReportP2Button.UseVisualStyleBackColor = True
+        Me.ReportP2Button.Visible = False
         '
         'ErrorsP2Button
         '
@@ -465,16 +465,16 @@ Partial Class usrMainFendeviaUpgrade
         Me.ErrorsP2Button.UseVisualStyleBackColor = True
         Me.ErrorsP2Button.Visible = False
         '
-        'ResetButton
+        'MainP2Button
         '
-        Me.ResetButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ResetButton.Location = New System.Drawing.Point(0, 505)
-        Me.ResetButton.Name = "btnStart"
-        Me.ResetButton.Size = New System.Drawing.Size(94, 33)
-        Me.ResetButton.TabIndex = 8
-        Me.ResetButton.Text = "Start"
-        Me.ResetButton.UseVisualStyleBackColor = True
-        Me.ResetButton.Visible = False
+        Me.MainP2Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.MainP2Button.Location = New System.Drawing.Point(0, 505)
+        Me.MainP2Button.Name = "btnStart"
+        Me.MainP2Button.Size = New System.Drawing.Size(94, 33)
+        Me.MainP2Button.TabIndex = 8
+        Me.MainP2Button.Text = "Start"
+        Me.MainP2Button.UseVisualStyleBackColor = True
+        Me.MainP2Button.Visible = False
         '
         'DetailProgressLabel
         '
@@ -512,30 +512,30 @@ Partial Class usrMainFendeviaUpgrade
         Me.DetailProgress.Size = New System.Drawing.Size(650, 20)
         Me.DetailProgress.TabIndex = 4
         '
-        'NotesBox
+        'rtbLog
         '
-        Me.NotesBox.BackColor = System.Drawing.SystemColors.Window
-        Me.NotesBox.Location = New System.Drawing.Point(3, 0)
-        Me.NotesBox.Name = "rtbMain"
-        Me.NotesBox.ReadOnly = True
-        Me.NotesBox.Size = New System.Drawing.Size(653, 382)
-        Me.NotesBox.TabIndex = 3
-        Me.NotesBox.Text = ""
+        Me.rtbLog.BackColor = System.Drawing.SystemColors.Window
+        Me.rtbLog.Location = New System.Drawing.Point(3, 0)
+        Me.rtbLog.Name = "rtbMain"
+        Me.rtbLog.ReadOnly = True
+        Me.rtbLog.Size = New System.Drawing.Size(653, 382)
+        Me.rtbLog.TabIndex = 3
+        Me.rtbLog.Text = ""
         '
-        'SettingsTab
+        'tbErrors
         '
-        Me.SettingsTab.BackColor = System.Drawing.Color.Transparent
-        Me.SettingsTab.Controls.Add(Me.ReportP3Button)
-        Me.SettingsTab.Controls.Add(Me.SummaryP3Button)
-        Me.SettingsTab.Controls.Add(Me.MainP3Button)
-        Me.SettingsTab.Controls.Add(Me.ItemList)
-        Me.SettingsTab.Controls.Add(Me.LogBox)
-        Me.SettingsTab.Location = New System.Drawing.Point(4, 25)
-        Me.SettingsTab.Name = "TabPage3"
-        Me.SettingsTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.SettingsTab.Size = New System.Drawing.Size(663, 538)
-        Me.SettingsTab.TabIndex = 1
-        Me.SettingsTab.Text = "Language Mapping"
+        Me.tbErrors.BackColor = System.Drawing.Color.Transparent
+        Me.tbErrors.Controls.Add(Me.ReportP3Button)
+        Me.tbErrors.Controls.Add(Me.SummaryP3Button)
+        Me.tbErrors.Controls.Add(Me.MainP3Button)
+        Me.tbErrors.Controls.Add(Me.lstErrors)
+        Me.tbErrors.Controls.Add(Me.txtErrorDetail)
+        Me.tbErrors.Location = New System.Drawing.Point(4, 25)
+        Me.tbErrors.Name = "TabPage3"
+        Me.tbErrors.Padding = New System.Windows.Forms.Padding(3)
+        Me.tbErrors.Size = New System.Drawing.Size(663, 538)
+        Me.tbErrors.TabIndex = 1
+        Me.tbErrors.Text = "Language Mapping"
         '
         'ReportP3Button
         '
@@ -567,37 +567,37 @@ Partial Class usrMainFendeviaUpgrade
         Me.MainP3Button.Text = "Start"
         Me.MainP3Button.UseVisualStyleBackColor = True
         '
-        'ItemList
+        'lstErrors
         '
-        Me.ItemList.FormattingEnabled = True
-        Me.ItemList.Location = New System.Drawing.Point(0, 0)
-        Me.ItemList.Name = "lst_syslang"
-        Me.ItemList.Size = New System.Drawing.Size(201, 472)
-        Me.ItemList.TabIndex = 3
+        Me.lstErrors.FormattingEnabled = True
+        Me.lstErrors.Location = New System.Drawing.Point(0, 0)
+        Me.lstErrors.Name = "lst_syslang"
+        Me.lstErrors.Size = New System.Drawing.Size(201, 472)
+        Me.lstErrors.TabIndex = 3
         '
-        'LogBox
+        'txtErrorDetail
         '
-        Me.LogBox.Location = New System.Drawing.Point(207, 0)
-        Me.LogBox.Name = "txt_showLangID"
-        Me.LogBox.Size = New System.Drawing.Size(457, 472)
-        Me.LogBox.TabIndex = 2
-        Me.LogBox.Text = ""
+        Me.txtErrorDetail.Location = New System.Drawing.Point(207, 0)
+        Me.txtErrorDetail.Name = "txt_showLangID"
+        Me.txtErrorDetail.Size = New System.Drawing.Size(457, 472)
+        Me.txtErrorDetail.TabIndex = 2
+        Me.txtErrorDetail.Text = ""
         '
-        'ResultsTab
+        'tbReport
         '
-        Me.ResultsTab.BackColor = System.Drawing.Color.Transparent
-        Me.ResultsTab.Controls.Add(Me.ErrorsP4Button)
-        Me.ResultsTab.Controls.Add(Me.SummaryP4Button)
-        Me.ResultsTab.Controls.Add(Me.MainP4Button)
-        Me.ResultsTab.Controls.Add(Me.SourcePathBox)
-        Me.ResultsTab.Controls.Add(Me.StatusLabel)
-        Me.ResultsTab.Controls.Add(Me.ResultsView)
-        Me.ResultsTab.Location = New System.Drawing.Point(4, 25)
-        Me.ResultsTab.Name = "ResultsTab"
-        Me.ResultsTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.ResultsTab.Size = New System.Drawing.Size(663, 538)
-        Me.ResultsTab.TabIndex = 2
-        Me.ResultsTab.Text = ""
+        Me.tbReport.BackColor = System.Drawing.Color.Transparent
+        Me.tbReport.Controls.Add(Me.ErrorsP4Button)
+        Me.tbReport.Controls.Add(Me.SummaryP4Button)
+        Me.tbReport.Controls.Add(Me.MainP4Button)
+        Me.tbReport.Controls.Add(Me.txtTablesTransferred)
+        Me.tbReport.Controls.Add(Me.lblTablesTransferred)
+        Me.tbReport.Controls.Add(Me.lvReport)
+        Me.tbReport.Location = New System.Drawing.Point(4, 25)
+        Me.tbReport.Name = "ResultsTab"
+        Me.tbReport.Padding = New System.Windows.Forms.Padding(3)
+        Me.tbReport.Size = New System.Drawing.Size(663, 538)
+        Me.tbReport.TabIndex = 2
+        Me.tbReport.Text = ""
         '
         'ErrorsP4Button
         '
@@ -629,36 +629,36 @@ Partial Class usrMainFendeviaUpgrade
         Me.MainP4Button.Text = "Start"
         Me.MainP4Button.UseVisualStyleBackColor = True
         '
-        'SourcePathBox
+        'txtTablesTransferred
         '
-        Me.SourcePathBox.Location = New System.Drawing.Point(621, 505)
-        Me.SourcePathBox.Name = "SourcePathBox"
-        Me.SourcePathBox.Size = New System.Drawing.Size(42, 20)
-        Me.SourcePathBox.TabIndex = 11
+        Me.txtTablesTransferred.Location = New System.Drawing.Point(621, 505)
+        Me.txtTablesTransferred.Name = "SourcePathBox"
+        Me.txtTablesTransferred.Size = New System.Drawing.Size(42, 20)
+        Me.txtTablesTransferred.TabIndex = 11
         '
-        'StatusLabel
+        'lblTablesTransferred
         '
-        Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.StatusLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.StatusLabel.Location = New System.Drawing.Point(517, 509)
-        Me.StatusLabel.Name = "Label5"
-        Me.StatusLabel.Size = New System.Drawing.Size(101, 13)
-        Me.StatusLabel.TabIndex = 10
-        Me.StatusLabel.Text = "Export Language ID"
+        Me.lblTablesTransferred.AutoSize = True
+        Me.lblTablesTransferred.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.lblTablesTransferred.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblTablesTransferred.Location = New System.Drawing.Point(517, 509)
+        Me.lblTablesTransferred.Name = "Label5"
+        Me.lblTablesTransferred.Size = New System.Drawing.Size(101, 13)
+        Me.lblTablesTransferred.TabIndex = 10
+        Me.lblTablesTransferred.Text = "Export Language ID"
         '
-        'ResultsView
+        'lvReport
         '
-        Me.ResultsView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.NameColumn, Me.PriceColumn, Me.StockColumn, Me.CodeColumn, Me.DescriptionColumn, Me.QuantityColumn, Me.TotalColumn})
-        Me.ResultsView.FullRowSelect = True
-        Me.ResultsView.GridLines = True
-        Me.ResultsView.Location = New System.Drawing.Point(0, 0)
-        Me.ResultsView.MultiSelect = False
-        Me.ResultsView.Name = "lvwLanguages"
-        Me.ResultsView.Size = New System.Drawing.Size(663, 499)
-        Me.ResultsView.TabIndex = 9
-        Me.ResultsView.UseCompatibleStateImageBehavior = False
-        Me.ResultsView.View = System.Windows.Forms.View.Details
+        Me.lvReport.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.NameColumn, Me.PriceColumn, Me.StockColumn, Me.CodeColumn, Me.DescriptionColumn, Me.QuantityColumn, Me.TotalColumn})
+        Me.lvReport.FullRowSelect = True
+        Me.lvReport.GridLines = True
+        Me.lvReport.Location = New System.Drawing.Point(0, 0)
+        Me.lvReport.MultiSelect = False
+        Me.lvReport.Name = "lvwLanguages"
+        Me.lvReport.Size = New System.Drawing.Size(663, 499)
+        Me.lvReport.TabIndex = 9
+        Me.lvReport.UseCompatibleStateImageBehavior = False
+        Me.lvReport.View = System.Windows.Forms.View.Details
         '
         'NameColumn
         '
@@ -769,28 +769,28 @@ Partial Class usrMainFendeviaUpgrade
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(686, 651)
         Me.Controls.Add(Me.ButtonPanel)
-        Me.Controls.Add(Me.MainTabs)
+        Me.Controls.Add(Me.tcMain)
         Me.Controls.Add(Me.ImportButton)
         Me.Controls.Add(Me.ImportPathLabel)
         Me.Name = "usrMainFendeviaUpgrade"
         Me.Text = "Fendevia 7.2.10 Database Upgrade Tool"
-        Me.MainTabs.ResumeLayout(False)
-        Me.ExportTab.ResumeLayout(False)
-        Me.ExportTab.PerformLayout()
-        Me.ConnectionGroup.ResumeLayout(False)
-        Me.ConnectionGroup.PerformLayout()
-        Me.LogGroup.ResumeLayout(False)
-        Me.LogGroup.PerformLayout()
+        Me.tcMain.ResumeLayout(False)
+        Me.tbSetup.ResumeLayout(False)
+        Me.tbSetup.PerformLayout()
+        Me.grpFileFolders.ResumeLayout(False)
+        Me.grpFileFolders.PerformLayout()
+        Me.grpWebConfig.ResumeLayout(False)
+        Me.grpWebConfig.PerformLayout()
         Me.FooterPanel.ResumeLayout(False)
-        Me.OptionsGroup.ResumeLayout(False)
-        Me.OptionsGroup.PerformLayout()
-        Me.CredentialsGroup.ResumeLayout(False)
-        Me.ResultGroup.ResumeLayout(False)
-        Me.ImportTab.ResumeLayout(False)
-        Me.ImportTab.PerformLayout()
-        Me.SettingsTab.ResumeLayout(False)
-        Me.ResultsTab.ResumeLayout(False)
-        Me.ResultsTab.PerformLayout()
+        Me.grpTemplates.ResumeLayout(False)
+        Me.grpTemplates.PerformLayout()
+        Me.grpSource.ResumeLayout(False)
+        Me.grpDestination.ResumeLayout(False)
+        Me.tbProgress.ResumeLayout(False)
+        Me.tbProgress.PerformLayout()
+        Me.tbErrors.ResumeLayout(False)
+        Me.tbReport.ResumeLayout(False)
+        Me.tbReport.PerformLayout()
         CType(Me.ValidationProvider, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.WarningProvider, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ButtonPanel.ResumeLayout(False)

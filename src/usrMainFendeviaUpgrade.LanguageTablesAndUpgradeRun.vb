@@ -10,7 +10,7 @@ Partial Public Class usrMainFendeviaUpgrade
   ''' <param name="sqlConn"></param>
   ''' <remarks></remarks>
   Public Sub ReadFendeviaLETemplate(ByVal sqlConn As SqlClient.SqlConnection)
-    Dim strViewInXMLFile As String = _reportFilePath
+    Dim strViewInXMLFile As String = _languageTemplateXmlPath
 
     'Load xml file
     Dim xmlDoc As New Xml.XmlDocument()
@@ -38,14 +38,14 @@ Partial Public Class usrMainFendeviaUpgrade
           'This table is not supressed
           _transferCount += 1
 
-          ' A failing table is logged to ItemList and the loop goes on. Any entry in ItemList
+          ' A failing table is logged to lstErrors and the loop goes on. Any entry in lstErrors
           ' later makes OnUpgradeClick show the error message.
           Try
             'Process current table
             TransferFendeviaLETables(nodeTable, sqlConn)
           Catch exc As Exception
             'Log error
-            Me.ItemList.Items.Add(nodeTable.Name & ResourceStrings.GetString(639730946) & exc.Message)
+            Me.lstErrors.Items.Add(nodeTable.Name & ResourceStrings.GetString(639730946) & exc.Message)
           End Try
         End If
 
@@ -106,8 +106,8 @@ Partial Public Class usrMainFendeviaUpgrade
     Dim ds As New DataSet()
     ' The source type picks the connection: the matching entry uses the ODBC (MySQL) connection,
     ' and anything else uses the OleDb (Access) connection.
-    If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
-      Dim cmdSelect As New Odbc.OdbcCommand(sqlSelectQuery, _legacyConnection)
+    If Me.usrSourceDetails.DatabaseType = ResourceStrings.GetString(639731052) Then
+      Dim cmdSelect As New Odbc.OdbcCommand(sqlSelectQuery, _odbcConnection)
       Using da As New Odbc.OdbcDataAdapter(cmdSelect)
         da.Fill(ds)
       End Using
@@ -188,9 +188,9 @@ Partial Public Class usrMainFendeviaUpgrade
           'Primary key
           Dim dtlPrimaryKeys As New DataTable
           ' The primary key lookup runs again for every column of every row.
-          If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
+          If Me.usrSourceDetails.DatabaseType = ResourceStrings.GetString(639731052) Then
             Dim sqlPrimaryKeysQuery As String = ResourceStrings.GetString(639735977) & tableName & ResourceStrings.GetString(639736666)
-            Dim cmd As New Odbc.OdbcCommand(sqlPrimaryKeysQuery, _legacyConnection)
+            Dim cmd As New Odbc.OdbcCommand(sqlPrimaryKeysQuery, _odbcConnection)
             Using da As New Odbc.OdbcDataAdapter(cmd)
               da.Fill(dtlPrimaryKeys)
             End Using
@@ -217,9 +217,9 @@ Partial Public Class usrMainFendeviaUpgrade
             Dim j As Long
             ' The search starts at index 1, so element 0 of the lookup array never matches. The
             ' matching index becomes the former ID.
-            For j = 1 To _rowLookupKeys.Length - 1
+            For j = 1 To _featureCaptions.Length - 1
               Try
-                If _rowLookupKeys(j) = strSearchField Then
+                If _featureCaptions(j) = strSearchField Then
                   formerID = j
                   Exit For
                 End If
@@ -229,13 +229,13 @@ Partial Public Class usrMainFendeviaUpgrade
             Next
           ElseIf nodeTable.Name = ResourceStrings.GetString(639730840) Then
             ' This key is two source columns joined by a separator. It must be built in the same
-            ' form as the entries in _columnLookupKeys.
+            ' form as the entries in _optionDescriptions.
             strSearchField = CStr(drCurrentRow(ResourceStrings.GetString(639730872)) & ResourceStrings.GetString(639730890) & drCurrentRow(ResourceStrings.GetString(639730848)))
             Dim j As Long
 
-            For j = 1 To _columnLookupKeys.Length - 1
+            For j = 1 To _optionDescriptions.Length - 1
               Try
-                If _columnLookupKeys(j) = strSearchField Then
+                If _optionDescriptions(j) = strSearchField Then
                   formerID = j
                   Exit For
                 End If
@@ -247,7 +247,7 @@ Partial Public Class usrMainFendeviaUpgrade
             If nodeTable.Name = ResourceStrings.GetString(639736775) Then
               formerID = CLng(drCurrentRow(ResourceStrings.GetString(639736811)))
             Else
-              If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
+              If Me.usrSourceDetails.DatabaseType = ResourceStrings.GetString(639731052) Then
                 ' An ODBC key query returns the column name in column 0. In the OleDb Primary_Keys
                 ' schema table, column 3 is COLUMN_NAME. Only the first key column is used, and a
                 ' table with no key throws here, which is reported per column.
@@ -292,10 +292,10 @@ Partial Public Class usrMainFendeviaUpgrade
           tempTable.Rows.Add(drNewRow)
           rowHasBeenProcessedSuccessfully = True
         Catch ex As Exception
-          Me.ItemList.Items.Add(ResourceStrings.GetString(639736388) & tableName & ResourceStrings.GetString(639731409) & rowCounter & ResourceStrings.GetString(639731393) & nxCurrentColumn.Name & ResourceStrings.GetString(639731441) & ex.Message)
-          If Me.ValueSource.DatabaseType = ResourceStrings.GetString(639731052) Then
-            If _legacyConnection.State = ConnectionState.Open Then
-              _legacyConnection.Close()
+          Me.lstErrors.Items.Add(ResourceStrings.GetString(639736388) & tableName & ResourceStrings.GetString(639731409) & rowCounter & ResourceStrings.GetString(639731393) & nxCurrentColumn.Name & ResourceStrings.GetString(639731441) & ex.Message)
+          If Me.usrSourceDetails.DatabaseType = ResourceStrings.GetString(639731052) Then
+            If _odbcConnection.State = ConnectionState.Open Then
+              _odbcConnection.Close()
             End If
           Else
             If _accessConnection.State = ConnectionState.Open Then
@@ -322,7 +322,7 @@ Partial Public Class usrMainFendeviaUpgrade
       'Write data in SQL Server
       If tempTable.Rows.Count >= 1000 Then
 
-        DatabaseImporter.ImportTable(tempTable, tempDataset, ResourceStrings.GetString(639735962), sqlConn, False, String.Empty, Me.NotesBox, Nothing)
+        DatabaseImporter.ImportTable(tempTable, tempDataset, ResourceStrings.GetString(639735962), sqlConn, False, String.Empty, Me.rtbLog, Nothing)
         ' Cleared so the next batch does not write these rows again.
         tempTable.Rows.Clear()
       End If
@@ -332,20 +332,20 @@ Partial Public Class usrMainFendeviaUpgrade
 
     'write remaining data to SQL Server
     If tempTable.Rows.Count > 0 Then
-      DatabaseImporter.ImportTable(tempTable, tempDataset, ResourceStrings.GetString(639735962), sqlConn, False, String.Empty, Me.NotesBox, Nothing)
+      DatabaseImporter.ImportTable(tempTable, tempDataset, ResourceStrings.GetString(639735962), sqlConn, False, String.Empty, Me.rtbLog, Nothing)
       tempTable.Rows.Clear()
     End If
 
     ' tableID counts the source rows with at least one column added. The status column depends
     ' on it.
     'Add record report
-    Me.ResultsView.Items.Add(CStr(Me.ResultsView.Items.Count + 1))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(tableName)
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(nodeTable.Name)
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(tableID & ResourceStrings.GetString(639735820) & ds.Tables(0).Rows.Count)
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(CStr(fieldCounter))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(CStr(intImportedFields))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(IIf(tableID = 0, ResourceStrings.GetString(639735870), ResourceStrings.GetString(639735849)))
+    Me.lvReport.Items.Add(CStr(Me.lvReport.Items.Count + 1))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(tableName)
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(nodeTable.Name)
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(tableID & ResourceStrings.GetString(639735820) & ds.Tables(0).Rows.Count)
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(CStr(fieldCounter))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(CStr(intImportedFields))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(IIf(tableID = 0, ResourceStrings.GetString(639735870), ResourceStrings.GetString(639735849)))
     If tableID = 0 Then
       Exit Sub
     End If
@@ -361,13 +361,13 @@ Partial Public Class usrMainFendeviaUpgrade
   Public Sub AddNoRecordsToReport(ByVal strDestination As String, Optional ByVal strSource As String = "----")
     ' The column order matches the result rows in TransferFendeviaLETables: number, source table,
     ' template node, record counts, field counts, status.
-    Me.ResultsView.Items.Add(CStr(Me.ResultsView.Items.Count + 1))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(strSource)
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(strDestination)
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639736454))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639731027))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639731027))
-    Me.ResultsView.Items.Item(Me.ResultsView.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639736504))
+    Me.lvReport.Items.Add(CStr(Me.lvReport.Items.Count + 1))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(strSource)
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(strDestination)
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639736454))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639731027))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639731027))
+    Me.lvReport.Items.Item(Me.lvReport.Items.Count - 1).SubItems.Add(ResourceStrings.GetString(639736504))
   End Sub
 
 
@@ -377,7 +377,7 @@ Partial Public Class usrMainFendeviaUpgrade
   ''' <param name="sender"></param>
   ''' <param name="e"></param>
   ''' <remarks></remarks>
-  Private Sub OnUpgradeClick(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
+  Private Sub OnUpgradeClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnStartUpgrade.Click
     Dim blnBadInput As Boolean
 
     'Hide log link
@@ -385,13 +385,13 @@ Partial Public Class usrMainFendeviaUpgrade
     DatabaseImporter.ConfigureLogging(ResourceStrings.GetString(639736481))
 
     'Write in log file
-    LogMessage(ResourceStrings.GetString(639736516) & Me.ValueSource.DatabaseName & ResourceStrings.GetString(639736557) & Me.ModeSource.DatabaseName & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
+    LogMessage(ResourceStrings.GetString(639736516) & Me.usrSourceDetails.DatabaseName & ResourceStrings.GetString(639736557) & Me.usrDestinationDetails.DatabaseName & ResourceStrings.GetString(639737113), ResourceStrings.GetString(639737098))
 
     'Hide buttons while working
-    Me.ResetButton.Visible = False
+    Me.MainP2Button.Visible = False
     Me.MainP3Button.Visible = False
     Me.MainP4Button.Visible = False
-    Me.HelpButton.Visible = False
+    Me.ReportP2Button.Visible = False
     Me.ReportP3Button.Visible = False
     Me.SummaryP3Button.Visible = False
     Me.SummaryP4Button.Visible = False
@@ -402,37 +402,37 @@ Partial Public Class usrMainFendeviaUpgrade
     blnBadInput = False
 
 
-    ' The two paths are checked only when EnableCheck is set, the same condition under which the
+    ' The two paths are checked only when chkCopyFiles is set, the same condition under which the
     ' files are copied. An empty or missing directory flags the box and stops the run.
-    If Me.EnableCheck.Checked = True Then
+    If Me.chkCopyFiles.Checked = True Then
       'Is source path a directory that exists?      
-      If IO.Directory.Exists(Me.PortBox.Text) Then
+      If IO.Directory.Exists(Me.txtSourceDataFolder.Text) Then
         'Yes, it is, load it's content.
-        _exportLogText = Me.PortBox.Text
+        _sourceDataFolder = Me.txtSourceDataFolder.Text
       Else
         'No, it is't. Does it have a values?
-        If String.IsNullOrEmpty(Me.PortBox.Text) Then
+        If String.IsNullOrEmpty(Me.txtSourceDataFolder.Text) Then
           'No, user did not fill in this field.
-          Me.WarningProvider.SetError(Me.PortBox, ResourceStrings.GetString(639737149))
+          Me.WarningProvider.SetError(Me.txtSourceDataFolder, ResourceStrings.GetString(639737149))
         Else
           'Yes, but is not valid.
-          Me.WarningProvider.SetError(Me.PortBox, ResourceStrings.GetString(639737133))
+          Me.WarningProvider.SetError(Me.txtSourceDataFolder, ResourceStrings.GetString(639737133))
         End If
         blnBadInput = True
       End If
 
       'Is destination path a directory that exists?      
-      If IO.Directory.Exists(Me.DatabaseBox.Text) Then
+      If IO.Directory.Exists(Me.txtTargetMediaFolder.Text) Then
         'Yes, it is, load it's content.
-        _statusText = Me.DatabaseBox.Text
+        _targetMediaFolder = Me.txtTargetMediaFolder.Text
       Else
         'No, it is't. Does it have a values?
-        If String.IsNullOrEmpty(Me.DatabaseBox.Text) Then
+        If String.IsNullOrEmpty(Me.txtTargetMediaFolder.Text) Then
           'No, user did not fill in this field.
-          Me.WarningProvider.SetError(Me.DatabaseBox, ResourceStrings.GetString(639737149))
+          Me.WarningProvider.SetError(Me.txtTargetMediaFolder, ResourceStrings.GetString(639737149))
         Else
           'Yes, but is not valid.
-          Me.WarningProvider.SetError(Me.DatabaseBox, ResourceStrings.GetString(639737133))
+          Me.WarningProvider.SetError(Me.txtTargetMediaFolder, ResourceStrings.GetString(639737133))
         End If
         blnBadInput = True
       End If
@@ -448,17 +448,17 @@ Partial Public Class usrMainFendeviaUpgrade
     If Not _isUpgradeRunning Then
       RunUpgrade()
 
-      Me.ResetButton.Visible = True
+      Me.MainP2Button.Visible = True
       Me.MainP3Button.Visible = True
       Me.MainP4Button.Visible = True
-      Me.HelpButton.Visible = True
+      Me.ReportP2Button.Visible = True
       Me.ReportP3Button.Visible = True
       Me.SummaryP3Button.Visible = True
       Me.SummaryP4Button.Visible = True
 
-      ' Which message is shown depends only on whether anything was written to ItemList during
+      ' Which message is shown depends only on whether anything was written to lstErrors during
       ' the run.
-      If Me.ItemList.Items.Count > 0 Then
+      If Me.lstErrors.Items.Count > 0 Then
         Me.ErrorsP2Button.Visible = True
         Me.ErrorsP4Button.Visible = True
 
@@ -475,10 +475,10 @@ Partial Public Class usrMainFendeviaUpgrade
   Private Sub RunUpgrade()
     ChangeTab(ResourceStrings.GetString(639729925))
 
-    _databasePath = Me.UserNameBox.Text
-    ' ReadFendeviaLETemplate loads its XML from _reportFilePath, so this must be set before that
+    _templateXmlPath = Me.txtTemplateXmlPath.Text
+    ' ReadFendeviaLETemplate loads its XML from _languageTemplateXmlPath, so this must be set before that
     ' call.
-    _reportFilePath = Me.PasswordBox.Text
+    _languageTemplateXmlPath = Me.txtLanguageTemplateXmlPath.Text
 
     Dim sqlConnection As SqlClient.SqlConnection
     Dim TimeStart As DateTime
@@ -487,7 +487,7 @@ Partial Public Class usrMainFendeviaUpgrade
     LogMessage(ResourceStrings.GetString(639737310) & CStr(TimeStart) & ResourceStrings.GetString(639737334), ResourceStrings.GetString(639737098))
 
     'Connect to sql server database
-    sqlConnection = New SqlClient.SqlConnection(Me.ModeSource.ConnectionString)
+    sqlConnection = New SqlClient.SqlConnection(Me.usrDestinationDetails.ConnectionString)
 
     ' Only the setup scripts and database preparation can stop the run. Later steps show their own
     ' errors and the run continues.
@@ -507,8 +507,8 @@ Partial Public Class usrMainFendeviaUpgrade
     RunCleanupCommands(sqlConnection)
 
     ' Close up and say finished
-    If Me.EnableCheck.Checked = True Then
-      ApplyOptionalScripts(sqlConnection)
+    If Me.chkCopyFiles.Checked = True Then
+      CopyImageFiles(sqlConnection)
     End If
 
     ' Minutes come from whole seconds. For example, 150 seconds / 60 rounds to 2.5.
@@ -517,7 +517,7 @@ Partial Public Class usrMainFendeviaUpgrade
         & ResourceStrings.GetString(639736923), ResourceStrings.GetString(639737098))
 
     ' Shows the number of template tables attempted, including those that failed.
-    Me.SourcePathBox.Text = _transferCount
+    Me.txtTablesTransferred.Text = _transferCount
   End Sub
 
   Private Sub SelectDefaultOptions()
@@ -615,7 +615,7 @@ Partial Public Class usrMainFendeviaUpgrade
   ''' </summary>
   ''' <param name="sqlConnection"></param>
   ''' <remarks></remarks>
-  Private Sub ApplyOptionalScripts(sqlConnection As SqlClient.SqlConnection)
+  Private Sub CopyImageFiles(sqlConnection As SqlClient.SqlConnection)
     LogMessage(ResourceStrings.GetString(639734061), ResourceStrings.GetString(639737098))
     CopyFilesFromFolder(ResourceStrings.GetString(639734093), ResourceStrings.GetString(639734131), True)
     CopyFilesFromFolder(ResourceStrings.GetString(639734172), ResourceStrings.GetString(639734131), False)
@@ -636,12 +636,12 @@ Partial Public Class usrMainFendeviaUpgrade
     End Try
   End Sub
 
-  Private Sub OnSelectedItemChanged(sender As Object, e As EventArgs) Handles ItemList.SelectedIndexChanged
-    Me.LogBox.Text = Me.ItemList.SelectedItem.ToString()
+  Private Sub OnSelectedItemChanged(sender As Object, e As EventArgs) Handles lstErrors.SelectedIndexChanged
+    Me.txtErrorDetail.Text = Me.lstErrors.SelectedItem.ToString()
   End Sub
 
-  Private Sub OnDisableControl() Handles ValueSource.ConnectionChanged
-    Me.OptionsGroup.Enabled = False
+  Private Sub SourceConnectionChanged() Handles usrSourceDetails.ConnectionChanged
+    Me.grpTemplates.Enabled = False
   End Sub
 
 End Class

@@ -17,7 +17,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
     Public Sub ReadFendeviaTemplate(ByVal sqlConn As SqlConnection)
         Dim xmlTemplate As New XmlDocument
-        xmlTemplate.Load(_databasePath)
+        xmlTemplate.Load(_templateXmlPath)
         Dim xmlNode As XmlNode = xmlTemplate.DocumentElement
         Dim xmlRoot As XmlNodeList = xmlNode.SelectNodes("/NorleviaSystem/DB/Table")
         ' With no Table nodes, the completion message is never shown.
@@ -43,13 +43,13 @@ Partial Public Class usrMainFendeviaUpgrade
                 If Not tbTable.Name.Contains("_Duplicates") Then
                     'Means it is a table node
                     _transferCount += 1
-                    ' A failing table is only listed in ItemList; the remaining tables are still
+                    ' A failing table is only listed in lstErrors; the remaining tables are still
                     ' transferred.
                     Try
                         'Let's call the procedure and send the tables' nodes to it
                         TransferFendeviaTables(tbTable, sqlConn)
                     Catch ex As Exception
-                        ItemList.Items.Add(tbTable.Name & ": " & ex.Message)
+                        lstErrors.Items.Add(tbTable.Name & ": " & ex.Message)
                     End Try
                 End If
                 DetailProgress.Value = intCountDup
@@ -59,8 +59,8 @@ Partial Public Class usrMainFendeviaUpgrade
 
         Next
 
-        SettingsTab.Text = "Processing has completed - " & ItemList.Items.Count & " errors found."
-        SourcePathBox.Text = _transferCount
+        tbErrors.Text = "Processing has completed - " & lstErrors.Items.Count & " errors found."
+        txtTablesTransferred.Text = _transferCount
 
     End Sub
 

@@ -55,13 +55,13 @@ Partial Public Class usrMainFendeviaUpgrade
         NorleviaDataSet = New System.Data.DataSet
 
         ' Any value other than "Access" uses the ODBC connection.
-        If ValueSource.DatabaseType = "Access" Then
+        If usrSourceDetails.DatabaseType = "Access" Then
             Dim cmdAccess As New System.Data.OleDb.OleDbCommand(strSql, _accessConnection)
             Using sqlAdapter As New OleDb.OleDbDataAdapter(cmdAccess)
                 sqlAdapter.Fill(NorleviaDataSet)
             End Using
         Else
-            Dim cmdSql As New System.Data.Odbc.OdbcCommand(strSql, _legacyConnection)
+            Dim cmdSql As New System.Data.Odbc.OdbcCommand(strSql, _odbcConnection)
             Using sqlAdapter As New Data.Odbc.OdbcDataAdapter(cmdSql)
                 sqlAdapter.Fill(NorleviaDataSet)
             End Using
@@ -162,7 +162,7 @@ Partial Public Class usrMainFendeviaUpgrade
                                 ' Each check opens and closes the connection itself. Open
                                 ' throws if the connection is already open, so both
                                 ' connections must be closed between steps.
-                                If ValueSource.DatabaseType = "Access" Then
+                                If usrSourceDetails.DatabaseType = "Access" Then
                                     'Fill using access population/function
                                     'Open up
                                     _accessConnection.Open()
@@ -175,13 +175,13 @@ Partial Public Class usrMainFendeviaUpgrade
                                 Else
                                     'Fill using SQL/function
                                     'Open up
-                                    _legacyConnection.Open()
+                                    _odbcConnection.Open()
                                     'Setup commmand
-                                    Dim _cmdSql As New System.Data.Odbc.OdbcCommand(_strCheckParent, _legacyConnection)
+                                    Dim _cmdSql As New System.Data.Odbc.OdbcCommand(_strCheckParent, _odbcConnection)
                                     'get the count
                                     _intParentItemExists = _cmdSql.ExecuteScalar
                                     'close
-                                    _legacyConnection.Close()
+                                    _odbcConnection.Close()
                                 End If
 
                                 ' A zero count marks the whole source row to be skipped at the
@@ -224,12 +224,12 @@ Partial Public Class usrMainFendeviaUpgrade
                         FieldsTransferred = FieldsTransferred + 1
                         NewRow(nodeChild.Name) = FeatureCounter
                         'record whatever fields you need (able to do on a per record basis)
-                        ReDim Preserve _rowLookupKeys(_rowLookupKeys.Length)
+                        ReDim Preserve _featureCaptions(_featureCaptions.Length)
                         For Each nodeFldFeatureCaption As XmlNode In nodeTable.ChildNodes
                             If nodeFldFeatureCaption.Name = "FLD_FEATURE_CAPTION" Then
                                 ' If the definition has no FLD_FEATURE_CAPTION node, the new
                                 ' slot stays Nothing.
-                                _rowLookupKeys(_rowLookupKeys.Length - 1) = NorleviaDataRow(nodeFldFeatureCaption.InnerText)
+                                _featureCaptions(_featureCaptions.Length - 1) = NorleviaDataRow(nodeFldFeatureCaption.InnerText)
                                 Exit For
                             End If
                         Next
@@ -244,18 +244,18 @@ Partial Public Class usrMainFendeviaUpgrade
                         FieldsTransferred = FieldsTransferred + 1
                         NewRow(nodeChild.Name) = OptionCounter
                         'record whatever fields you need (able to do on a per record basis)
-                        ReDim Preserve _columnLookupKeys(_columnLookupKeys.Length)
+                        ReDim Preserve _optionDescriptions(_optionDescriptions.Length)
                         ' The key is built from the description and then the group, e.g. "Red"
                         ' and "Colour" give "Red:::Colour". The loop only exits on the group
                         ' node, so FLD_OPTION_DESC must come before FLD_OPTION_GRP_DESC in the
                         ' definition, or the description overwrites the joined key.
                         For Each nodeFldOptionDesc As XmlNode In nodeTable.ChildNodes
                             If nodeFldOptionDesc.Name = "FLD_OPTION_DESC" Then
-                                _columnLookupKeys(_columnLookupKeys.Length - 1) = NorleviaDataRow(nodeFldOptionDesc.InnerText)
+                                _optionDescriptions(_optionDescriptions.Length - 1) = NorleviaDataRow(nodeFldOptionDesc.InnerText)
                             ElseIf nodeFldOptionDesc.Name = "FLD_OPTION_GRP_DESC" Then
                                 'Adding the option group to the end, in an attempt
                                 'to keep unique
-                                _columnLookupKeys(_columnLookupKeys.Length - 1) &= ":::" & NorleviaDataRow(nodeFldOptionDesc.InnerText)
+                                _optionDescriptions(_optionDescriptions.Length - 1) &= ":::" & NorleviaDataRow(nodeFldOptionDesc.InnerText)
                                 Exit For
                             End If
                         Next
@@ -396,12 +396,12 @@ Partial Public Class usrMainFendeviaUpgrade
                             ' The connection is opened here and closed right after
                             ' ExecuteScalar. The catch below closes it too, so the next Open
                             ' does not throw.
-                            If ValueSource.DatabaseType = "Access" Then
+                            If usrSourceDetails.DatabaseType = "Access" Then
                                 'Open up
                                 _accessConnection.Open()
                             Else
                                 'Open up
-                                _legacyConnection.Open()
+                                _odbcConnection.Open()
                             End If
 
                             'Setup commmand
@@ -416,16 +416,16 @@ Partial Public Class usrMainFendeviaUpgrade
                             End If
 
                             Dim _obj_rel_prod_val As Object
-                            If ValueSource.DatabaseType = "Access" Then
+                            If usrSourceDetails.DatabaseType = "Access" Then
                                 Dim _cmdAccess As New System.Data.OleDb.OleDbCommand(strSQLcheck, _accessConnection)
                                 _obj_rel_prod_val = _cmdAccess.ExecuteScalar
                                 'close
                                 _accessConnection.Close()
                             Else
-                                Dim _cmdSql As New System.Data.Odbc.OdbcCommand(strSQLcheck, _legacyConnection)
+                                Dim _cmdSql As New System.Data.Odbc.OdbcCommand(strSQLcheck, _odbcConnection)
                                 _obj_rel_prod_val = _cmdSql.ExecuteScalar
                                 'close
-                                _legacyConnection.Close()
+                                _odbcConnection.Close()
                             End If
 
                             'check if value returned is null
@@ -442,13 +442,13 @@ Partial Public Class usrMainFendeviaUpgrade
                         Catch ex As Exception
                             ' Errors are logged per field with the 1-based source row number,
                             ' and processing carries on with the next field.
-                            ItemList.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
+                            lstErrors.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
                             'Make sure connection not accidently left open
                             If _accessConnection IsNot Nothing AndAlso _accessConnection.State = ConnectionState.Open Then
                                 _accessConnection.Close()
                             End If
-                            If _legacyConnection.State = ConnectionState.Open Then
-                                _legacyConnection.Close()
+                            If _odbcConnection.State = ConnectionState.Open Then
+                                _odbcConnection.Close()
                             End If
                         End Try
                     Else
@@ -548,7 +548,7 @@ Partial Public Class usrMainFendeviaUpgrade
 
                             AnyFieldSet = True
                         Catch ex As Exception
-                            ItemList.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
+                            lstErrors.Items.Add("Error with " & CurrentLanguage & " at record " & StatusCounter & " for " & nodeChild.Name & ". " & ex.Message)
 
                         End Try
                     End If
@@ -595,7 +595,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 ' batch passes _detectedSourceVersion.
                 If NewTable.Rows.Count >= 1000 Then
                     'Save to database when in multiples of 1000 only
-                    DatabaseImporter.ImportTable(NewTable, NewNorleviaDataSet, nodeTable.Name, sqlConn, False, String.Empty, NotesBox, Nothing)
+                    DatabaseImporter.ImportTable(NewTable, NewNorleviaDataSet, nodeTable.Name, sqlConn, False, String.Empty, rtbLog, Nothing)
                     'reset the table counter
                     NewTable.Rows.Clear()
                 End If
@@ -612,22 +612,22 @@ Partial Public Class usrMainFendeviaUpgrade
         ' This saves the rows left over after the last full batch of 1000.
         If NewTable.Rows.Count > 0 Then
             'Save to database if there are records < 1000
-            DatabaseImporter.ImportTable(NewTable, NewNorleviaDataSet, nodeTable.Name, sqlConn, False, _detectedSourceVersion, NotesBox, Nothing)
+            DatabaseImporter.ImportTable(NewTable, NewNorleviaDataSet, nodeTable.Name, sqlConn, False, _detectedSourceVersion, rtbLog, Nothing)
 
             'reset the table counter
             NewTable.Rows.Clear()
         End If
 
         'set the status on GUI
-        Me.ResultsView.Items.Add(Me.ResultsView.Items.Count + 1)
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(CurrentLanguage)
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(nodeTable.Name)
+        Me.lvReport.Items.Add(Me.lvReport.Items.Count + 1)
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(CurrentLanguage)
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(nodeTable.Name)
         ' This compares added rows with all source rows, so skipped and empty rows explain any
         ' gap.
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(RecordCount & " transferred out of " & NorleviaDataSet.Tables(0).Rows.Count)
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(ChildNodeCount)
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(FieldsFound)
-        Me.ResultsView.Items(Me.ResultsView.Items.Count - 1).SubItems.Add(IIf(Counter = 0, "FAILED", "SUCCEEDED"))
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(RecordCount & " transferred out of " & NorleviaDataSet.Tables(0).Rows.Count)
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(ChildNodeCount)
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(FieldsFound)
+        Me.lvReport.Items(Me.lvReport.Items.Count - 1).SubItems.Add(IIf(Counter = 0, "FAILED", "SUCCEEDED"))
 
     End Sub
 

@@ -10,13 +10,13 @@ Partial Public Class usrMainFendeviaUpgrade
 
     Private _sourceText As String
     ''' <summary>
-    ''' Created by the Access source test (RunUpgradeScripts); Nothing until then, since OLE DB
+    ''' Created by the Access source test (SourceConnectionSuccess); Nothing until then, since OLE DB
     ''' may not exist on the host.
     ''' </summary>
     Private _accessConnection As OleDbConnection
-    Private _legacyConnection As New OdbcConnection
-    Private _databasePath As String
-    Private _reportFilePath As String
+    Private _odbcConnection As New OdbcConnection
+    Private _templateXmlPath As String
+    Private _languageTemplateXmlPath As String
     ''' <summary>
     ''' This counter is per instance, unlike the Shared flags below, so each new form starts again
     ''' at 0.
@@ -26,8 +26,8 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' Visual Basic array bounds are upper bounds, so these start with one element at index 0
     ''' holding Nothing, not as empty arrays.
     ''' </summary>
-    Private _rowLookupKeys(0) As String
-    Private _columnLookupKeys(0) As String
+    Private _featureCaptions(0) As String
+    Private _optionDescriptions(0) As String
 
     ''' <summary>
     ''' The WithEvents fields stay Nothing until InitializeComponent assigns them, so no control can
@@ -43,40 +43,40 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' </summary>
     Public Sub LoadUserControl()
         _isUpgradeRunning = False
-        _isExporting = False
+        _isSourceValid = False
         _detectedSourceVersion = String.Empty
-        _exportLogText = String.Empty
-        _statusText = String.Empty
+        _sourceDataFolder = String.Empty
+        _targetMediaFolder = String.Empty
         _transferCount = 0
-        ReDim _rowLookupKeys(0)
-        ReDim _columnLookupKeys(0)
+        ReDim _featureCaptions(0)
+        ReDim _optionDescriptions(0)
 
-        ValueSource.ClearConnection()
-        ModeSource.ClearConnection()
-        ResultGroup.Enabled = False
-        OptionsGroup.Enabled = False
-        StartButton.Enabled = False
-        EnableCheck.Checked = False
-        EnableCheck.Enabled = False
-        LogGroup.Enabled = False
-        CountLabel.Text = String.Empty
-        UserNameBox.Text = String.Empty
-        PasswordBox.Text = String.Empty
-        ServerBox.Text = String.Empty
-        PortBox.Text = String.Empty
-        DatabaseBox.Text = String.Empty
+        usrSourceDetails.ClearConnection()
+        usrDestinationDetails.ClearConnection()
+        grpDestination.Enabled = False
+        grpTemplates.Enabled = False
+        btnStartUpgrade.Enabled = False
+        chkCopyFiles.Checked = False
+        chkCopyFiles.Enabled = False
+        grpWebConfig.Enabled = False
+        lblConnectionStatus.Text = String.Empty
+        txtTemplateXmlPath.Text = String.Empty
+        txtLanguageTemplateXmlPath.Text = String.Empty
+        txtWebConfigPath.Text = String.Empty
+        txtSourceDataFolder.Text = String.Empty
+        txtTargetMediaFolder.Text = String.Empty
         WarningProvider.Clear()
         ValidationProvider.Clear()
 
-        ResetButton.Visible = False
-        HelpButton.Visible = False
+        MainP2Button.Visible = False
+        ReportP2Button.Visible = False
         ErrorsP2Button.Visible = False
         LogFileLinkLabel.Visible = False
-        ItemList.Items.Clear()
-        LogBox.Clear()
-        NotesBox.Clear()
-        ResultsView.Items.Clear()
-        SourcePathBox.Text = String.Empty
+        lstErrors.Items.Clear()
+        txtErrorDetail.Clear()
+        rtbLog.Clear()
+        lvReport.Items.Clear()
+        txtTablesTransferred.Text = String.Empty
         MainProgress.Value = 0
         DetailProgress.Value = 0
         MainProgressLabel.Text = String.Empty
@@ -88,10 +88,10 @@ Partial Public Class usrMainFendeviaUpgrade
     ''' second copy of the form does not get its own state.
     ''' </summary>
     Private Shared _isUpgradeRunning As Boolean = False
-    Private Shared _isExporting As Boolean = False
+    Private Shared _isSourceValid As Boolean = False
     Private Shared _detectedSourceVersion As String = String.Empty
-    Private Shared _exportLogText As String = String.Empty
-    Private Shared _statusText As String = String.Empty
+    Private Shared _sourceDataFolder As String = String.Empty
+    Private Shared _targetMediaFolder As String = String.Empty
     ''' <summary>
     ''' Computed once, when the class is first touched, from the executable's folder. It is Shared
     ''' and Public, so it holds one value for the whole process and other code can read it without a

@@ -21,26 +21,26 @@ Public Class FendeviaUpgradeTests
             frm.Show()
             c.LoadUserControl()
 
-            c.ValueSource.DatabaseType = "MySQL"
-            c.ValueSource.ServerName = "127.0.0.1"
-            c.ValueSource.DatabaseName = "fendevia"
-            c.ValueSource.UserName = "fendevia"
-            c.ValueSource.Password = "fendevia"
-            Assert.Empty(MessageBoxesOf(AddressOf c.ValueSource.TestConnection))
-            Assert.True(c.ResultGroup.Enabled)
-            Assert.False(c.StartButton.Enabled)
+            c.usrSourceDetails.DatabaseType = "MySQL"
+            c.usrSourceDetails.ServerName = "127.0.0.1"
+            c.usrSourceDetails.DatabaseName = "fendevia"
+            c.usrSourceDetails.UserName = "fendevia"
+            c.usrSourceDetails.Password = "fendevia"
+            Assert.Empty(MessageBoxesOf(AddressOf c.usrSourceDetails.TestConnection))
+            Assert.True(c.grpDestination.Enabled)
+            Assert.False(c.btnStartUpgrade.Enabled)
 
-            c.ModeSource.ServerName = SERVER
-            c.ModeSource.DatabaseName = DB_NAME
-            c.ModeSource.UserName = "sa"
-            c.ModeSource.Password = "pw"
-            Assert.Empty(MessageBoxesOf(AddressOf c.ModeSource.TestConnection))
-            Assert.True(c.StartButton.Enabled)
-            Assert.EndsWith("Tested OK", c.CountLabel.Text)
+            c.usrDestinationDetails.ServerName = SERVER
+            c.usrDestinationDetails.DatabaseName = DB_NAME
+            c.usrDestinationDetails.UserName = "sa"
+            c.usrDestinationDetails.Password = "pw"
+            Assert.Empty(MessageBoxesOf(AddressOf c.usrDestinationDetails.TestConnection))
+            Assert.True(c.btnStartUpgrade.Enabled)
+            Assert.EndsWith("Tested OK", c.lblConnectionStatus.Text)
 
             c.LoadUserControl()
-            Assert.False(c.ResultGroup.Enabled)
-            Assert.False(c.StartButton.Enabled)
+            Assert.False(c.grpDestination.Enabled)
+            Assert.False(c.btnStartUpgrade.Enabled)
         End Using
     End Sub
 
