@@ -147,7 +147,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 If nodeTable.Name = "tblNorleviaLang" Then
                     If nodeChild.Name = "Translation_Category_Lang" Then
                         'First. Skip where no language set for translation
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             'Second, only where General
                             If NorleviaDataRow(nodeChild.InnerText) = "General" Then
                                 'Second part! The table that should have records in
@@ -267,7 +267,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 'Products, if tblNorleviaProductOptions ... FLD_PG_PARENT
                 If nodeTable.Name = "tblNorleviaProductOptions" Then
                     If nodeChild.Name = "FLD_PG_PARENT" Then
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             FieldsTransferred = FieldsTransferred + 1
                             ' "1" and "TRUE" are copied as they are, and any other non-empty
                             ' value becomes "FALSE".
@@ -290,7 +290,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 'Products, if tblNorleviaProductOptions ... FLD_PG_MULTISELECT
                 If nodeTable.Name = "tblNorleviaProductOptions" Then
                     If nodeChild.Name = "FLD_PG_MULTISELECT" Then
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
                                 Case "1", "-1", StringLookup.ars(639731523)
@@ -308,7 +308,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 'Products, if tblNorleviaProductOptions ... FLD_PG_SELECT
                 If nodeTable.Name = "tblNorleviaProductOptions" Then
                     If nodeChild.Name = "FLD_PG_SELECT" Then
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
                                 Case "1", "-1", StringLookup.ars(639731608)
@@ -326,7 +326,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 '... FLD_POG_DISPLAY_TYPE
                 If nodeTable.Name = "tblNorleviaRelatedProducts" Then
                     If nodeChild.Name = "FLD_POG_DISPLAY_TYPE" Then
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
                                 Case "LIST", "RADIO", "CHECK", StringLookup.ars(639731523), "1"
@@ -344,7 +344,7 @@ Partial Public Class usrMainFendeviaUpgrade
                 'Products, if tblNorleviaProductOptions ... FLD_PG_DYNAMIC
                 If nodeTable.Name = "tblNorleviaProductOptions" Then
                     If nodeChild.Name = "FLD_PG_DYNAMIC" Then
-                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText)) Then
+                        If Not String.IsNullOrEmpty(NorleviaDataRow(nodeChild.InnerText).ToString) Then
                             FieldsTransferred = FieldsTransferred + 1
                             Select Case CStr(NorleviaDataRow(nodeChild.InnerText))
                                 ' This mapping is the reverse of the others: only an exact
@@ -405,24 +405,24 @@ Partial Public Class usrMainFendeviaUpgrade
                             End If
 
                             'Setup commmand
-                            Dim strSQLcheck As String = "SELECT TOP 1 " & nodeChild.Attributes("fld").Value & " FROM " & nodeChild.Attributes("tbl").Value & " WHERE " & nodeChild.Attributes("fld").Value & " = "
-                            ' When this attribute equals the looked-up value, the source value
-                            ' is wrapped in the same looked-up string on both sides. Otherwise
-                            ' it is appended bare.
+                            Dim strSQLcheck As String = "SELECT TOP 1 " & nodeChild.Attributes("fld").Value & " FROM " & nodeChild.Attributes("tbl").Value & " WHERE " & nodeChild.Attributes("fld").Value & " = ?"
+                            ' The source value goes in as a parameter: as text when this
+                            ' attribute equals the looked-up value, otherwise as it is.
+                            Dim objLookupValue As Object = NorleviaDataRow(nodeChild.InnerText)
                             If nodeChild.Attributes(StringLookup.ars(639731340)).Value = StringLookup.ars(639731385) Then
-                                strSQLcheck = strSQLcheck & StringLookup.ars(639731374) & CStr(NorleviaDataRow(nodeChild.InnerText)) & StringLookup.ars(639731374)
-                            Else
-                                strSQLcheck &= CStr(NorleviaDataRow(nodeChild.InnerText))
+                                objLookupValue = CStr(objLookupValue)
                             End If
 
                             Dim _obj_rel_prod_val As Object
                             If usrSourceDetails.DatabaseType = "Access" Then
                                 Dim _cmdAccess As New System.Data.OleDb.OleDbCommand(strSQLcheck, _accessConnection)
+                                _cmdAccess.Parameters.Add(New OleDbParameter With {.Value = objLookupValue})
                                 _obj_rel_prod_val = _cmdAccess.ExecuteScalar
                                 'close
                                 _accessConnection.Close()
                             Else
                                 Dim _cmdSql As New System.Data.Odbc.OdbcCommand(strSQLcheck, _odbcConnection)
+                                _cmdSql.Parameters.AddWithValue("?", objLookupValue)
                                 _obj_rel_prod_val = _cmdSql.ExecuteScalar
                                 'close
                                 _odbcConnection.Close()
