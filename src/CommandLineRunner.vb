@@ -291,6 +291,8 @@ Friend Module CommandLineRunner
                         While rdrData.Read()
                             If intRow > 0 Then
                                 Try
+                                    numCategoryID = 0
+                                    numProductID = 0
                                     Dim strVersionCode As String = Trim(CStr(frmDataFileUpdate.FixNullFromDB(rdrData(ResourceStrings.GetString(639740618)))))
                                     If frmDataFileUpdate.IsValidName(strVersionCode) Then
                                         If frmDataFileUpdate.intNoOfColumns >= 29 Then
