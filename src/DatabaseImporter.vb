@@ -173,8 +173,8 @@ Public NotInheritable Class DatabaseImporter
                     .Parameters.Add(New SqlClient.SqlParameter("@" & strPrimaryKey, SqlDbType.BigInt))
                     .Parameters("@" & strPrimaryKey).Direction = ParameterDirection.Input
                     .Parameters("@" & strPrimaryKey).SourceColumn = strPrimaryKey
-                    .CommandText = "INSERT INTO " & strTableName & " (" & _
-                    .CommandText.Replace("(", "(" & strPrimaryKey & ", ").Replace("VALUES (", "VALUES (@" & strPrimaryKey & ", ") & _
+                    .CommandText = _
+                    Replace(.CommandText, "(", "(" & strPrimaryKey & ", ", 1, 1).Replace("VALUES (", "VALUES (@" & strPrimaryKey & ", ") & _
                     "; SELECT SCOPE_IDENTITY() AS " & strTableName & ";"
                     .CommandTimeout = 2700
                 End With
@@ -518,8 +518,8 @@ Public NotInheritable Class DatabaseImporter
                                 .Parameters.Add(New SqlClient.SqlParameter("@" & strPrimaryKey, SqlDbType.BigInt))
                                 .Parameters("@" & strPrimaryKey).Direction = ParameterDirection.Input
                                 .Parameters("@" & strPrimaryKey).SourceColumn = strPrimaryKey
-                                .CommandText = "INSERT INTO " & strTableName & " (" & _
-                                .CommandText.Replace("(", "(" & strPrimaryKey & ", ").Replace("VALUES (", "VALUES (@" & strPrimaryKey & ", ") & _
+                                .CommandText = _
+                                Replace(.CommandText, "(", "(" & strPrimaryKey & ", ", 1, 1).Replace("VALUES (", "VALUES (@" & strPrimaryKey & ", ") & _
                                 "; SELECT SCOPE_IDENTITY() AS " & strTableName & ";"
                             End With
                             ' Set the Update Command object 
