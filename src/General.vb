@@ -149,7 +149,7 @@ Public Class General
             ' adding a data adapter and setting its sql statements
             Dim strPKColumn As String = ""
             Dim strPK2ndColumn As String = ""
-            If strTableName.ToLower <> "tblnorlevialanguageelements" Then
+            If strTableName.ToLower <> "tblnorlevialanguageelements" AndAlso dt.PrimaryKey.Count > 0 Then
                 'LanguageElements is bust, so skip
                 strPKColumn = dt.PrimaryKey(0).ColumnName
                 ' tblNorleviaVersions is treated as single-key even when dt reports a second key
@@ -159,7 +159,7 @@ Public Class General
                 End If
             End If
             ' open connection and init data adapter
-            Dim dtAdapter As New SqlClient.SqlDataAdapter("SELECT TOP(10000) * FROM " & strTableName, sqlConn.ConnectionString)
+            Dim dtAdapter As New SqlClient.SqlDataAdapter("SELECT * FROM " & strTableName, sqlConn.ConnectionString)
             'ADDED THIS TO ALLOW A LONGER TIMEOUT
             dtAdapter.SelectCommand.CommandTimeout = 2700
             dtAdapter.TableMappings.Add(strTableName, strTableName)
@@ -403,15 +403,17 @@ Public Class General
 
             End If
         Catch ex As Exception
-            txtLog.SelectionStart = txtLog.Text.Length
             Dim originalColor As Color
-            originalColor = txtLog.SelectionColor
-            txtLog.SelectionColor = Color.Red
+            If txtLog IsNot Nothing Then
+                txtLog.SelectionStart = txtLog.Text.Length
+                originalColor = txtLog.SelectionColor
+                txtLog.SelectionColor = Color.Red
+            End If
             AppendLog(txtLog, "Failed. See error details below...", Color.Red, FontStyle.Italic)
             AppendLog(txtLog, vbCrLf & strLogHorizontalLine & vbCrLf, Color.Red, FontStyle.Italic)
             AppendLog(txtLog, "*Error in importing records from " & strTableName & " --- " & ex.Message, Color.Red, FontStyle.Italic)
             AppendLog(txtLog, vbCrLf & strLogHorizontalLine & vbCrLf, Color.Red, FontStyle.Italic)
-            txtLog.SelectionColor = originalColor
+            If txtLog IsNot Nothing Then txtLog.SelectionColor = originalColor
             intFailedTables += 1
         End Try
     End Sub

@@ -77,13 +77,16 @@ Public Class NorleviaUpgradeTests
     Public Sub IgnoreKeepsExistingRowsAndUpdateOverwritesThem()
         Dim strSource As String = NewNorleviaDb("upg", "1.3"), strDestination As String = NewNorleviaDb("upg", "2.9")
         Rows(strSource, SOURCE_ROWS)
+        ' 10,000 products with lower keys go in first, so product 11 comes after them: it must still count as existing.
+        Rows(strDestination, "CREATE TABLE digits (d int); INSERT INTO digits VALUES (0), (1), (2), (3), (4), (5), (6), (7), (8), (9);" &
+                             "SET IDENTITY_INSERT tblNorleviaProducts ON; INSERT INTO tblNorleviaProducts (P_ID, P_Live) SELECT -1 - (a.d * 1000 + b.d * 100 + c.d * 10 + e.d), 1 FROM digits a, digits b, digits c, digits e; SET IDENTITY_INSERT tblNorleviaProducts OFF")
         Rows(strDestination, "SET IDENTITY_INSERT tblNorleviaProducts ON; INSERT INTO tblNorleviaProducts (P_ID, P_Live, P_Type) VALUES (11, 0, N'x'); INSERT INTO tblNorleviaProducts (P_ID, P_Live) VALUES (99, 1); SET IDENTITY_INSERT tblNorleviaProducts OFF")
 
         RunUpgrade(strSource, strDestination, 1)
-        Assert.Equal("11,x;12,o;99,", Rows(strDestination, "SELECT P_ID, P_Type FROM tblNorleviaProducts ORDER BY P_ID"))
+        Assert.Equal("11,x;12,o;99,", Rows(strDestination, "SELECT P_ID, P_Type FROM tblNorleviaProducts WHERE P_ID > 0 ORDER BY P_ID"))
 
         RunUpgrade(strSource, strDestination, 2)
-        Assert.Equal("11,m;12,o;99,", Rows(strDestination, "SELECT P_ID, P_Type FROM tblNorleviaProducts ORDER BY P_ID"))
+        Assert.Equal("11,m;12,o;99,", Rows(strDestination, "SELECT P_ID, P_Type FROM tblNorleviaProducts WHERE P_ID > 0 ORDER BY P_ID"))
     End Sub
 
     <Fact>
