@@ -875,7 +875,7 @@ Module MainModule
                                                     ' option fails, the version just written is deleted
                                                     ' and the row is counted as failed.
                                                     Dim arrOptionGroups() As String = strOptionGroupReturn.Split(";"c)
-                                                    Dim arrOptionValues() As String = strOptionOptionReturn.Split(";"c)
+                                                    Dim arrOptionValues() As String = strOptionOptionReturn.Split(New String() {";;"}, StringSplitOptions.None)
                                                     Dim refError As String = Nothing
 
                                                     For iLoop As Integer = 0 To arrOptionGroups.Length - 1
