@@ -1158,9 +1158,9 @@ Public Class frmImportXML
                         strFieldValue = arrDetails(3)
                         strLanguage = arrDetails(4)
 
-                        Dim arrWordRows() As DataRow = dsTarget.Tables(strColumnName).Select(strFieldValue & "/frmImportXMLValues/quotequote" & strLanguage & ") AND OBJECTPROPERTY(id, 'IsTable') = 1)")
+                        Dim arrWordRows() As DataRow = dsTarget.Tables(strTableName).Select(strFieldValue & "/frmImportXMLValues/quotequote" & strLanguage & ") AND OBJECTPROPERTY(id, 'IsTable') = 1)")
                         For Each drSourceRow As DataRow In arrWordRows
-                            dsTarget.Tables(strColumnName).Rows.Remove(drSourceRow)
+                            dsTarget.Tables(strTableName).Rows.Remove(drSourceRow)
                         Next
                     Catch ex As Exception
 
