@@ -14,7 +14,7 @@ Public Class usrMainNorleviaLanguage
 #Region "Stuff for conversion"
     Dim strDest As String
     Dim strFilePath As String = Nothing
-    Dim strTemplatePath As String = "stringstemplate.xls"
+    Dim strTemplatePath As String = Application.StartupPath & "\stringstemplate.xls"
     Dim xlsCommand As OleDbCommand
     Dim xlsAdapter As OleDbDataAdapter
     Dim xlsConnection As OleDbConnection
@@ -380,8 +380,7 @@ Public Class usrMainNorleviaLanguage
 
         General.InitializeNewLog("Export Norlevia Language")
         AppendLog(" ======= Database:" & usrConnectionDetails.DatabaseName & " Language:" & DirectCast(cbLanguage.SelectedItem, clsItem).Name & " >> File:" & txtSaveAs.Text & " Sheet:" & cbSheets.SelectedItem & " =======" & vbCrLf, "info")
-        ' The copy below overwrites any file at this path. A relative template path is resolved
-        ' against the current working directory.
+        ' The copy below overwrites any file at this path.
         Dim destPath As String = txtSaveAs.Text
 
         ' The strings are read before the template is copied; when the read fails nothing is written.
@@ -520,7 +519,7 @@ Public Class usrMainNorleviaLanguage
 
     ''' <summary>
     ''' Recomputes on each tick whether the execute button is enabled. Import needs all four column
-    ''' mappings; export needs a language with an ID above 0.
+    ''' mappings; export needs a language with an ID above 0 and a file to save to.
     ''' </summary>
     Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
 
@@ -536,7 +535,7 @@ Public Class usrMainNorleviaLanguage
                 Try
                     ' With no language selected the member access throws, and the Catch disables
                     ' the button.
-                    If CType(cbLanguage.SelectedItem, clsItem).ID > 0 Then
+                    If CType(cbLanguage.SelectedItem, clsItem).ID > 0 AndAlso txtSaveAs.Text <> "" Then
                         btnImportExport.Enabled = True
                     Else
                         btnImportExport.Enabled = False

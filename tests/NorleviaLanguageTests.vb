@@ -105,9 +105,19 @@ Public Class NorleviaLanguageTests
         Dim strFolder As String = NewFolder()
         Using c = ConnectedScreen(2)
             c.cbLanguage.SelectedIndex = 1
+            ' Without a file to save to, the timer leaves the export button off.
+            GetType(usrMainNorleviaLanguage).GetMethod("tmr_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {Nothing, EventArgs.Empty})
+            Assert.False(c.btnImportExport.Enabled)
             c.dlgSave.InitialDirectory = strFolder
             ClickAccepting(c.btnSaveFile)
-            Assert.Equal({"Export finished: Export finished successfully."}, ClickAccepting(c.btnImportExport))
+            ' A save dialog may leave the current folder where the file goes; the template is still found.
+            Dim strStartFolder As String = Environment.CurrentDirectory
+            Environment.CurrentDirectory = strFolder
+            Try
+                Assert.Equal({"Export finished: Export finished successfully."}, ClickAccepting(c.btnImportExport))
+            Finally
+                Environment.CurrentDirectory = strStartFolder
+            End Try
         End Using
         Execute(strDB, "UPDATE tblNorleviaLanguageStrings SET LS_Value = 'Einkaufswagen' WHERE LS_LangID = 2 AND LS_Name = 'Basket'")
         Using c = ConnectedScreen(1)
