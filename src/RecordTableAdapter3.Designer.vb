@@ -245,7 +245,7 @@ Public NotInheritable Class RecordTableAdapter3
     <Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Function Delete(ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Date), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Boolean)) As Integer
+    Public Function Delete(ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Integer)) As Integer
         Me.GetInitializedAdapter().DeleteCommand.Parameters(0).Value = CType(Original_lgLogID,Short)
         If (Original_lgLogMessage Is Nothing) Then
             Throw New Global.System.ArgumentNullException("Original_lgLogMessage")
@@ -254,25 +254,19 @@ Public NotInheritable Class RecordTableAdapter3
         End If
         Me.GetInitializedAdapter().DeleteCommand.Parameters(2).Value = CType(Original_lgLogGroup,Short)
         If (Original_lgLogRelatedID.HasValue = true) Then
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(3).Value = CType(0,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(4).Value = CType(Original_lgLogRelatedID.Value,Date)
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(3).Value = CType(Original_lgLogRelatedID.Value,Integer)
         Else
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(3).Value = CType(1,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(3).Value = Global.System.DBNull.Value
         End If
         If (Original_lgLogDate.HasValue = true) Then
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(5).Value = CType(0,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(6).Value = CType(Original_lgLogDate.Value,Date)
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(4).Value = CType(Original_lgLogDate.Value,Date)
         Else
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(5).Value = CType(1,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
         End If
         If (Original_lgLogRelatedType.HasValue = true) Then
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(7).Value = CType(0,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(8).Value = CType(Original_lgLogRelatedType.Value,Boolean)
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(5).Value = CType(Original_lgLogRelatedType.Value,Integer)
         Else
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(7).Value = CType(1,Object)
-            Me.GetInitializedAdapter().DeleteCommand.Parameters(8).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().DeleteCommand.Parameters(5).Value = Global.System.DBNull.Value
         End If
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.GetInitializedAdapter().DeleteCommand.Connection.State
         If ((Me.GetInitializedAdapter().DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -292,7 +286,7 @@ Public NotInheritable Class RecordTableAdapter3
     <Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Function Insert(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Date), ByVal lgLogRelatedType As Global.System.Nullable(Of Boolean)) As Integer
+    Public Function Insert(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal lgLogRelatedType As Global.System.Nullable(Of Integer)) As Integer
         If (lgLogMessage Is Nothing) Then
             Throw New Global.System.ArgumentNullException("lgLogMessage")
         Else
@@ -305,12 +299,12 @@ Public NotInheritable Class RecordTableAdapter3
             Me.GetInitializedAdapter().InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
         End If
         If (lgLogRelatedID.HasValue = true) Then
-            Me.GetInitializedAdapter().InsertCommand.Parameters(3).Value = CType(lgLogRelatedID.Value,Date)
+            Me.GetInitializedAdapter().InsertCommand.Parameters(3).Value = CType(lgLogRelatedID.Value,Integer)
         Else
             Me.GetInitializedAdapter().InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
         End If
         If (lgLogRelatedType.HasValue = true) Then
-            Me.GetInitializedAdapter().InsertCommand.Parameters(4).Value = CType(lgLogRelatedType.Value,Boolean)
+            Me.GetInitializedAdapter().InsertCommand.Parameters(4).Value = CType(lgLogRelatedType.Value,Integer)
         Else
             Me.GetInitializedAdapter().InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
         End If
@@ -332,7 +326,7 @@ Public NotInheritable Class RecordTableAdapter3
     <Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Function UpdateRecord(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Date), ByVal lgLogRelatedType As Global.System.Nullable(Of Boolean), ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Date), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Boolean), ByVal Select_Paramater As Short) As Integer
+    Public Function UpdateRecord(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal lgLogRelatedType As Global.System.Nullable(Of Integer), ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Integer), ByVal Select_Paramater As Short) As Integer
         If (lgLogMessage Is Nothing) Then
             Throw New Global.System.ArgumentNullException("lgLogMessage")
         Else
@@ -345,12 +339,12 @@ Public NotInheritable Class RecordTableAdapter3
             Me.GetInitializedAdapter().UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
         End If
         If (lgLogRelatedID.HasValue = true) Then
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(3).Value = CType(lgLogRelatedID.Value,Date)
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(3).Value = CType(lgLogRelatedID.Value,Integer)
         Else
             Me.GetInitializedAdapter().UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
         End If
         If (lgLogRelatedType.HasValue = true) Then
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(4).Value = CType(lgLogRelatedType.Value,Boolean)
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(4).Value = CType(lgLogRelatedType.Value,Integer)
         Else
             Me.GetInitializedAdapter().UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
         End If
@@ -362,25 +356,19 @@ Public NotInheritable Class RecordTableAdapter3
         End If
         Me.GetInitializedAdapter().UpdateCommand.Parameters(7).Value = CType(Original_lgLogGroup,Short)
         If (Original_lgLogRelatedID.HasValue = true) Then
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(8).Value = CType(0,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(9).Value = CType(Original_lgLogRelatedID.Value,Date)
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(8).Value = CType(Original_lgLogRelatedID.Value,Integer)
         Else
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(8).Value = CType(1,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(8).Value = Global.System.DBNull.Value
         End If
         If (Original_lgLogDate.HasValue = true) Then
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(10).Value = CType(0,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(11).Value = CType(Original_lgLogDate.Value,Date)
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(9).Value = CType(Original_lgLogDate.Value,Date)
         Else
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(10).Value = CType(1,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(11).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
         End If
         If (Original_lgLogRelatedType.HasValue = true) Then
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(12).Value = CType(0,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(13).Value = CType(Original_lgLogRelatedType.Value,Boolean)
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(10).Value = CType(Original_lgLogRelatedType.Value,Integer)
         Else
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(12).Value = CType(1,Object)
-            Me.GetInitializedAdapter().UpdateCommand.Parameters(13).Value = Global.System.DBNull.Value
+            Me.GetInitializedAdapter().UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
         End If
         Me.GetInitializedAdapter().UpdateCommand.Parameters(14).Value = CType(Select_Paramater,Short)
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.GetInitializedAdapter().UpdateCommand.Connection.State
@@ -401,7 +389,7 @@ Public NotInheritable Class RecordTableAdapter3
     <Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Function UpdateRecordByKey(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Date), ByVal lgLogRelatedType As Global.System.Nullable(Of Boolean), ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Date), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Boolean)) As Integer
+    Public Function UpdateRecordByKey(ByVal lgLogMessage As String, ByVal lgLogGroup As Short, ByVal lgLogDate As Global.System.Nullable(Of Date), ByVal lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal lgLogRelatedType As Global.System.Nullable(Of Integer), ByVal Original_lgLogID As Short, ByVal Original_lgLogMessage As String, ByVal Original_lgLogGroup As Short, ByVal Original_lgLogRelatedID As Global.System.Nullable(Of Integer), ByVal Original_lgLogDate As Global.System.Nullable(Of Date), ByVal Original_lgLogRelatedType As Global.System.Nullable(Of Integer)) As Integer
         Return Me.UpdateRecord(lgLogMessage, lgLogGroup, lgLogDate, lgLogRelatedID, lgLogRelatedType, Original_lgLogID, Original_lgLogMessage, Original_lgLogGroup, Original_lgLogRelatedID, Original_lgLogDate, Original_lgLogRelatedType, Original_lgLogID)
     End Function
 End Class
