@@ -140,9 +140,9 @@ Public NotInheritable Class DatabaseImporter
             Dim strPrimaryKey As String = String.Empty
             Dim strSecPrimaryKey As String = String.Empty
             'Populate them unless we're looking at Language Strings table
-            If strTableName.ToLower() <> "tblnorlevialanguagestrings" Then
-                ' A table without a primary key throws here, and the Catch below logs it as
-                ' failed. tblNorleviaLanguageStrings never reads a key and always uses the builder.
+            If strTableName.ToLower() <> "tblnorlevialanguagestrings" AndAlso dtSource.PrimaryKey.Count > 0 Then
+                ' tblNorleviaLanguageStrings and tables without a primary key read no key and use
+                ' the builder.
                 strPrimaryKey = dtSource.PrimaryKey(0).ColumnName
                 ' tblNorleviaOrders keeps only its first key column, so it gets the custom commands
                 ' below instead of the builder.
@@ -464,7 +464,7 @@ Public NotInheritable Class DatabaseImporter
                         'Report
                         AddToRichTextBox(rtbLog, "Found " & dsSource.Tables(strTableName).Rows.Count & " records in table " & strTableName & "...")
                         'Place holder for Primary Keys
-                        Dim strPrimaryKey As String = dsSource.Tables.Item(strTableName).PrimaryKey(0).ColumnName()
+                        Dim strPrimaryKey As String = If(dsSource.Tables(strTableName).PrimaryKey.Count > 0, dsSource.Tables.Item(strTableName).PrimaryKey(0).ColumnName(), String.Empty)
                         Dim strSecPrimaryKey As String = String.Empty
                         If dsSource.Tables(strTableName).PrimaryKey.Count > 1 And strTableName.ToLower <> "tblnorleviaorders" Then
                             strSecPrimaryKey = dsSource.Tables.Item(strTableName).PrimaryKey(1).ColumnName()

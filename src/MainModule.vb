@@ -474,11 +474,7 @@ Module MainModule
                         Application.DoEvents()
 
                         While dtrOptions.Read
-                            ' refCountTotalLine counts every returned row, including the skipped
-                            ' first one. So "Record #1" in messages is the first row actually
-                            ' processed.
-                            If refCountTotalLine > 0 Then
-                                'We need to skip first line (column headers)
+                            ' refCountTotalLine counts the returned rows from 0, as messages number them.
                                 Try
                                     'Reading From Data Row --------------------------------------------------
 
@@ -534,7 +530,6 @@ Module MainModule
                                     Console.Write(" Line skipped, - Error: " & ex.Message) 'Line optionally skipped, continuing - skip error!
                                     refCountNullOptions = refCountNullOptions + 1
                                 End Try
-                            End If
 
                             refCountTotalLine = refCountTotalLine + 1
 
@@ -608,9 +603,6 @@ Module MainModule
                         ' &= below turns Nothing into a string.
                         Dim strOptionGroupReturn As String = Nothing
                         Dim strOptionOptionReturn As String = Nothing
-                        ' The first row returned is always skipped, even though HDR=Yes already
-                        ' turns the header into column names.
-                        If intTotalLines > 0 Then 'Skip first line of CSV, probably headers
                             Try
 
                                 Dim strVN1, strVD1, strVI, strTaxExtra, strNewSupplier As String
@@ -1024,7 +1016,6 @@ Module MainModule
                                 refCountErrors = refCountErrors + 1
                                 'Line skipped
                             End Try
-                        End If
 
                         intTotalLines = intTotalLines + 1
                         Application.DoEvents()
@@ -1166,8 +1157,6 @@ Module MainModule
                         Console.WriteLine("")
                         Console.WriteLine("[Solmevel Internal] Starting Update...")
 
-                        ' Unlike the import loops, this one processes every returned row,
-                        ' including the first.
                         While dtr.Read
 
                             Try

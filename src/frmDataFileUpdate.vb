@@ -257,7 +257,6 @@ Public Class frmDataFileUpdate
 
         While drVersions.Read()
 
-            If intCounter > 0 Then
 
                 Try
                     strCodeNum = CStr(FixNullFromDB(drVersions("Display")))
@@ -545,7 +544,6 @@ Public Class frmDataFileUpdate
 
                 End Try
 
-            End If
 
             intCounter = intCounter + 1
 
@@ -1623,8 +1621,8 @@ Public Class frmDataFileUpdate
         daFile.Fill(tblFile)
         connFile.Close()
         intColumns = tblFile.Columns.Count
-        ExportProgressBar.Maximum = Math.Max(0, tblFile.Rows.Count - 1)
-        Return tblFile.Rows.Count - 1
+        ExportProgressBar.Maximum = tblFile.Rows.Count
+        Return tblFile.Rows.Count
     End Function
 
     Public Shared Function IsValidName(ByVal strName As String) As Boolean

@@ -71,7 +71,7 @@ Partial Public Class usrMainDataFileUpdate
 
         intNoofColumns = myDataTable.Columns.Count
         'Return number of rows obtained
-        intNumberOfCsvLines = myDataTable.Rows.Count - 1
+        intNumberOfCsvLines = myDataTable.Rows.Count
         Return intNumberOfCsvLines
 
     End Function

@@ -92,9 +92,6 @@ Partial Public Class usrMainDataFileUpdate
             Application.DoEvents()
 
             Do While readSource.Read()
-                ' The first row the reader returns (intLoop = 0) is never imported, although it
-                ' still counts toward the progress bar. Only rows after it are processed.
-                If intLoop > 0 Then
                     ' Each row runs in its own Try, so one bad row is logged and skipped without
                     ' stopping the rest of the sheet.
                     Try
@@ -141,7 +138,6 @@ Partial Public Class usrMainDataFileUpdate
                         AppendLog(vbCrLf & "line skipped [4]  - Error " & ex.Message, "error")
                         numSkippedOptionRecords += 1
                     End Try
-                End If
                 intLoop += 1
 
                 'update progress bar

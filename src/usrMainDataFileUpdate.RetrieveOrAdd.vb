@@ -593,11 +593,11 @@ Partial Public Class usrMainDataFileUpdate
         End If
         ' set the # of columns on the datagridView
         intNoofColumns = dt.Columns.Count
-        pbExport.Maximum = Math.Max(0, dt.Rows.Count - 1)
+        pbExport.Maximum = dt.Rows.Count
 
         'Close CSV con
         CSVCon.Close()
-        Return dt.Rows.Count - 1
+        Return dt.Rows.Count
 
     End Function
 

@@ -221,8 +221,6 @@ Partial Public Class usrMainDataFileUpdate
                 Dim sProductOptionGroupStr As String = Nothing
                 Dim sOptionCodes As String = Nothing
 
-                'Skipping first line with original headings
-                If numRowCount > 0 Then
 
                     ' Reset here so the Catch below never logs the previous row's code. A missing
                     ' V_CodeNumber column throws, and that row is skipped.
@@ -591,11 +589,8 @@ Partial Public Class usrMainDataFileUpdate
                         numSkippedDataRecords += 1
                     End Try
 
-                End If
 
-                ' Counts every record read, including the first one, which is never imported. With
-                ' HDR=Yes the heading line is already consumed, so the dropped record is the
-                ' file's second line. Log messages number the imported records from 1.
+                ' Counts every record read. Log messages number the records from 0.
                 numRowCount += 1
                 ' The row count can exceed the expected total. Setting Value above Maximum would
                 ' throw, so it is capped.

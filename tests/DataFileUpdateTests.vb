@@ -73,10 +73,10 @@ Public Class DataFileUpdateTests
         Assert.Contains(" v" & CSng(Val(DB_VERSION)) & " [ok]", s)
         Assert.Contains("File doesn't exist -> " & strCsv, s)
 
-        ' The full layout (29+ columns; the row after the header is skipped; a row without a
-        ' category is skipped). A missing images folder stops the run before anything is written.
+        ' The full layout (29+ columns; a row without a category is skipped). A missing images
+        ' folder stops the run before anything is written.
         IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price,V_Quantity,V_Type,CAT5_Name1,CAT3_Name1,P_Name1,Supplier,V_Name1,V_Desc1,V_Image,V_Weight,V_RRP,T_TaxRate,T_TaxRate2,V_TaxExtra,CAT5_Desc1,CAT5_Image,CAT4_Name1,CAT4_Desc1,CAT4_Image,CAT3_Desc1,CAT3_Image,CAT2_Name1,CAT2_Desc1,CAT2_Image,CAT1_Name1,CAT1_Desc1,CAT1_Image,P_Desc1,P_Image,P_Strapline1",
-                                       "code,price", "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-LAMP,5,1,v,,,CLI lamp,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
+                                       "CLI-TS-S,9.5,10,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-TS-L,11.5,4,v,CLI clothes,CLI shirts,CLI T-shirt,Acme", "CLI-LAMP,5,1,v,,,CLI lamp,Acme", "CLI-MUG,4.25,30,v,CLI kitchen,,CLI mug,"})
         Assert.Contains("Norlevia images folder doesn't exist", RunCommandLine(args.Concat({"/norleviaimagesfolder:/no/such/folder"}).ToArray()))
         usrMainDataFileUpdate.IMAGE_UPLOADS_FOLDER = Nothing
         usrMainDataFileUpdate.intUpdatedProducts = 0 ' a run starts in a new process; other tests have counted updates
@@ -89,9 +89,21 @@ Public Class DataFileUpdateTests
                      Execute(DB_NAME, strVersions).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
 
         ' Two columns update the price of the version with that code.
-        IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price", "code,price", "CLI-MUG,3.99"})
+        IO.File.WriteAllLines(strCsv, {"V_CodeNumber,V_Price", "CLI-MUG,3.99"})
         Assert.Contains(" 1 existing versions updated", RunCommandLine(args))
         Assert.Equal(3.99, CDbl(Scalar(DB_NAME, "SELECT V_Price FROM tblNorleviaVersions WHERE V_CodeNumber='CLI-MUG'")), 3)
+
+        ' An .xls with an options sheet: the first row under each heading is imported too (CLI-CAP
+        ' and the base version added for its product).
+        Dim strXls As String = NewFilePath("cli.xls")
+        Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+        WriteSheet(wb, "Data", {DataColumns, SheetRow("CLI-CAP", "6", "c", "CLI clothes", "CLI hats", "CLI cap", "", "CLI fit{{Slim}}")})
+        WriteSheet(wb, "Options", {"OptionGroup_Name OptionGroup_Display OptionGroup_SortValue Option_Name Option_IsCheckBox Option_PriceChange Option_WeightChange Option_SortValue".Split(" "c), "CLI fit|Dropdown|1|Slim|0|0|0|1".Split("|"c)})
+        Using fs As New IO.FileStream(strXls, IO.FileMode.Create)
+            wb.Write(fs)
+        End Using
+        Assert.Contains(" 2 new versions", RunCommandLine(DbArgs(DB_NAME).Concat({"/file:" & strXls, "/datasheet:Data", "/optionssheet:Options"}).ToArray()))
+        Assert.Equal(1L, CLng(Scalar(DB_NAME, "SELECT COUNT(*) FROM tblNorleviaOptionGroups WHERE OPTG_BackendName='CLI fit'")))
     End Sub
 
 #End Region
@@ -373,8 +385,7 @@ Public Class DataFileUpdateTests
     Public Sub Screen_ImportsACsvFileAndUpdatesItOnTheNextImport()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
         Dim strCsv As String = NewFilePath("products.csv")
-        ' The first line after the heading is never imported.
-        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns,
+        IO.File.WriteAllLines(strCsv, {DataColumns,
             SheetRow("KT-100", "29.99", "v", "Kitchen", "Kettles", "Kettle K1", "Colour{{Silver}}||Power{{2200W}}", ""),
             SheetRow("KT-101", "31.5", "v", "Kitchen", "Kettles", "Kettle K1", "Colour{{Black}}||Power{{2200W}}", ""),
             SheetRow("TS-200", "19", "", "Kitchen", "Toasters", "Toaster T2", "", "")}.Select(Function(r) String.Join(",", r)))
@@ -407,7 +418,7 @@ Public Class DataFileUpdateTests
     Public Sub Screen_ClearAllProductDataThenImportAddsTheProductsAgain()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
         Dim strCsv As String = NewFilePath("products.csv")
-        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns, SheetRow("SH-B", "10", "v", "Clothing", "Shirts", "Shirt S1", "", "")}.Select(Function(r) String.Join(",", r)))
+        IO.File.WriteAllLines(strCsv, {DataColumns, SheetRow("SH-B", "10", "v", "Clothing", "Shirts", "Shirt S1", "", "")}.Select(Function(r) String.Join(",", r)))
         Using c As New usrMainDataFileUpdate()
             c.LoadUserControl()
             ImportFile(c, strDB, strCsv, 1)
@@ -423,13 +434,13 @@ Public Class DataFileUpdateTests
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
         Dim strXls As String = NewFilePath("shirts.xls")
         Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
-        WriteSheet(wb, "Data", {DataColumns, DataColumns,
+        WriteSheet(wb, "Data", {DataColumns,
             SheetRow("SH-B", "10", "b", "Clothing", "Shirts", "Shirt S1", "", ""),
             SheetRow("SH-S-R", "12", "c", "Clothing", "Shirts", "Shirt S1", "", "Size{{Small}}||Colour{{Red}}"),
             SheetRow("SH-L-B", "14.5", "c", "Clothing", "Shirts", "Shirt S1", "", "Size{{Large}}||Colour{{Blue}}"),
             SheetRow("CP-1", "8", "c", "Clothing", "Hats", "Cap C1", "", "Size{{Large}}")})
         Dim strOptionColumns As String = "OptionGroup_Name OptionGroup_Display OptionGroup_SortValue Option_Name Option_IsCheckBox Option_PriceChange Option_WeightChange Option_SortValue"
-        WriteSheet(wb, "Options", {strOptionColumns, strOptionColumns, "Size Dropdown 1 Small 0 0 0 1", "Size Dropdown 1 Large 0 2.5 0 2",
+        WriteSheet(wb, "Options", {strOptionColumns, "Size Dropdown 1 Small 0 0 0 1", "Size Dropdown 1 Large 0 2.5 0 2",
             "Colour List 2 Red 0 0 0 1", "Colour List 2 Blue 0 1 0 2"}.Select(Function(r) r.Split(" "c)).ToArray())
         Using fs As New IO.FileStream(strXls, IO.FileMode.Create)
             wb.Write(fs)
@@ -456,7 +467,7 @@ Public Class DataFileUpdateTests
     Public Sub Screen_EachRowIsJudgedOnItsOwnCells()
         Dim strDB As String = NewNorleviaDb("scr", DB_VERSION)
         Dim strCsv As String = NewFilePath("rows.csv")
-        IO.File.WriteAllLines(strCsv, {DataColumns, DataColumns,
+        IO.File.WriteAllLines(strCsv, {DataColumns,
             SheetRow("JK-B", "40", "B", "Clothing", "Jackets", "Jacket J1", "", ""),
             SheetRow("LP-2", "6", "v", "", "", "Lamp L2", "", ""),
             SheetRow("LP-3", "7", "v", "Garden", "Lamps", "", "", ""),
